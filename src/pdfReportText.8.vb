@@ -256,7 +256,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(6))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(9))), 1, MidpointRounding.AwayFromZero)
         tHeadingText = "Regular"
         XLocation = dispXLOC + 6 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -264,7 +264,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(7))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(10))), 1, MidpointRounding.AwayFromZero)
         tHeadingText = "Regular"
         XLocation = dispXLOC + 7 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -365,7 +365,7 @@ Partial Public Module pdfReportText
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
         ' This table reads index 1 for Zone 2e and shares index 4 (Zone 3e, with the 1.15 factor)
-        ' with the width-B table. Indices 6 and 7 fill Zones 4 and 5.
+        ' with the width-B table. Indices 9 and 10 fill Zones 4 and 5.
         tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(1))), 1, MidpointRounding.AwayFromZero)
         tHeadingText = "Regular"
         XLocation = dispXLOC + 1 * columnwidth
@@ -382,7 +382,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(6))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(9))), 1, MidpointRounding.AwayFromZero)
         tHeadingText = "Regular"
         XLocation = dispXLOC + 3 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -390,7 +390,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(7))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(10))), 1, MidpointRounding.AwayFromZero)
         tHeadingText = "Regular"
         XLocation = dispXLOC + 4 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -422,7 +422,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(6))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(9))), 1, MidpointRounding.AwayFromZero)
         tHeadingText = "Regular"
         XLocation = dispXLOC + 3 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -430,7 +430,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(7))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(10))), 1, MidpointRounding.AwayFromZero)
         tHeadingText = "Regular"
         XLocation = dispXLOC + 4 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
