@@ -28,26 +28,26 @@ Partial Public Module pdfReportText
         Dim cfont As New XFont("Times New Roman", 10, XFontStyle.Bold)
         Dim cfont2 As New XFont("Times New Roman", 9, XFontStyle.Bold)
         Dim firstfont As New XFont("Times New Roman", 10, XFontStyle.Regular)
-        myfill.Color = Color416
+        myfill.Color = XColor.FromArgb(Color416.ToArgb())
         Dim xstart As XSize
 
         ' Zone cells are filled before any border is drawn, because fills drawn afterwards would
         ' hide the grid lines. Each fill colour matches the zone label drawn later in that row, so
         ' a relabelled row needs its fill changed too.
         gfx.DrawRectangle(myfill, dispXLOC + 3 * columnwidth, dispYLOC, columnwidth, rowwidth) 'row 1
-        myfill.Color = Color516
+        myfill.Color = XColor.FromArgb(Color516.ToArgb())
         gfx.DrawRectangle(myfill, dispXLOC + 3 * columnwidth, dispYLOC + rowwidth, columnwidth, rowwidth) 'row 2
-        myfill.Color = Color2
+        myfill.Color = XColor.FromArgb(Color2.ToArgb())
         gfx.DrawRectangle(myfill, dispXLOC + 3 * columnwidth, dispYLOC + 2 * rowwidth, columnwidth, rowwidth) 'row 3
-        myfill.Color = Color3
+        myfill.Color = XColor.FromArgb(Color3.ToArgb())
         gfx.DrawRectangle(myfill, dispXLOC + 3 * columnwidth, dispYLOC + 3 * rowwidth, columnwidth, rowwidth) 'row 4
-        myfill.Color = Color416
+        myfill.Color = XColor.FromArgb(Color416.ToArgb())
         gfx.DrawRectangle(myfill, dispXLOC + 3 * columnwidth, dispYLOC + 4 * rowwidth, columnwidth, rowwidth) 'row 5
-        myfill.Color = Color516
+        myfill.Color = XColor.FromArgb(Color516.ToArgb())
         gfx.DrawRectangle(myfill, dispXLOC + 3 * columnwidth, dispYLOC + 5 * rowwidth, columnwidth, rowwidth) 'row 6
-        myfill.Color = Color416
+        myfill.Color = XColor.FromArgb(Color416.ToArgb())
         gfx.DrawRectangle(myfill, dispXLOC + 3 * columnwidth, dispYLOC + 6 * rowwidth, columnwidth, rowwidth) 'row 7
-        myfill.Color = Color516
+        myfill.Color = XColor.FromArgb(Color516.ToArgb())
         gfx.DrawRectangle(myfill, dispXLOC + 3 * columnwidth, dispYLOC + 7 * rowwidth, columnwidth, rowwidth) 'row 8
         gfx.DrawRectangle(mypen, dispXLOC, dispYLOC, totalwidth, totalheight)
         ' This full-width line separates load case A (rows 1–4) from load case B (rows 5–8).

@@ -81,7 +81,7 @@ Partial Public Module pdfReportText
         ' The height is scaled from the plan dimensions for a 400-wide image. For example, L = 100
         ' and B = 50 give (33 + 70 + 100) * 400 / (96 + 38 + 100) = 203 * 400 / 234 ≈ 347.
         figlength = (0.66 * MainDataVariables.B + 0.7 * MainDataVariables.L + 100) * 400 / (0.96 * MainDataVariables.L + 0.76 * MainDataVariables.B + 100)
-        gfx.DrawImage(wfDrawingMWFRS.savemwfrs, pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, figwidth, figlength)
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, figwidth, figlength)
         ' The cursor moves a fixed 250 whatever figlength is. The page-break checks at 69 and 80
         ' reserve 250 plus heading room on the same basis.
         pdfVariables.dispYLOC = pdfVariables.dispYLOC + 250
@@ -91,7 +91,7 @@ Partial Public Module pdfReportText
         If pdfVariables.dispYLOC + 250 + 45 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.Heading(doc, page, gfx, "TRANSVERSE")
         pdfOutput.NewLine(doc, page, gfx)
-        gfx.DrawImage(wfDrawingMWFRS.savemwfrs, pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, 375, 250)
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, 375, 250)
         pdfVariables.dispYLOC = pdfVariables.dispYLOC + 250
         wfDrawingMWFRS.MWFRSDrawing.Refresh()
 
@@ -127,7 +127,7 @@ Partial Public Module pdfReportText
         If pdfVariables.dispYLOC + 250 + 30 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.Heading(doc, page, gfx, "COMPONENT AND CLADDING")
         pdfOutput.NewLine(doc, page, gfx)
-        gfx.DrawImage(wfDrawingCC.savecc, pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, 300, 250)
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingCC.savecc), pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, 300, 250)
         pdfVariables.dispYLOC = pdfVariables.dispYLOC + 250
 
         ' Clear the flag before saving so that later on-screen paints see 0.

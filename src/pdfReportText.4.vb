@@ -34,7 +34,7 @@ Partial Public Module pdfReportText
 
         '图例
         '第一个 3 红
-        mybraush3.Color = Color416
+        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
         ' Zone-name cells in column 3 are filled before the frame and grid lines, so the fills do
         ' not paint over the borders. One brush is reused and its colour reset before each fill;
         ' colours follow the zone number, so every Zone 4 row uses Color416 and every Zone 5 row
@@ -43,42 +43,42 @@ Partial Public Module pdfReportText
         YLOC = dispYLOC + 1 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
         '第二个 3 橙
-        mybraush3.Color = Color516
+        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 2 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
         '第三个 3绿
-        mybraush3.Color = Color2n
+        mybraush3.Color = XColor.FromArgb(Color2n.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 3 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
         '第四个 3 蓝绿
-        mybraush3.Color = Color3e
+        mybraush3.Color = XColor.FromArgb(Color3e.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 4 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
         '第五个 3
-        mybraush3.Color = Color3r
+        mybraush3.Color = XColor.FromArgb(Color3r.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 5 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color416 '设置背景颜色
+        mybraush3.Color = XColor.FromArgb(Color416.ToArgb()) '设置背景颜色
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 6 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color516 '设置背景颜色
+        mybraush3.Color = XColor.FromArgb(Color516.ToArgb()) '设置背景颜色
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 7 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color416
+        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 8 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color516
+        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 9 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
@@ -307,42 +307,42 @@ Partial Public Module pdfReportText
         If dispYLOC + 30 + 142.56 > bodybot Then pdfOutput.Addpage(doc, page, gfx)
 
         '二、侧面
-        mybraush3.Color = Color416
+        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 1 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color516
+        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 2 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color2e
+        mybraush3.Color = XColor.FromArgb(Color2e.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 3 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color3e
+        mybraush3.Color = XColor.FromArgb(Color3e.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 4 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color416
+        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 5 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color516
+        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 6 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color416
+        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 7 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = Color516
+        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 8 * rowwidth
         gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)

@@ -48,7 +48,7 @@ Partial Public Module pdfReportText
         ' The fills are drawn before the outline and grid lines so the black lines are painted
         ' over them. Drawing the fills last would cover the cell borders. The brush-only
         ' DrawRectangle fills the cell without a border.
-        boxBrush.Color = FiguresDrawingVariables.Color416
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color416.ToArgb())
         ' Fills sit in column 3, the zone column. Row k starts k rowwidths below the top, and row
         ' 0 is the title. Each fill colour must stay on the same row multiple as its zone label.
         ' Color416 goes with zone 4 rows and Color516 with zone 5 rows.
@@ -56,52 +56,52 @@ Partial Public Module pdfReportText
         y = PdfVariables.dispYLOC + PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color516
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color516.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 2 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color2n
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color2n.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 3 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color3e
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color3e.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 4 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color3r
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color3r.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 5 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color2pp
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color2pp.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 6 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color3pp
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color3pp.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 7 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color416
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color416.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 8 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color516
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color516.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 9 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color416
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color416.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 10 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color516
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color516.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 11 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
@@ -362,44 +362,44 @@ Partial Public Module pdfReportText
 
         'Draw colors in wall boxes
         'Side wall
-        boxBrush.Color = FiguresDrawingVariables.Color416
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color416.ToArgb())
         ' The same column-3 fill scheme is used here for 8 data rows. Color2e and Color3e match
         ' the "Zone 2e" and "Zone 3e" labels in rows 3 and 4.
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color516
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color516.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 2 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color2e
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color2e.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 3 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color3e
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color3e.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 4 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color416
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color416.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 5 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color516
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color516.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 6 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color416
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color416.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 7 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
-        boxBrush.Color = FiguresDrawingVariables.Color516
+        boxBrush.Color = PdfSharp.Drawing.XColor.FromArgb(FiguresDrawingVariables.Color516.ToArgb())
         x = PdfVariables.dispXLOC + 3 * PdfVariables.columnwidth
         y = PdfVariables.dispYLOC + 8 * PdfVariables.rowwidth
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)

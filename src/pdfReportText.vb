@@ -73,7 +73,7 @@ Partial Public Module pdfReportText
         End If
         pdfOutput.Heading(document, page, gfx, "Roof Zones for Wind along Building Length L")
         pdfOutput.NewLine(document, page, gfx)
-        gfx.DrawImage(wfDrawingMWFRS.savemwfrs, dispXLOC + 20, dispYLOC, 375, 250)
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), dispXLOC + 20, dispYLOC, 375, 250)
         ' Move the cursor past the 250-high image so the next block starts below it.
         dispYLOC = dispYLOC + 250
         writingreport = 2
@@ -84,7 +84,7 @@ Partial Public Module pdfReportText
         End If
         pdfOutput.Heading(document, page, gfx, "Roof Zones for Wind along Building Width B")
         pdfOutput.NewLine(document, page, gfx)
-        gfx.DrawImage(wfDrawingMWFRS.savemwfrs, dispXLOC + 20, dispYLOC, 375, 250)
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), dispXLOC + 20, dispYLOC, 375, 250)
         dispYLOC = dispYLOC + 250
 
         wfDrawingMWFRS.MWFRSDrawing.Refresh()
@@ -212,7 +212,7 @@ Partial Public Module pdfReportText
         End If
         pdfOutput.Heading(document, page, gfx, "COMPONENT AND CLADDING")
         pdfOutput.NewLine(document, page, gfx)
-        gfx.DrawImage(wfDrawingCC.savecc, dispXLOC + 20, dispYLOC, 300, 250)
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingCC.savecc), dispXLOC + 20, dispYLOC, 300, 250)
         dispYLOC = dispYLOC + 250
         ' Cleared once the last drawing is captured.
         writingreport = 0
