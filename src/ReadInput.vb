@@ -58,6 +58,28 @@ Public Module ReadInput
 
     End Sub
 
+    ''' <summary>
+    ''' Sets h, the mean roof height, from the eave height, B, roof type and angle in wfMain, as
+    ''' wfhcalculator.Calculateh does, rounded to 2 decimals. For a flat roof, or an angle of 10
+    ''' degrees or less, h is the eave height. Blank fields read as 0.
+    ''' </summary>
+    Public Sub CalculateMeanRoofHeight()
+        Dim heave As Single = CSng(Val(wfMain.Txtbxh.Text))
+        Dim Bdis As Single = CSng(Val(wfMain.TxtbxB.Text))
+        Dim rfang As Single = CSng(Val(wfMain.TxtBxRFAngle.Text))
+        Dim hrdis As Single
+        Select Case wfMain.CmbBxRoofType.Text
+            Case "Monoslope"
+                hrdis = Bdis / 2
+            Case "Gable", "Hip"
+                hrdis = Bdis / 4
+            Case "Mansard"
+                hrdis = (Bdis / 3) / 2
+        End Select
+        If rfang <= 10 Then hrdis = 0
+        h = CSng(Math.Round(heave + hrdis * Math.Tan(rfang * Math.PI / 180), 2, MidpointRounding.AwayFromZero))
+    End Sub
+
     Sub ReadAll()
         ReadDesignCriteria()
         ReadGeometricProperties()

@@ -51,7 +51,7 @@ Public Class wfMultilevelResults
     Sub writeResultstotable()
         For i = 0 To (dgvMultiLevelResults.Rows.Count - 1)
 
-            dgvMultiLevelResults.Rows(i).Cells(0).Value = Math.Round(totallevelheights.Item(i), 2, MidpointRounding.AwayFromZero)
+            dgvMultiLevelResults.Rows(i).Cells(0).Value = Math.Round(totallevelheights(i), 2, MidpointRounding.AwayFromZero)
 
             If rdbtnlong.Checked = True Then
                 dgvMultiLevelResults.Rows(i).Cells(1).Value = Math.Round(heightpressure.Item(i), 2, MidpointRounding.AwayFromZero)

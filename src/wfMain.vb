@@ -1,0 +1,94 @@
+''' <summary>
+''' The main window: the project inputs on the left, the building sketch and the results in the
+''' tabs. Every change of an input is read, checked and drawn at once.
+''' </summary>
+Public Class wfMain
+    ' The field handlers wait for the default project, so the designer's values fire none of them.
+    Private inputsReady As Boolean
+
+    Private Sub wfMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        SaveOpenControls.opendefaultfile()
+        inputsReady = True
+        RefreshInputs()
+        wfDrawingStructure.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Reads every input, works out the mean roof height, sets the InputError flags of the fields,
+    ''' determines the building class (which enables Calculate only when no flag is set) and
+    ''' redraws the sketch.
+    ''' </summary>
+    Public Sub RefreshInputs()
+        ReadInput.ReadAll()
+        CalculateMeanRoofHeight()
+        CheckInputs()
+        DataChecker.DetermineBuildingClass()
+        wfDrawingStructure.Maindrawing.Invalidate()
+    End Sub
+
+    ''' <summary>Sets the InputError flag of each field that DetermineBuildingClass does not check.</summary>
+    Private Sub CheckInputs()
+        InputErrorV = ErrorUnless(IsPositive(TxtbxV.Text))
+        InputErrorRFAngle = ErrorUnless(CmbBxRoofType.Text = "Flat" OrElse (IsNumeric(TxtBxRFAngle.Text) AndAlso Val(TxtBxRFAngle.Text) >= 0 AndAlso Val(TxtBxRFAngle.Text) <= 45))
+        InputErrorhp = ErrorUnless(Not ChckBxParapetHeight.Checked OrElse (IsPositive(TxtBxParapetHeight.Text) AndAlso Val(TxtBxParapetHeight.Text) <= 160))
+        Dim userKzt As Boolean = ChckBxKztUserDefined.Checked
+        InputErrorKztWall = ErrorUnless(Not userKzt OrElse (IsNumeric(TxtBxKztWall.Text) AndAlso Val(TxtBxKztWall.Text) >= 1))
+        InputErrorKztRoof = ErrorUnless(Not userKzt OrElse (IsNumeric(TxtBxKztRoof.Text) AndAlso Val(TxtBxKztRoof.Text) >= 1))
+        InputErrorKztParapet = ErrorUnless(Not userKzt OrElse Not ChckBxParapetHeight.Checked OrElse (IsNumeric(TxtBxKztParapet.Text) AndAlso Val(TxtBxKztParapet.Text) >= 1))
+        InputErrorKztH = ErrorUnless(userKzt OrElse IsPositive(TxtBxKztH.Text))
+        InputErrorKztx = ErrorUnless(userKzt OrElse IsNumeric(TxtBxKztx.Text))
+        InputErrorKztLh = ErrorUnless(userKzt OrElse IsPositive(TxtBxKztLh.Text))
+        InputErrorMultiLevel = ErrorUnless(Not ChckBxMultiLevel.Checked OrElse (IsPositive(TxtBxMultiLevel.Text) AndAlso Val(TxtBxMultiLevel.Text) = Int(Val(TxtBxMultiLevel.Text))))
+    End Sub
+
+    Private Function IsPositive(text As String) As Boolean
+        Return IsNumeric(text) AndAlso Val(text) > 0
+    End Function
+
+    Private Function ErrorUnless(valid As Boolean) As Integer
+        Return If(valid, 0, 1)
+    End Function
+
+    Private Sub Inputs_Changed(sender As Object, e As EventArgs) Handles TxtbxV.TextChanged, Txtbxh.TextChanged,
+            TxtbxB.TextChanged, TxtbxL.TextChanged, TxtBxRFAngle.TextChanged, TxtBxParapetHeight.TextChanged,
+            TxtBxEWA.TextChanged, TxtBxMultiLevel.TextChanged, TxtBxKztWall.TextChanged, TxtBxKztRoof.TextChanged,
+            TxtBxKztParapet.TextChanged, TxtBxKztH.TextChanged, TxtBxKztx.TextChanged, TxtBxKztLh.TextChanged,
+            CmbBxCode.SelectedIndexChanged, CmbBxExpCat.SelectedIndexChanged, CmbBxRoofType.SelectedIndexChanged,
+            CmbBxKztShape.SelectedIndexChanged, ChckBxParapetHeight.CheckedChanged, ChckBxOverhang.CheckedChanged,
+            ChckBxKztUserDefined.CheckedChanged, RBUpwind.CheckedChanged
+        If inputsReady Then RefreshInputs()
+    End Sub
+
+    ''' <summary>A roof of 7 degrees or less becomes Flat once the user has picked it or left the angle.</summary>
+    Private Sub RoofType_Committed(sender As Object, e As EventArgs) Handles CmbBxRoofType.SelectionChangeCommitted, TxtBxRFAngle.Leave
+        DataChecker.CheckFlatRoofCondition()
+        RefreshInputs()
+    End Sub
+
+    Private Sub ChckBxMultiLevel_CheckedChanged(sender As Object, e As EventArgs) Handles ChckBxMultiLevel.CheckedChanged
+        BtnMultiLevel.Enabled = ChckBxMultiLevel.Checked
+        If inputsReady Then RefreshInputs()
+    End Sub
+
+    Private Sub ChckBxIncludeInternalPr_CheckedChanged(sender As Object, e As EventArgs) Handles ChckBxIncludeInternalPr.CheckedChanged
+        tableMWFRSWall.Visible = ChckBxIncludeInternalPr.Checked
+        tableMWFRSWallwtht.Visible = Not ChckBxIncludeInternalPr.Checked
+    End Sub
+
+    Private Sub TlStripBtnSave_Click(sender As Object, e As EventArgs) Handles TlStripBtnSave.Click
+        Using dialog As New SaveFileDialog With {.Filter = "WindSimple project (*.txt)|*.txt|All files (*.*)|*.*"}
+            If dialog.ShowDialog(Me) <> DialogResult.OK Then Return
+            prjfilepath = dialog.FileName
+        End Using
+        SaveOpenControls.savefile(FreeFile())
+    End Sub
+
+    Private Sub TlStripBtnOpen_Click(sender As Object, e As EventArgs) Handles TlStripBtnOpen.Click
+        Using dialog As New OpenFileDialog With {.Filter = "WindSimple project (*.txt)|*.txt|All files (*.*)|*.*"}
+            If dialog.ShowDialog(Me) <> DialogResult.OK Then Return
+            prjfilepath = dialog.FileName
+        End Using
+        SaveOpenControls.openfile(FreeFile())
+        RefreshInputs()
+    End Sub
+End Class
