@@ -126,6 +126,6 @@ Public Module FiguresDrawingVariables
         End If
         yscale = xscale
         g.ResetTransform()
-        g.TranslateTransform(-minX * xscale, -minY * yscale)
+        g.TranslateTransform(-minX * xscale + (PcBxWidth - (maxX - minX) * xscale) / 2, -minY * yscale + (PcBxHeight - (maxY - minY) * yscale) / 2)
     End Sub
 End Module

@@ -675,7 +675,7 @@ Partial Class wfMain
         '
         Me.Label14.AutoSize = True
         Me.Label14.Location = New System.Drawing.Point(8, 197)
-        Me.Label14.Text = "C&C effective wind area (sq ft)"
+        Me.Label14.Text = "C&&C effective wind area (sq ft)"
         Me.Label14.Name = "Label14"
         '
         'TxtBxEWA
@@ -1597,7 +1597,7 @@ Partial Class wfMain
         '
         Me.Label63.AutoSize = True
         Me.Label63.Location = New System.Drawing.Point(6, 6)
-        Me.Label63.Text = "C&C roof and wall pressures (psf)"
+        Me.Label63.Text = "C&&C roof and wall pressures (psf)"
         Me.Label63.Name = "Label63"
         '
         'tableRoof5_CC
@@ -2643,7 +2643,7 @@ Partial Class wfMain
         '
         Me.Label118.AutoSize = True
         Me.Label118.Location = New System.Drawing.Point(6, 186)
-        Me.Label118.Text = "C&C parapet pressures (psf)"
+        Me.Label118.Text = "C&&C parapet pressures (psf)"
         Me.Label118.Name = "Label118"
         '
         'tableParapet_CC
@@ -2831,7 +2831,7 @@ Partial Class wfMain
         '
         Me.BtnParapetPrCC.Location = New System.Drawing.Point(6, 206)
         Me.BtnParapetPrCC.Size = New System.Drawing.Size(200, 26)
-        Me.BtnParapetPrCC.Text = "Parapet C&C pressures"
+        Me.BtnParapetPrCC.Text = "Parapet C&&C pressures"
         Me.BtnParapetPrCC.UseVisualStyleBackColor = True
         Me.BtnParapetPrCC.Visible = False
         Me.BtnParapetPrCC.Name = "BtnParapetPrCC"
@@ -2854,7 +2854,7 @@ Partial Class wfMain
         '
         Me.Label134.AutoSize = True
         Me.Label134.Location = New System.Drawing.Point(6, 364)
-        Me.Label134.Text = "C&C overhang pressures (psf)"
+        Me.Label134.Text = "C&&C overhang pressures (psf)"
         Me.Label134.Name = "Label134"
         '
         'TableLayoutPanel3
@@ -2984,7 +2984,7 @@ Partial Class wfMain
         '
         Me.BtnOverhangPrCC.Location = New System.Drawing.Point(6, 384)
         Me.BtnOverhangPrCC.Size = New System.Drawing.Size(200, 26)
-        Me.BtnOverhangPrCC.Text = "Overhang C&C pressures"
+        Me.BtnOverhangPrCC.Text = "Overhang C&&C pressures"
         Me.BtnOverhangPrCC.UseVisualStyleBackColor = True
         Me.BtnOverhangPrCC.Visible = False
         Me.BtnOverhangPrCC.Name = "BtnOverhangPrCC"

@@ -10,7 +10,11 @@ Public Class wfMain
         SaveOpenControls.opendefaultfile()
         inputsReady = True
         RefreshInputs()
+        ' The sketch docks itself in pnlBuildingImage on Load. Under Mono it gets its window as a
+        ' child only when its handle is asked for, and lays out only when it does not size itself.
         wfDrawingStructure.Show()
+        wfDrawingStructure.AutoSize = False
+        Dim sketchWindow As IntPtr = wfDrawingStructure.Handle
     End Sub
 
     ''' <summary>
