@@ -5,7 +5,7 @@
 Public Class DatabaseTests
 
     Public Sub New()
-        IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(GetType(DatabaseTests).Assembly.Location))
+        IO.Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
     End Sub
 
     ' Sets the inputs the lookups read and brackets them as the program does before any Get call.
