@@ -1,6 +1,6 @@
 -- Tables of "ASCE 7-10.mdb" and "ASCE 7-16.mdb" (SQLite files read through stubs/OleDb.vb). The build
--- runs  cat "<Code>.sql" Tables.sql | sqlite3 "<Code>.mdb"  in the output folder's obj dir; the
--- <Code>.sql file first fills the temp table cc with that edition's C&C coefficients. Every value
+-- (Database.targets) runs  cat "<Code>.sql" Tables.sql | sqlite3  in the obj folder and moves the file
+-- beside the exe; <Code>.sql first fills the temp table cc with that edition's C&C coefficients. Every value
 -- below is computed from these rules over the key lists the code brackets (DataChecker.DataBaseCheck):
 --  * Kz = 2.01 (max(z,15)/zg)^(2/alpha), Table 26.9-1 (7-16: 26.11-1): B alpha 7, zg 1200 ft;
 --    C 9.5, 900; D 11.5, 700.  q = 0.00256 Kz Kd V^2 psf with Kd = 0.85, Kzt = 1 (the program applies
@@ -15,8 +15,8 @@
 --    are 0 to h/2, h/2 to h and h to 2h from the windward edge (-0.9, -0.9, -0.5). Cases 1 takes
 --    the figure's first (more negative) value, Cases 2 its second (-0.18 for the distance zones).
 --  * EAF: exposure adjustment factor Kz(h, exposure) / Kz(h, C).
---  * Lambda: lambda = Kz(h, exposure) / 0.70, 0.70 being Kz of exposure B at 30 ft and below (Case 1
---    of Table 30.3-1), the reference of the Part 2 tables.
+--  * Lambda: lambda = Kz(h, exposure) / 0.70, with the C&C Kz of exposure B (0.70 at 30 ft and
+--    below) in the numerator for B; 0.70 is q's Kz of the Part 2 tables (exposure B, h = 30 ft).
 --  * C&C, Case 1 = positive pressure q (GCp+ + 0.18), Case 2 = negative q (GCp- - 0.18).
 --    GCp(A) is cc's value at 10 sq ft and below, log-linear in A down to its value at area E, constant
 --    beyond. CC_Part2 (Part 2, h <= 60) is p_net30: q at 30 ft in exposure B (Kz 0.70), slope rows are
