@@ -20,7 +20,8 @@
 --  * C&C, Case 1 = positive pressure q (GCp+ + 0.18), Case 2 = negative q (GCp- - 0.18).
 --    GCp(A) is cc's value at 10 sq ft and below, log-linear in A down to its value at area E, constant
 --    beyond. CC_Part2 (Part 2, h <= 60) is p_net30: q at 30 ft in exposure B (Kz 0.70), slope rows are
---    the bands up to 7 (flat), 7-20 and 20-27 (both the 7-27 band), 27-45 degrees, walls at Slope 90;
+--    the bands up to 7 (Flat: family flat), 7-20 and 20-27 (Hip, Gable, Mansard: family gable, the
+--    7-27 band), 27-45 (family steep), walls at Slope 90 (family wall); no minimum pressure applied;
 --    the program multiplies by Lambda. A zone cc doesn't list takes its parent zone (2e, 2n, 2r -> 2;
 --    3e, 3r -> 3; 1p -> 1 and so on); a zone the band doesn't have is "NA".
 --    CC_Both_Pressure_ExpC: q at h, exposure C, A = 10 sq ft, zones 1-3 roof, 4-5 walls; h <= 60 the
