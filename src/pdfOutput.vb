@@ -145,11 +145,17 @@ Public Module pdfOutput
     End Sub
 
     ''' <summary>
-    ''' A drawing as an XImage: this PDFsharp build takes no Bitmap, so it goes through a BMP stream.
+    ''' A drawing as an XImage: this PDFsharp build takes no Bitmap, so it goes through a BMP stream,
+    ''' flattened onto white first (the BMP importer drops transparency, which would turn black).
     ''' </summary>
     Public Function ToXImage(bmp As System.Drawing.Bitmap) As PdfSharp.Drawing.XImage
+        Dim flat As New System.Drawing.Bitmap(bmp.Width, bmp.Height, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
+        Using g = System.Drawing.Graphics.FromImage(flat)
+            g.Clear(System.Drawing.Color.White)
+            g.DrawImage(bmp, 0, 0, bmp.Width, bmp.Height)
+        End Using
         Dim ms As New System.IO.MemoryStream
-        bmp.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
+        flat.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
         ms.Position = 0
         Return PdfSharp.Drawing.XImage.FromStream(ms)
     End Function
