@@ -8,9 +8,10 @@ Public Class ReportTests
         IO.Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
     End Sub
 
-    ' Opens the report dialog from the Report button, presses Extract for the chosen kind and returns the text of the PDF it
-    ' saves, without white space (pdftotext spaces the pieces of a line as it sees fit). Mono's Process.Start cannot hand a PDF to a
-    ' viewer, so the report then shows its message box, which a timer closes.
+    ' Opens the report dialog from the Report button, presses Extract for the chosen kind and
+    ' returns the text of the PDF it saves without white space (pdftotext spaces the pieces of a
+    ' line as it sees fit). Mono's Process.Start cannot hand a PDF to a viewer, so the report then
+    ' shows its message box, which a timer closes.
     Friend Shared Function Report(simple As Boolean, file As String) As String
         IO.File.Delete(file)
         Dim closer As New Timer With {.Interval = 100}
