@@ -14,6 +14,7 @@ Public Module MainWindow
     ''' <summary>Puts back the default project, as the program does on start.</summary>
     Public Function DefaultProject() As WindSimple.wfMain
         Dim main = Form()
+        main.ChckBxMultiLevel.Checked = False
         WindSimple.SaveOpenControls.opendefaultfile()
         main.RefreshInputs()
         Return main
