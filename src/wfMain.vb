@@ -91,4 +91,8 @@ Public Class wfMain
         SaveOpenControls.openfile(FreeFile())
         RefreshInputs()
     End Sub
+
+    Private Sub TlStripBtnCalculate_Click(sender As Object, e As EventArgs) Handles TlStripBtnCalculate.Click
+        WindLoadCalculation.Calculate()
+    End Sub
 End Class
