@@ -26,15 +26,16 @@ Public Class CalculateTests
         ' A flat roof has no slope zones: the table's "NA" is shown as NA.
         Assert.Equal("NA", main.lblLC1_z1.Text)
         ' Flat above 60 ft: the five-zone C&C table of Part 4.
+        main.TabCtrlMain.SelectedTab = main.TabPgCC
         Assert.True(main.tableRoof5_CC.Visible)
         Dim cc As Single(,) = ExtractData.ExtractCCPart4Array(70, 130)
         Assert.Equal(DataChecker.NulNumtoNA(cc(1, 0)), main.lbl_CC_LC2_z1.Text)
         Assert.Equal(DataChecker.NulNumtoNA(cc(0, 4)), main.lbl_CC_LC1_z5.Text)
 
         ' A second run with other input changes the results.
-        main.TxtbxV.Text = "150"
+        main.TxtbxV.Text = "160"
         main.TlStripBtnCalculate.PerformClick()
-        Assert.Equal(Shown(ExtractData.ExtractMWFRSWallPressureArray(70, 150)(0, 1)), main.lbl_ph.Text)
+        Assert.Equal(Shown(ExtractData.ExtractMWFRSWallPressureArray(70, 160)(0, 1)), main.lbl_ph.Text)
     End Sub
 
     <Fact>
@@ -44,7 +45,12 @@ Public Class CalculateTests
         main.CmbBxKztShape.SelectedItem = "Escarpments"
         main.RBDownwind.Checked = True
         main.TxtBxKztH.Text = "60" : main.TxtBxKztx.Text = "-50" : main.TxtBxKztLh.Text = "150"
-        main.TlStripBtnCalculate.PerformClick()
+        Try
+            main.TlStripBtnCalculate.PerformClick()
+        Finally
+            ' The default project leaves these fields as they are; the input check tests want them blank.
+            main.TxtBxKztH.Text = "" : main.TxtBxKztx.Text = "" : main.TxtBxKztLh.Text = ""
+        End Try
         Dim factors As Single() = ExtractData.ExtractKztVariables()
         Dim k1k2 As Double = factors(0) * 60 / 150 * (1 - 50 / (factors(2) * 150))
         Dim kztRoof As Double = (1 + k1k2 * Math.Exp(-factors(1) * 70 / 150)) ^ 2
@@ -73,6 +79,7 @@ Public Class CalculateTests
         main.TlStripBtnCalculate.PerformClick()
         Assert.Equal(zones, MainDataVariables.arrCCPCase1.Length)
         Assert.Equal(zones, MainDataVariables.arrCCPCase2.Length)
+        main.TabCtrlMain.SelectedTab = main.TabPgCC
         Assert.True(main.Controls.Find(table, True)(0).Visible)
         If zones > 5 Then
             ' Chapter 30 Part 2: the roof zones of CCPart2RoofZoneAreas, then walls 4 and 5, each
