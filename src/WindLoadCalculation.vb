@@ -46,7 +46,7 @@ Public Module WindLoadCalculation
     ''' WriteKztCalcs (pdfReportText.9.vb) prints them: walls at z = 0.33h, roof at z = h, and the
     ''' parapet with the K3 that line prints for it (the one at h). The overhang takes the roof's.
     ''' </summary>
-    Public Sub CalculateKzt()
+    Private Sub CalculateKzt()
         If wfMain.ChckBxKztUserDefined.Checked Then
             KztWall = CSng(Val(wfMain.TxtBxKztWall.Text))
             KztRoof = CSng(Val(wfMain.TxtBxKztRoof.Text))
@@ -159,7 +159,7 @@ Public Module WindLoadCalculation
     End Sub
 
     ''' <summary>The C&amp;C zone names in the order of the result arrays.</summary>
-    Public Function CCZoneNames(fiveZones As Boolean) As String()
+    Private Function CCZoneNames(fiveZones As Boolean) As String()
         If fiveZones Then Return {"1", "2", "3", "4", "5"}
         Return CCPart2RoofZoneAreas.Concat(CCPart2WallZoneAreas.Select(Function(z) CStr(z))).ToArray()
     End Function
@@ -227,7 +227,7 @@ Public Module WindLoadCalculation
     ''' A value given at L/B = 0.5, 1 and 2 (arrLBDBAvailableValues), taken at LBRatioArr(i) between
     ''' the bounds DataBaseCheck found (LBRatioLowerArr/UpperArr); outside them the end value.
     ''' </summary>
-    Public Function AtLBRatio(byLB As Single(), i As Integer) As Single
+    Private Function AtLBRatio(byLB As Single(), i As Integer) As Single
         Dim lower As Integer = Array.IndexOf(arrLBDBAvailableValues, LBRatioLowerArr(i))
         Dim upper As Integer = Array.IndexOf(arrLBDBAvailableValues, LBRatioUpperArr(i))
         If lower = upper Then Return byLB(lower)
