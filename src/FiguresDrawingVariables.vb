@@ -110,8 +110,9 @@ Public Module FiguresDrawingVariables
 
     ''' <summary>
     ''' Fits the oblique view of the building, with room for its dimensions, into PcBxWidth by
-    ''' PcBxHeight pixels: sets xscale = yscale in pixels per ft and moves the origin of g so that
-    ''' every node lands inside.
+    ''' PcBxHeight pixels less 120 px at each side and 90 px at the top (where the C&amp;C form keeps
+    ''' its details, legend and load-case toggle, and which its saved picture crops away): sets
+    ''' xscale = yscale in pixels per ft and moves the origin of g so that every node lands inside.
     ''' </summary>
     Public Sub DefineScale()
         Dim margin As Single = 6 * aha
@@ -119,13 +120,14 @@ Public Module FiguresDrawingVariables
         Dim maxX As Single = sngLength * Math.Cos(angle) + margin
         Dim minY As Single = -(sngLength * Math.Sin(angle) + sngB * Math.Cos(angle) + Math.Max(hrt, Math.Max(hfw, sngHeight))) - margin
         Dim maxY As Single = margin
-        If maxX > minX AndAlso maxY > minY AndAlso PcBxWidth > 0 AndAlso PcBxHeight > 0 Then
-            xscale = Math.Min(PcBxWidth / (maxX - minX), PcBxHeight / (maxY - minY))
+        Dim boxWidth As Single = PcBxWidth - 240, boxHeight As Single = PcBxHeight - 90
+        If maxX > minX AndAlso maxY > minY AndAlso boxWidth > 0 AndAlso boxHeight > 0 Then
+            xscale = Math.Min(boxWidth / (maxX - minX), boxHeight / (maxY - minY))
         Else
             xscale = 1
         End If
         yscale = xscale
         g.ResetTransform()
-        g.TranslateTransform(-minX * xscale, -minY * yscale)
+        g.TranslateTransform(120 + (boxWidth - (maxX - minX) * xscale) / 2 - minX * xscale, 90 - minY * yscale)
     End Sub
 End Module

@@ -124,12 +124,12 @@ Partial Public Class wfDrawingCC
     Public Sub PlotCC()
         ' Clears to the form's background colour so the saved bitmap matches the screen.
         g.Clear(SystemColors.Control)
+        ' The drawings share PcBxWidth and PcBxHeight, so each sets its own before DefineScale.
+        PcBxWidth = CCDrawing.Width : PcBxHeight = CCDrawing.Height
         Call wfDrawingStructure.PlotBuildingWithoutDimensions()
         Call DrawCCWallAreas()
         Call DrawCCRoofAreas()
         Call DrawCCWallAreaDimensions()
-        Call PcBxCCLegend.Hide()
-        Call Panel1.Hide()
         Call PcBxCCDrawingDetails_Paint(New Object, New System.Windows.Forms.PaintEventArgs(PcBxCCDrawingDetails.CreateGraphics, PcBxCCDrawingDetails.Bounds))
     End Sub
 

@@ -77,7 +77,7 @@ Partial Public Class wfDrawingCC
         'PcBxCCLegend
         '
         Me.PcBxCCLegend.BackColor = System.Drawing.Color.White
-        Me.PcBxCCLegend.Location = New System.Drawing.Point(8, 8)
+        Me.PcBxCCLegend.Location = New System.Drawing.Point(215, 8)
         Me.PcBxCCLegend.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.PcBxCCLegend.Name = "PcBxCCLegend"
         Me.PcBxCCLegend.Size = New System.Drawing.Size(480, 105)

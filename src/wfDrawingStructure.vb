@@ -592,6 +592,8 @@ Public Class wfDrawingStructure
     Public Sub Maindrawing_Paint(sender As Object, e As PaintEventArgs) Handles Maindrawing.Paint
         ' Makes variable G connected to control g
         g = e.Graphics
+        ' The drawings share PcBxWidth and PcBxHeight, so each sets its own before DefineScale.
+        PcBxWidth = Maindrawing.Width : PcBxHeight = Maindrawing.Height
 
         ' Properly renders the graphics for smoothed graphics 
         g.InterpolationMode = Drawing2D.InterpolationMode.Bicubic
