@@ -128,6 +128,6 @@ Public Module FiguresDrawingVariables
         End If
         yscale = xscale
         g.ResetTransform()
-        g.TranslateTransform(120 + (boxWidth - (maxX - minX) * xscale) / 2 - minX * xscale, 90 - minY * yscale)
+        g.TranslateTransform(120 + (boxWidth - (maxX - minX) * xscale) / 2 - minX * xscale, 90 + (boxHeight - (maxY - minY) * yscale) / 2 - minY * yscale)
     End Sub
 End Module

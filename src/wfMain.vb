@@ -10,7 +10,11 @@ Public Class wfMain
         SaveOpenControls.opendefaultfile()
         inputsReady = True
         RefreshInputs()
+        ' The sketch docks itself in pnlBuildingImage on Load. Under Mono it gets its window as a
+        ' child only when its handle is asked for, and lays out only when it does not size itself.
         wfDrawingStructure.Show()
+        wfDrawingStructure.AutoSize = False
+        Dim sketchWindow As IntPtr = wfDrawingStructure.Handle
     End Sub
 
     ''' <summary>
@@ -90,5 +94,17 @@ Public Class wfMain
         End Using
         SaveOpenControls.openfile(FreeFile())
         RefreshInputs()
+    End Sub
+
+    Private Sub TlStripBtnCalculate_Click(sender As Object, e As EventArgs) Handles TlStripBtnCalculate.Click
+        WindLoadCalculation.Calculate()
+        ' The C&C and MWFRS drawings dock themselves on their first Show and get their windows as
+        ' children (under Mono) when their handles are asked for; each Calculate repaints them.
+        wfDrawingCC.Show()
+        Dim ccWindow As IntPtr = wfDrawingCC.Handle
+        wfDrawingCC.CCDrawing.Invalidate()
+        wfDrawingMWFRS.Show()
+        Dim mwfrsWindow As IntPtr = wfDrawingMWFRS.Handle
+        wfDrawingMWFRS.MWFRSDrawing.Invalidate()
     End Sub
 End Class
