@@ -100,9 +100,11 @@ Public Class wfMain
         WindLoadCalculation.Calculate()
         ' The C&C and MWFRS drawings dock themselves on their first Show and get their windows as
         ' children (under Mono) when their handles are asked for; each Calculate repaints them.
+        wfDrawingCC.TopLevel = False
         wfDrawingCC.Show()
         Dim ccWindow As IntPtr = wfDrawingCC.Handle
         wfDrawingCC.CCDrawing.Invalidate()
+        wfDrawingMWFRS.TopLevel = False
         wfDrawingMWFRS.Show()
         Dim mwfrsWindow As IntPtr = wfDrawingMWFRS.Handle
         wfDrawingMWFRS.MWFRSDrawing.Invalidate()
