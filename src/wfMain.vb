@@ -91,4 +91,37 @@ Public Class wfMain
         SaveOpenControls.openfile(FreeFile())
         RefreshInputs()
     End Sub
+
+    ' The dialogs: mean roof height calculator, Kzt figure, story heights, floor forces, C&C pop-ups.
+    Private Sub BtnhCalculator_Click(sender As Object, e As EventArgs) Handles BtnhCalculator.Click
+        wfhcalculator.Show()
+    End Sub
+
+    Private Sub PcBxKztTTip_MouseHover(sender As Object, e As EventArgs) Handles PcBxKztTTip.MouseHover
+        wfKztMapPicture.Show()
+    End Sub
+
+    Private Sub PcBxKztTTip_MouseLeave(sender As Object, e As EventArgs) Handles PcBxKztTTip.MouseLeave
+        wfKztMapPicture.Close()
+    End Sub
+
+    Private Sub BtnMultiLevel_Click(sender As Object, e As EventArgs) Handles BtnMultiLevel.Click
+        wfMultilevel.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Only wfMultilevelResults' Load computes the floor forces that the report prints, so a
+    ''' multi-level calculation opens it; the button opens it again.
+    ''' </summary>
+    Private Sub BtnMultiLevelResults_Click(sender As Object, e As EventArgs) Handles BtnMultiLevelResults.Click
+        If ChckBxMultiLevel.Checked Then wfMultilevelResults.Show()
+    End Sub
+
+    Private Sub BtnOverhangPrCC_Click(sender As Object, e As EventArgs) Handles BtnOverhangPrCC.Click
+        If FiguresDrawingVariables.strRoofType = "Mansard" Then Overhang_Mansard_CC.Show() Else Overhang_Gable_CC.Show()
+    End Sub
+
+    Private Sub BtnParapetPrCC_Click(sender As Object, e As EventArgs) Handles BtnParapetPrCC.Click
+        If FiguresDrawingVariables.strRoofType = "Mansard" Then Parapet_Mansard_CC.Show() Else Parapet_Gable_CC.Show()
+    End Sub
 End Class
