@@ -92,6 +92,11 @@ Public Class wfMain
         RefreshInputs()
     End Sub
 
+    Private Sub TlStripBtnCalculate_Click(sender As Object, e As EventArgs) Handles TlStripBtnCalculate.Click
+        WindLoadCalculation.Calculate()
+        If ChckBxMultiLevel.Checked Then wfMultilevelResults.Show()
+    End Sub
+
     ' The dialogs: mean roof height calculator, Kzt figure, story heights, floor forces, C&C pop-ups.
     Private Sub BtnhCalculator_Click(sender As Object, e As EventArgs) Handles BtnhCalculator.Click
         wfhcalculator.Show()
