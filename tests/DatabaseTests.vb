@@ -28,7 +28,7 @@ Public Class DatabaseTests
     Public Sub TabulatedPointReturnsItsStoredRows(code As String, zone1 As Single, zone2 As Single, zone3 As Single)
         SetInputs(code, "C", "Flat", 30, 110, 10)
         Dim cc As Single(,) = ExtractData.ExtractCCPressureArray(30, 110)
-        Xunit.Assert.Equal(New Single(,) {{12.4F, 12.4F, 12.4F, 30.5F, 30.5F}, {zone1, zone2, zone3, -33.1F, -40.9F}}, cc)
+        Xunit.Assert.Equal(New Single(,) {{zone1, zone2, zone3, -33.1F, -40.9F}, {12.4F, 12.4F, 12.4F, 30.5F, 30.5F}}, cc)
         ' Slope 18.4 goes into the SQL text as written by the code and must find its row.
         Dim roof As Single(,) = ExtractData.ExtractMWFRSRoofPressureArray(30, 18.4F, 110)
         Xunit.Assert.Equal(New Single() {-8.0F, -12.5F, -19.8F, -19.8F, -11.0F}, MathHelpers.RowFromMatrix(0, roof))
@@ -58,7 +58,7 @@ Public Class DatabaseTests
                                              MainDataVariables.V, MainDataVariables.VLowerExtra, MainDataVariables.VUpperExtra,
                                              MainDataVariables.EWA, MainDataVariables.WALower, MainDataVariables.WAUpper)
         ' Flat zone 3, negative case: -62.3 at 10 sq ft and -51.5 at 20 sq ft.
-        Xunit.Assert.Equal(-56.9F, p.GetCCPart2Array()(1, 3), 3)
+        Xunit.Assert.Equal(-56.9F, p.GetCCPart2Array()(0, 3), 3)
     End Sub
 
     <Xunit.Fact>

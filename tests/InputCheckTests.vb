@@ -45,7 +45,9 @@ Public Class InputCheckTests
             Assert.True(main.TlStripBtnCalculate.Enabled)
         Next
         main.ChckBxKztUserDefined.Checked = False
+        main.TxtBxKztLh.Text = ""
         Assert.Equal(1, WindSimple.MainDataVariables.InputErrorKztLh)
+        Assert.False(main.TlStripBtnCalculate.Enabled)
         main.TxtBxKztH.Text = "60" : main.TxtBxKztx.Text = "50" : main.TxtBxKztLh.Text = "100"
         Assert.True(main.TlStripBtnCalculate.Enabled)
     End Sub

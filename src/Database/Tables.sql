@@ -17,7 +17,7 @@
 --  * EAF: exposure adjustment factor Kz(h, exposure) / Kz(h, C).
 --  * Lambda: lambda = Kz(h, exposure) / 0.70, with the C&C Kz of exposure B (0.70 at 30 ft and
 --    below) in the numerator for B; 0.70 is q's Kz of the Part 2 tables (exposure B, h = 30 ft).
---  * C&C, Case 1 = positive pressure q (GCp+ + 0.18), Case 2 = negative q (GCp- - 0.18).
+--  * C&C, Case 1 = negative pressure q (GCp- - 0.18), Case 2 = positive q (GCp+ + 0.18).
 --    GCp(A) is cc's value at 10 sq ft and below, log-linear in A down to its value at area E, constant
 --    beyond. CC_Part2 (Part 2, h <= 60) is p_net30: q at 30 ft in exposure B (Kz 0.70), slope rows are
 --    the bands up to 7 (Flat: family flat), 7-20 and 20-27 (Hip, Gable, Mansard: family gable, the
@@ -90,13 +90,13 @@ CREATE TEMP VIEW pick AS
   FROM (SELECT DISTINCT fam FROM cc) f,
        (SELECT column1 AS zone FROM (VALUES ('1'),('1p'),('2'),('2e'),('2n'),('2r'),('2p'),('3'),('3e'),('3r'),('3p'),('4'),('5'))) z;
 CREATE TEMP VIEW gx AS
-  SELECT pick.fam, pick.zone, a.A, p.c, CASE p.c WHEN 1 THEN pos10 ELSE neg10 END AS x10,
-         CASE p.c WHEN 1 THEN posE ELSE negE END AS xE, CASE p.c WHEN 1 THEN posA ELSE negA END AS ae
+  SELECT pick.fam, pick.zone, a.A, p.c, CASE p.c WHEN 2 THEN pos10 ELSE neg10 END AS x10,
+         CASE p.c WHEN 2 THEN posE ELSE negE END AS xE, CASE p.c WHEN 2 THEN posA ELSE negA END AS ae
   FROM pick JOIN cc ON cc.rowid = pick.id, (SELECT column1 AS A FROM (VALUES (10),(20),(50),(100))) a, p;
 CREATE TEMP VIEW gcp AS
   SELECT fam, zone, A, c, CASE WHEN A <= 10 OR x10 IS NULL THEN x10 WHEN A >= ae THEN xE
                                ELSE x10 + (xE - x10) * log10(A / 10.0) / log10(ae / 10.0) END AS g FROM gx;
-CREATE TEMP VIEW net AS SELECT fam, zone, A, c, CASE WHEN g IS NULL THEN NULL WHEN c = 1 THEN g + 0.18 ELSE g - 0.18 END AS n FROM gcp;
+CREATE TEMP VIEW net AS SELECT fam, zone, A, c, CASE WHEN g IS NULL THEN NULL WHEN c = 2 THEN g + 0.18 ELSE g - 0.18 END AS n FROM gcp;
 
 -- CC_Part2 roof rows and wall rows
 CREATE TEMP TABLE rz(rt TEXT, zone TEXT);
