@@ -95,4 +95,52 @@ Public Class wfMain
         SaveOpenControls.openfile(FreeFile())
         RefreshInputs()
     End Sub
+
+    Private Sub TlStripBtnCalculate_Click(sender As Object, e As EventArgs) Handles TlStripBtnCalculate.Click
+        WindLoadCalculation.Calculate()
+        ' The C&C and MWFRS drawings dock themselves on their first Show and get their windows as
+        ' children (under Mono) when their handles are asked for; each Calculate repaints them.
+        wfDrawingCC.TopLevel = False
+        wfDrawingCC.Show()
+        Dim ccWindow As IntPtr = wfDrawingCC.Handle
+        wfDrawingCC.CCDrawing.Invalidate()
+        wfDrawingMWFRS.TopLevel = False
+        wfDrawingMWFRS.Show()
+        Dim mwfrsWindow As IntPtr = wfDrawingMWFRS.Handle
+        wfDrawingMWFRS.MWFRSDrawing.Invalidate()
+        If ChckBxMultiLevel.Checked Then wfMultilevelResults.Show()
+    End Sub
+
+    ' The dialogs: mean roof height calculator, Kzt figure, story heights, floor forces, C&C pop-ups.
+    Private Sub BtnhCalculator_Click(sender As Object, e As EventArgs) Handles BtnhCalculator.Click
+        wfhcalculator.Show()
+    End Sub
+
+    Private Sub PcBxKztTTip_MouseHover(sender As Object, e As EventArgs) Handles PcBxKztTTip.MouseHover
+        wfKztMapPicture.Show()
+    End Sub
+
+    Private Sub PcBxKztTTip_MouseLeave(sender As Object, e As EventArgs) Handles PcBxKztTTip.MouseLeave
+        wfKztMapPicture.Close()
+    End Sub
+
+    Private Sub BtnMultiLevel_Click(sender As Object, e As EventArgs) Handles BtnMultiLevel.Click
+        wfMultilevel.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Only wfMultilevelResults' Load computes the floor forces that the report prints, so a
+    ''' multi-level calculation opens it; the button opens it again.
+    ''' </summary>
+    Private Sub BtnMultiLevelResults_Click(sender As Object, e As EventArgs) Handles BtnMultiLevelResults.Click
+        If ChckBxMultiLevel.Checked Then wfMultilevelResults.Show()
+    End Sub
+
+    Private Sub BtnOverhangPrCC_Click(sender As Object, e As EventArgs) Handles BtnOverhangPrCC.Click
+        If FiguresDrawingVariables.strRoofType = "Mansard" Then Overhang_Mansard_CC.Show() Else Overhang_Gable_CC.Show()
+    End Sub
+
+    Private Sub BtnParapetPrCC_Click(sender As Object, e As EventArgs) Handles BtnParapetPrCC.Click
+        If FiguresDrawingVariables.strRoofType = "Mansard" Then Parapet_Mansard_CC.Show() Else Parapet_Gable_CC.Show()
+    End Sub
 End Class
