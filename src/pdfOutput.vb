@@ -64,8 +64,10 @@ Public Module pdfOutput
     End Sub
 
     ' Draws text on the current line at the cursor and moves the cursor past it; a piece that
-    ' would run over the right edge goes to the next line first.
+    ' would run over the right edge goes to the next line first, and a line below the body (a
+    ' table just ended there) to a new page.
     Private Sub WriteText(ByRef doc As PdfSharp.Pdf.PdfDocument, ByRef page As PdfSharp.Pdf.PdfPage, ByRef gfx As PdfSharp.Drawing.XGraphics, text As String, size As Double, style As PdfSharp.Drawing.XFontStyle, Optional rise As Double = 0)
+        If dispYLOC > bodybot Then Addpage(doc, page, gfx)
         Dim f As New PdfSharp.Drawing.XFont("Times New Roman", size, style)
         Dim w As Double = gfx.MeasureString(text, f).Width
         If dispXLOC + w > bodyright And dispXLOC > dispLeftMarg + 0.062 * inch Then NewLine(doc, page, gfx)
@@ -131,7 +133,7 @@ Public Module pdfOutput
     End Sub
 
     ''' <summary>
-    ''' Stamps "Page i of N" under the body of every page, once all pages exist.
+    ''' Stamps "Page i of N" in the bottom margin of every page, once all pages exist.
     ''' </summary>
     Public Sub writePageNo(ByRef doc As PdfSharp.Pdf.PdfDocument, ByRef page As PdfSharp.Pdf.PdfPage, ByRef gfx As PdfSharp.Drawing.XGraphics)
         If gfx IsNot Nothing Then gfx.Dispose()
@@ -139,7 +141,7 @@ Public Module pdfOutput
         Dim f As New PdfSharp.Drawing.XFont("Times New Roman", 9, PdfSharp.Drawing.XFontStyle.Regular)
         For i As Integer = 0 To doc.PageCount - 1
             Using g = PdfSharp.Drawing.XGraphics.FromPdfPage(doc.Pages(i), PdfSharp.Drawing.XGraphicsPdfPageOptions.Append)
-                g.DrawString("Page " & (i + 1) & " of " & doc.PageCount, f, PdfSharp.Drawing.XBrushes.Black, New PdfSharp.Drawing.XRect(bodyleft, bodybot, bodyright - bodyleft, 11 * inch - dispBotMarg - bodybot), PdfSharp.Drawing.XStringFormats.Center)
+                g.DrawString("Page " & (i + 1) & " of " & doc.PageCount, f, PdfSharp.Drawing.XBrushes.Black, New PdfSharp.Drawing.XRect(bodyleft, 11 * inch - dispBotMarg, bodyright - bodyleft, 14), PdfSharp.Drawing.XStringFormats.Center)
             End Using
         Next
     End Sub
