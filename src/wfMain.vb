@@ -34,7 +34,8 @@ Public Class wfMain
     Private Sub CheckInputs()
         InputErrorV = ErrorUnless(IsPositive(TxtbxV.Text))
         InputErrorRFAngle = ErrorUnless(CmbBxRoofType.Text = "Flat" OrElse (IsNumeric(TxtBxRFAngle.Text) AndAlso Val(TxtBxRFAngle.Text) >= 0 AndAlso Val(TxtBxRFAngle.Text) <= 45))
-        InputErrorhp = ErrorUnless(Not ChckBxParapetHeight.Checked OrElse (IsPositive(TxtBxParapetHeight.Text) AndAlso Val(TxtBxParapetHeight.Text) <= 160))
+        ' The parapet results are worked out at hp even without a parapet, so hp stays within the tables.
+        InputErrorhp = ErrorUnless(Val(TxtBxParapetHeight.Text) <= 160 AndAlso (Not ChckBxParapetHeight.Checked OrElse IsPositive(TxtBxParapetHeight.Text)))
         Dim userKzt As Boolean = ChckBxKztUserDefined.Checked
         InputErrorKztWall = ErrorUnless(Not userKzt OrElse (IsNumeric(TxtBxKztWall.Text) AndAlso Val(TxtBxKztWall.Text) >= 1))
         InputErrorKztRoof = ErrorUnless(Not userKzt OrElse (IsNumeric(TxtBxKztRoof.Text) AndAlso Val(TxtBxKztRoof.Text) >= 1))
