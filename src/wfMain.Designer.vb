@@ -697,7 +697,6 @@ Partial Class wfMain
         '
         Me.TxtBxMultiLevel.Location = New System.Drawing.Point(200, 219)
         Me.TxtBxMultiLevel.Size = New System.Drawing.Size(50, 22)
-        Me.TxtBxMultiLevel.Text = "1"
         Me.TxtBxMultiLevel.Name = "TxtBxMultiLevel"
         '
         'BtnMultiLevel
