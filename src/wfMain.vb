@@ -105,6 +105,9 @@ Public Class wfMain
         Dim ccWindow As IntPtr = wfDrawingCC.Handle
         wfDrawingCC.CCDrawing.Invalidate()
         wfDrawingMWFRS.TopLevel = False
+        ' Mono sizes a form's inner window only while it is shown, so the form takes the panel's
+        ' size before its first Show docks it there.
+        If Not wfDrawingMWFRS.Visible Then wfDrawingMWFRS.Size = pnlMWFRSImage.ClientSize
         wfDrawingMWFRS.Show()
         Dim mwfrsWindow As IntPtr = wfDrawingMWFRS.Handle
         wfDrawingMWFRS.MWFRSDrawing.Invalidate()
