@@ -115,11 +115,12 @@ Public Module FiguresDrawingVariables
     ''' xscale = yscale in pixels per ft and moves the origin of g so that every node lands inside.
     ''' </summary>
     Public Sub DefineScale()
-        Dim margin As Single = 6 * aha
+        ' 6a at the sides and 3a above and below: room for the dimensions and their labels.
+        Dim margin As Single = 6 * aha, rise As Single = 3 * aha
         Dim minX As Single = -sngB * Math.Sin(angle) - margin
         Dim maxX As Single = sngLength * Math.Cos(angle) + margin
-        Dim minY As Single = -(sngLength * Math.Sin(angle) + sngB * Math.Cos(angle) + Math.Max(hrt, Math.Max(hfw, sngHeight))) - margin
-        Dim maxY As Single = margin
+        Dim minY As Single = -(sngLength * Math.Sin(angle) + sngB * Math.Cos(angle) + Math.Max(hrt, Math.Max(hfw, sngHeight))) - rise
+        Dim maxY As Single = rise
         Dim boxWidth As Single = PcBxWidth - 240, boxHeight As Single = PcBxHeight - 90
         If maxX > minX AndAlso maxY > minY AndAlso boxWidth > 0 AndAlso boxHeight > 0 Then
             xscale = Math.Min(boxWidth / (maxX - minX), boxHeight / (maxY - minY))

@@ -87,7 +87,7 @@ Partial Public Class wfDrawingCC
         'LblCaseType
         '
         Me.LblCaseType.AutoSize = True
-        Me.LblCaseType.Location = New System.Drawing.Point(231, 15)
+        Me.LblCaseType.Location = New System.Drawing.Point(199, 13)
         Me.LblCaseType.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.LblCaseType.Name = "LblCaseType"
         Me.LblCaseType.Size = New System.Drawing.Size(18, 20)
@@ -120,7 +120,7 @@ Partial Public Class wfDrawingCC
         Me.OvalBtnCase.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.OvalBtnCase.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Opaque
         Me.OvalBtnCase.BorderColor = System.Drawing.Color.DarkSlateBlue
-        Me.OvalBtnCase.Location = New System.Drawing.Point(246, 6)
+        Me.OvalBtnCase.Location = New System.Drawing.Point(150, 6)
         Me.OvalBtnCase.Name = "OvalBtnCase"
         Me.OvalBtnCase.Size = New System.Drawing.Size(20, 20)
         '
@@ -131,7 +131,7 @@ Partial Public Class wfDrawingCC
         Me.RecCase.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Opaque
         Me.RecCase.BorderColor = System.Drawing.Color.DarkSlateBlue
         Me.RecCase.CornerRadius = 12
-        Me.RecCase.Location = New System.Drawing.Point(244, 4)
+        Me.RecCase.Location = New System.Drawing.Point(148, 4)
         Me.RecCase.Name = "RecCase"
         Me.RecCase.Size = New System.Drawing.Size(40, 24)
         '
