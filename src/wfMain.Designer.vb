@@ -2861,7 +2861,7 @@ Partial Class wfMain
         'Label134
         '
         Me.Label134.AutoSize = True
-        Me.Label134.Location = New System.Drawing.Point(6, 364)
+        Me.Label134.Location = New System.Drawing.Point(460, 186)
         Me.Label134.Text = "C&&C overhang pressures (psf)"
         Me.Label134.Name = "Label134"
         '
@@ -2872,7 +2872,7 @@ Partial Class wfMain
         Me.TableLayoutPanel3.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single
         Me.TableLayoutPanel3.ColumnCount = 5
         Me.TableLayoutPanel3.RowCount = 3
-        Me.TableLayoutPanel3.Location = New System.Drawing.Point(6, 384)
+        Me.TableLayoutPanel3.Location = New System.Drawing.Point(460, 206)
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 80.0!))
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 80.0!))
@@ -2990,7 +2990,7 @@ Partial Class wfMain
         '
         'BtnOverhangPrCC
         '
-        Me.BtnOverhangPrCC.Location = New System.Drawing.Point(6, 384)
+        Me.BtnOverhangPrCC.Location = New System.Drawing.Point(460, 206)
         Me.BtnOverhangPrCC.Size = New System.Drawing.Size(200, 26)
         Me.BtnOverhangPrCC.Text = "Overhang C&&C pressures"
         Me.BtnOverhangPrCC.UseVisualStyleBackColor = True
@@ -3000,8 +3000,8 @@ Partial Class wfMain
         'pnlCCImage
         '
         Me.pnlCCImage.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.pnlCCImage.Location = New System.Drawing.Point(6, 470)
-        Me.pnlCCImage.Size = New System.Drawing.Size(1030, 370)
+        Me.pnlCCImage.Location = New System.Drawing.Point(6, 362)
+        Me.pnlCCImage.Size = New System.Drawing.Size(1030, 478)
         Me.pnlCCImage.Name = "pnlCCImage"
         '
         'control hierarchy
