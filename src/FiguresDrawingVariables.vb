@@ -121,7 +121,10 @@ Public Module FiguresDrawingVariables
         Dim maxX As Single = sngLength * Math.Cos(angle) + margin
         Dim minY As Single = -(sngLength * Math.Sin(angle) + sngB * Math.Cos(angle) + Math.Max(hrt, Math.Max(hfw, sngHeight))) - rise
         Dim maxY As Single = rise
-        Dim boxWidth As Single = PcBxWidth - 240, boxHeight As Single = PcBxHeight - 90
+        ' The building fits the window that wfDrawingCC crops for the report: 600 px wide from (120, 90),
+        ' as tall as the canvas's proportions give it.
+        Dim boxWidth As Single = Math.Min(PcBxWidth - 240, 600)
+        Dim boxHeight As Single = Math.Min(PcBxHeight - 90, 600 * PcBxHeight / Math.Max(PcBxWidth, 1))
         If maxX > minX AndAlso maxY > minY AndAlso boxWidth > 0 AndAlso boxHeight > 0 Then
             xscale = Math.Min(boxWidth / (maxX - minX), boxHeight / (maxY - minY))
         Else

@@ -93,6 +93,7 @@ Partial Class wfMain
         Me.TabPgBuilding = New System.Windows.Forms.TabPage()
         Me.TabPgMWFRS = New System.Windows.Forms.TabPage()
         Me.TabPgCC = New System.Windows.Forms.TabPage()
+        Me.TabPgCCDrawing = New System.Windows.Forms.TabPage()
         Me.pnlBuildingImage = New System.Windows.Forms.Panel()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.tableMWFRSWall = New System.Windows.Forms.TableLayoutPanel()
@@ -382,6 +383,7 @@ Partial Class wfMain
         Me.TabPgBuilding.SuspendLayout()
         Me.TabPgMWFRS.SuspendLayout()
         Me.TabPgCC.SuspendLayout()
+        Me.TabPgCCDrawing.SuspendLayout()
         Me.pnlBuildingImage.SuspendLayout()
         Me.tableMWFRSWall.SuspendLayout()
         Me.tableMWFRSWallwtht.SuspendLayout()
@@ -890,6 +892,14 @@ Partial Class wfMain
         Me.TabPgCC.Text = "Components and cladding"
         Me.TabPgCC.UseVisualStyleBackColor = True
         Me.TabPgCC.Name = "TabPgCC"
+        '
+        'TabPgCCDrawing
+        '
+        Me.TabPgCCDrawing.Location = New System.Drawing.Point(4, 24)
+        Me.TabPgCCDrawing.Size = New System.Drawing.Size(1042, 847)
+        Me.TabPgCCDrawing.Text = "C&&C zones"
+        Me.TabPgCCDrawing.UseVisualStyleBackColor = True
+        Me.TabPgCCDrawing.Name = "TabPgCCDrawing"
         '
         'pnlBuildingImage
         '
@@ -3000,8 +3010,8 @@ Partial Class wfMain
         'pnlCCImage
         '
         Me.pnlCCImage.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.pnlCCImage.Location = New System.Drawing.Point(6, 362)
-        Me.pnlCCImage.Size = New System.Drawing.Size(1030, 478)
+        Me.pnlCCImage.Location = New System.Drawing.Point(6, 6)
+        Me.pnlCCImage.Size = New System.Drawing.Size(1030, 835)
         Me.pnlCCImage.Name = "pnlCCImage"
         '
         'control hierarchy
@@ -3070,6 +3080,7 @@ Partial Class wfMain
         Me.TabCtrlMain.Controls.Add(Me.TabPgBuilding)
         Me.TabCtrlMain.Controls.Add(Me.TabPgMWFRS)
         Me.TabCtrlMain.Controls.Add(Me.TabPgCC)
+        Me.TabCtrlMain.Controls.Add(Me.TabPgCCDrawing)
         Me.TabPgBuilding.Controls.Add(Me.pnlBuildingImage)
         Me.TabPgMWFRS.Controls.Add(Me.Label23)
         Me.TabPgMWFRS.Controls.Add(Me.tableMWFRSWall)
@@ -3347,7 +3358,7 @@ Partial Class wfMain
         Me.TableLayoutPanel3.Controls.Add(Me.lblp_s_4_CC_pos, 3, 2)
         Me.TableLayoutPanel3.Controls.Add(Me.lblp_s_5_CC_pos, 4, 2)
         Me.TabPgCC.Controls.Add(Me.BtnOverhangPrCC)
-        Me.TabPgCC.Controls.Add(Me.pnlCCImage)
+        Me.TabPgCCDrawing.Controls.Add(Me.pnlCCImage)
         '
         'wfMain
         '
@@ -3375,6 +3386,7 @@ Partial Class wfMain
         Me.tableMWFRSWallwtht.ResumeLayout(False)
         Me.tableMWFRSWall.ResumeLayout(False)
         Me.pnlBuildingImage.ResumeLayout(False)
+        Me.TabPgCCDrawing.ResumeLayout(False)
         Me.TabPgCC.ResumeLayout(False)
         Me.TabPgMWFRS.ResumeLayout(False)
         Me.TabPgBuilding.ResumeLayout(False)
@@ -3462,6 +3474,7 @@ Partial Class wfMain
     Friend WithEvents TabPgBuilding As TabPage
     Friend WithEvents TabPgMWFRS As TabPage
     Friend WithEvents TabPgCC As TabPage
+    Friend WithEvents TabPgCCDrawing As TabPage
     Friend WithEvents pnlBuildingImage As Panel
     Friend WithEvents Label23 As Label
     Friend WithEvents tableMWFRSWall As TableLayoutPanel
