@@ -708,6 +708,7 @@ Partial Class wfMain
         Me.BtnMultiLevel.Text = "Heights"
         Me.BtnMultiLevel.UseVisualStyleBackColor = True
         Me.BtnMultiLevel.Name = "BtnMultiLevel"
+        Me.BtnMultiLevel.Enabled = False
         '
         'ChckBxIncludeInternalPr
         '
@@ -793,6 +794,7 @@ Partial Class wfMain
         Me.CmbBxKztShape.Location = New System.Drawing.Point(110, 92)
         Me.CmbBxKztShape.Size = New System.Drawing.Size(165, 23)
         Me.CmbBxKztShape.Name = "CmbBxKztShape"
+        Me.CmbBxKztShape.SelectedIndex = 0
         '
         'PcBxKztTTip
         '
