@@ -128,6 +128,11 @@ Public Class wfMain
         wfKztMapPicture.Close()
     End Sub
 
+    ' The Report button opens the report chooser; its Extract button writes the PDF.
+    Private Sub TlStripBtnReport_Click(sender As Object, e As EventArgs) Handles TlStripBtnReport.Click
+        wfReportTypeSelection.Show(Me)
+    End Sub
+
     Private Sub BtnMultiLevel_Click(sender As Object, e As EventArgs) Handles BtnMultiLevel.Click
         wfMultilevel.Show()
     End Sub
