@@ -566,7 +566,7 @@ Partial Class wfMain
         'GrpBxBuilding
         '
         Me.GrpBxBuilding.Location = New System.Drawing.Point(5, 254)
-        Me.GrpBxBuilding.Size = New System.Drawing.Size(320, 290)
+        Me.GrpBxBuilding.Size = New System.Drawing.Size(320, 315)
         Me.GrpBxBuilding.Text = "Building"
         Me.GrpBxBuilding.Name = "GrpBxBuilding"
         '
@@ -727,7 +727,7 @@ Partial Class wfMain
         '
         'GrpBxKzt
         '
-        Me.GrpBxKzt.Location = New System.Drawing.Point(5, 547)
+        Me.GrpBxKzt.Location = New System.Drawing.Point(5, 572)
         Me.GrpBxKzt.Size = New System.Drawing.Size(320, 245)
         Me.GrpBxKzt.Text = "Topographic factor Kzt"
         Me.GrpBxKzt.Name = "GrpBxKzt"

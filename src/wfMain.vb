@@ -30,8 +30,14 @@ Public Class wfMain
         wfDrawingStructure.Maindrawing.Invalidate()
     End Sub
 
-    ''' <summary>Sets the InputError flag of each field that DetermineBuildingClass does not check.</summary>
+    ''' <summary>
+    ''' Sets the InputError flag of each field that DetermineBuildingClass does not check, and of
+    ''' an empty or non-numeric he, B or L, which it leaves alone (it clears them once all three are valid).
+    ''' </summary>
     Private Sub CheckInputs()
+        InputErrorh = ErrorUnless(IsNumeric(Txtbxh.Text))
+        InputErrorB = ErrorUnless(IsNumeric(TxtbxB.Text))
+        InputErrorL = ErrorUnless(IsNumeric(TxtbxL.Text))
         InputErrorV = ErrorUnless(IsPositive(TxtbxV.Text))
         InputErrorRFAngle = ErrorUnless(CmbBxRoofType.Text = "Flat" OrElse (IsNumeric(TxtBxRFAngle.Text) AndAlso Val(TxtBxRFAngle.Text) >= 0 AndAlso Val(TxtBxRFAngle.Text) <= 45))
         ' The parapet results are worked out at hp even without a parapet, so hp stays within the tables.

@@ -6,17 +6,25 @@ Public Class InputCheckTests
         Assert.StartsWith("L/B Ratio should not be", main.LblBuildingClass.Text)
         Assert.Equal(Color.Red, main.LblBuildingClass.ForeColor)
         Assert.False(main.TlStripBtnCalculate.Enabled)
+        ' Both lines of the message show inside the group box.
+        Assert.InRange(main.LblBuildingClass.Bottom, 0, main.GrpBxBuilding.Height)
         main.TxtbxL.Text = "100"
         Assert.Equal("Class 2 Building", main.LblBuildingClass.Text)
         Assert.True(main.TlStripBtnCalculate.Enabled)
     End Sub
 
     <Fact>
-    Public Sub EmptyHeightAsksForAValidValue()
+    Public Sub EmptyHeightWidthOrLengthAsksForAValidValueAndBlocksCalculate()
         Dim main = MainWindow.DefaultProject()
-        main.Txtbxh.Text = ""
-        Assert.Equal("Enter a valid value", main.LblBuildingClass.Text)
-        Assert.Equal(Color.Red, main.LblBuildingClass.ForeColor)
+        For Each field In {main.Txtbxh, main.TxtbxB, main.TxtbxL}
+            Dim good = field.Text
+            field.Text = ""
+            Assert.Equal("Enter a valid value", main.LblBuildingClass.Text)
+            Assert.Equal(Color.Red, main.LblBuildingClass.ForeColor)
+            Assert.False(main.TlStripBtnCalculate.Enabled)
+            field.Text = good
+            Assert.True(main.TlStripBtnCalculate.Enabled)
+        Next
     End Sub
 
     <Fact>
