@@ -105,18 +105,23 @@ Public Class wfMain
 
     Private Sub TlStripBtnCalculate_Click(sender As Object, e As EventArgs) Handles TlStripBtnCalculate.Click
         WindLoadCalculation.Calculate()
-        ' The C&C and MWFRS drawings dock themselves on their first Show and get their windows as
-        ' children (under Mono) when their handles are asked for; each Calculate repaints them.
-        wfDrawingCC.TopLevel = False
-        wfDrawingCC.Show()
-        Dim ccWindow As IntPtr = wfDrawingCC.Handle
+        ' The C&C and MWFRS drawings dock themselves in their Load, which Mono runs when their
+        ' handles are first asked for; later Calculates only repaint them. Asking again before
+        ' their tab has been shown would make Mono create their windows as loose top-level ones.
+        If wfDrawingCC.Parent Is Nothing Then
+            wfDrawingCC.TopLevel = False
+            wfDrawingCC.Show()
+            Dim ccWindow As IntPtr = wfDrawingCC.Handle
+        End If
         wfDrawingCC.CCDrawing.Invalidate()
-        wfDrawingMWFRS.TopLevel = False
-        ' Mono sizes a form's inner window only while it is shown, so the form takes the panel's
-        ' size before its first Show docks it there.
-        If Not wfDrawingMWFRS.Visible Then wfDrawingMWFRS.Size = pnlMWFRSImage.ClientSize
-        wfDrawingMWFRS.Show()
-        Dim mwfrsWindow As IntPtr = wfDrawingMWFRS.Handle
+        If wfDrawingMWFRS.Parent Is Nothing Then
+            wfDrawingMWFRS.TopLevel = False
+            ' Mono sizes a form's inner window only while it is shown, so the form takes the panel's
+            ' size before its first Show docks it there.
+            If Not wfDrawingMWFRS.Visible Then wfDrawingMWFRS.Size = pnlMWFRSImage.ClientSize
+            wfDrawingMWFRS.Show()
+            Dim mwfrsWindow As IntPtr = wfDrawingMWFRS.Handle
+        End If
         wfDrawingMWFRS.MWFRSDrawing.Invalidate()
         If ChckBxMultiLevel.Checked Then wfMultilevelResults.Show()
     End Sub

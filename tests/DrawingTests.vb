@@ -95,4 +95,34 @@ Public Class DrawingTests
         Assert.Equal(mwfrs.RoofPoint(Math.Min(2 * sngHeight, sngLength), 0), zones(2).Value.Last())
         Assert.Equal(mwfrs.RoofPoint(sngHeight / 2, 0), zones(1).Value.First())
     End Sub
+
+    <Fact>
+    Public Sub DrawingsStayInTheirTabsWhenCalculateFollowsTheFloorForcesDialog()
+        Dim main = MainWindow.DefaultProject()
+        main.TabCtrlMain.SelectedTab = main.TabPgBuilding
+        main.ChckBxMultiLevel.Checked = True
+        main.TxtBxMultiLevel.Text = "3"
+        Try
+            main.TlStripBtnCalculate.PerformClick()
+            WindSimple.My.MyProject.Forms.wfMultilevelResults.Button2.PerformClick()
+            main.TlStripBtnCalculate.PerformClick()
+            WindSimple.My.MyProject.Forms.wfMultilevelResults.Close()
+        Finally
+            main.ChckBxMultiLevel.Checked = False
+        End Try
+        Application.DoEvents()
+        ' No drawing among the screen's top-level windows, where it would cover the toolbar.
+        Using xwininfo = Process.Start(New ProcessStartInfo("xwininfo", "-root -children") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim topLevel = xwininfo.StandardOutput.ReadToEnd()
+            Assert.DoesNotContain("C&C Zones", topLevel)
+            Assert.DoesNotContain("MWFRS Roof Zones", topLevel)
+        End Using
+        For Each page In {main.TabPgCCDrawing, main.TabPgMWFRS}
+            main.TabCtrlMain.SelectedTab = page
+            Application.DoEvents()
+        Next
+        Assert.Equal(main.pnlCCImage.PointToScreen(Point.Empty), WindSimple.My.MyProject.Forms.wfDrawingCC.PointToScreen(Point.Empty))
+        Assert.Equal(main.pnlMWFRSImage.PointToScreen(Point.Empty), WindSimple.My.MyProject.Forms.wfDrawingMWFRS.PointToScreen(Point.Empty))
+        main.TabCtrlMain.SelectedTab = main.TabPgBuilding
+    End Sub
 End Class
