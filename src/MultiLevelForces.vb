@@ -19,11 +19,14 @@ Public Module MultiLevelForces
     ''' internal pressure beside the table says.
     ''' </summary>
     Public Sub CalculateMultiLevelForces2()
-        ' Heights never set in wfMultilevel get its default: equal stories, the remainder on top.
+        ' Heights never set in wfMultilevel get its default: equal stories, the remainder on top;
+        ' the report prints the story heights.
         If totallevelheights Is Nothing OrElse totallevelheights.Length <> StoryNumber + 1 Then
             ReDim totallevelheights(StoryNumber)
+            ReDim AllStoryHts(StoryNumber)
             For i = 1 To StoryNumber
                 totallevelheights(i) = If(i = StoryNumber, h, Math.Round(i * Math.Round(h / StoryNumber, 2), 2))
+                AllStoryHts(i) = Math.Round(totallevelheights(i) - totallevelheights(i - 1), 2)
             Next
         End If
         Dim withInternal As Boolean = wfMain.ChckBxIncludeInternalPr.Checked

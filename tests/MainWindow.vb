@@ -15,6 +15,9 @@ Public Module MainWindow
     Public Function DefaultProject() As WindSimple.wfMain
         Dim main = Form()
         main.ChckBxMultiLevel.Checked = False
+        ' No story heights are set yet at the start.
+        WindSimple.MainDataVariables.AllStoryHts = Nothing
+        WindSimple.MainDataVariables.totallevelheights = Nothing
         WindSimple.SaveOpenControls.opendefaultfile()
         main.RefreshInputs()
         Return main

@@ -85,9 +85,8 @@ Public Class ReportTests
         Dim main = MainWindow.DefaultProject()
         main.CmbBxCode.SelectedItem = "ASCE 7-10"
         main.ChckBxMultiLevel.Checked = True
+        ' Story heights never set: Calculate gives the even defaults.
         main.TxtBxMultiLevel.Text = "3"
-        main.BtnMultiLevel.PerformClick()
-        WindSimple.My.MyProject.Forms.wfMultilevel.btnOK.PerformClick()
         main.ChckBxKztUserDefined.Checked = False
         main.CmbBxKztShape.SelectedItem = "Escarpments"
         main.TxtBxKztH.Text = "60" : main.TxtBxKztx.Text = "-50" : main.TxtBxKztLh.Text = "150"
@@ -97,7 +96,7 @@ Public Class ReportTests
 
             Holds(text, "Code: ASCE 7-10")
             Holds(text, "Number of Stories = 3")
-            Holds(text, "Story Heights - Story 1: " & MainDataVariables.AllStoryHts(1) & " ft")
+            Holds(text, "Story Heights - Story 1: 23.33 ft Story 2: 23.33 ft Story 3: 23.34 ft")
             Holds(text, "MWFRS Wall pressure obtained from Table 27.6-1")
             Holds(text, "hNet = " & MainDataVariables.MWFRSPhNet)
             Holds(text, "= " & MainDataVariables.K1Table & " * " & MainDataVariables.KztHLhRatio & " = " & MainDataVariables.K1)
