@@ -32,7 +32,8 @@ Public Class wfMain
 
     ''' <summary>
     ''' Sets the InputError flag of each field that DetermineBuildingClass does not check, and of
-    ''' an empty or non-numeric he, B or L, which it leaves alone (it clears them once all three are valid).
+    ''' an empty or non-numeric he, B or L, which it leaves alone (it clears them once all three
+    ''' are valid).
     ''' </summary>
     Private Sub CheckInputs()
         InputErrorh = ErrorUnless(IsNumeric(Txtbxh.Text))
@@ -118,7 +119,7 @@ Public Class wfMain
             wfDrawingMWFRS.TopLevel = False
             ' Mono sizes a form's inner window only while it is shown, so the form takes the panel's
             ' size before its first Show docks it there.
-            If Not wfDrawingMWFRS.Visible Then wfDrawingMWFRS.Size = pnlMWFRSImage.ClientSize
+            wfDrawingMWFRS.Size = pnlMWFRSImage.ClientSize
             wfDrawingMWFRS.Show()
             Dim mwfrsWindow As IntPtr = wfDrawingMWFRS.Handle
         End If
