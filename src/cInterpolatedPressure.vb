@@ -308,7 +308,9 @@ Public Class cHeightInterpolatedPressure
                     r = MatrixLinearInterpolate(_RFAngleLower, _RFAngleUpper, o, p, _RFAngle)
                 End If
             Case 2
+                ' No angle result above the table, so there is nothing to blend by height.
                 MsgBox("Roof Angle input is higher than limit value 45 degrees")
+                Return Nothing
         End Select
 
         Dim a As Single(,)

@@ -176,8 +176,9 @@ Public Class cWAInterpolatedPressure
                 End If
 
             Case 2 'Roof angle greater than the highest angle
-                ' Only a message is shown here, and no result matrix is assigned for this case.
+                ' Only a message is shown here, and no result is returned for this case.
                 MsgBox("Roof Angle input is higher than limit value 45 degrees")
+                Return Nothing
         End Select
 
         'interpolate to get ratio of height of the building in the matrices
@@ -415,10 +416,11 @@ Public Class cWAInterpolatedPressure
     Public Function GetCCPart2Array() As Single(,)
 
         ' For a roof angle above 7 on this object and at most 9.46 in the shared
-        ' MainDataVariables.RFAngle, the lower angle bound is set to the upper one. The four
-        ' lower-angle reads below then return upper-angle tables. This overwrites the field, so
-        ' later calls on this object keep the changed bound.
-        If Me._RFAngle > 7 And MainDataVariables.RFAngle <= 9.46 Then _RFAngleLower = _RFAngleUpper
+        ' MainDataVariables.RFAngle, the lower angle bound is taken as the upper one. The four
+        ' lower-angle reads below then return upper-angle tables. The field keeps its bound, so
+        ' later calls on this object are not affected.
+        Dim varRFAngleLower As Single = _RFAngleLower
+        If Me._RFAngle > 7 And MainDataVariables.RFAngle <= 9.46 Then varRFAngleLower = _RFAngleUpper
 
         'range 2
         'Get the spot in the matrix
@@ -436,10 +438,10 @@ Public Class cWAInterpolatedPressure
         'these are the higher pressures, more tedious work to get them all
         '__________ Module 2, Part 2
 
-        arSpot1 = ExtractData.ExtractCCPart2Array(_RFAngleLower, _VLower, _WALower)
-        arSpot2 = ExtractData.ExtractCCPart2Array(_RFAngleLower, _VUpper, _WALower)
-        arSpot3 = ExtractData.ExtractCCPart2Array(_RFAngleLower, _VLower, _WAUpper)
-        arSpot4 = ExtractData.ExtractCCPart2Array(_RFAngleLower, _VUpper, _WAUpper)
+        arSpot1 = ExtractData.ExtractCCPart2Array(varRFAngleLower, _VLower, _WALower)
+        arSpot2 = ExtractData.ExtractCCPart2Array(varRFAngleLower, _VUpper, _WALower)
+        arSpot3 = ExtractData.ExtractCCPart2Array(varRFAngleLower, _VLower, _WAUpper)
+        arSpot4 = ExtractData.ExtractCCPart2Array(varRFAngleLower, _VUpper, _WAUpper)
 
         arSpot5 = ExtractData.ExtractCCPart2Array(_RFAngleUpper, _VLower, _WALower)
         arSpot6 = ExtractData.ExtractCCPart2Array(_RFAngleUpper, _VUpper, _WALower)
