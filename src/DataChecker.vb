@@ -144,7 +144,7 @@ Public Module DataChecker
         'Checks the input limits to determine Building Class and displays the building class and error information.
         If wfMain.Txtbxh.Text <> "" And wfMain.TxtbxB.Text <> "" And wfMain.TxtbxL.Text <> "" Then
             'Checks if Mean Roof Height is less than 60
-            If MainDataVariables.h <= 60 AndAlso MainDataVariables.h <> 0 Then
+            If MainDataVariables.h <= 60 AndAlso MainDataVariables.h > 0 Then
                 If MainDataVariables.LBRatio >= 0.2 And MainDataVariables.LBRatio <= 5 Then
                     MainDataVariables.InputErrorh = 0
                     'Input error is only corrected when values are within limits
@@ -183,7 +183,7 @@ Public Module DataChecker
             Else
                 ' Only the height flag is set on this path. The L and B flags keep their earlier
                 ' values.
-                If MainDataVariables.h = 0 Then
+                If MainDataVariables.h <= 0 Then
                     MainDataVariables.InputErrorh = 1
                     wfMain.LblBuildingClass.Text = "Enter a valid value"
                     wfMain.LblBuildingClass.ForeColor = Color.Red
