@@ -31,6 +31,8 @@ Public Class wfMultilevel
 
     Private Sub dgvMultiLevel_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgvMultiLevel.CellEndEdit
         Dim rowindex As Integer = e.RowIndex
+        ' A cleared or non-numeric story height is stored as the number Val reads from it (0).
+        dgvMultiLevel.Rows(rowindex).Cells(1).Value = Val(dgvMultiLevel.Rows(rowindex).Cells(1).Value & "")
         ' Each running height builds on the row above, so every row from the edited one to the
         ' roof is recomputed.
         For r As Integer = rowindex To StoryNumber

@@ -11,12 +11,11 @@ Public Class wfhcalculator
     End Sub
 
     Sub readvals()
-        ' Text is converted to Single implicitly, so an empty or non-numeric box raises an
-        ' exception here.
-        heave = txtbxheight.Text
-        rfang = txtbxroofangle.Text
+        ' Val reads an empty or non-numeric box as 0.
+        heave = Val(txtbxheight.Text)
+        rfang = Val(txtbxroofangle.Text)
         rftype = cmbbxrooftype.Text
-        Bdis = txtbxBdis.Text
+        Bdis = Val(txtbxBdis.Text)
 
     End Sub
     Sub Calculateh()
@@ -74,6 +73,7 @@ Public Class wfhcalculator
                 'check if the value already contains a "." 
                 'If the value is only one decimal place
                 'Else reject the input
+                If e.KeyChar = "." AndAlso txtbxheight.Text.Contains(".") AndAlso Not txtbxheight.SelectedText.Contains(".") Then e.Handled = True
                 If txtbxheight.Text.Contains(".") AndAlso txtbxheight.SelectionStart > txtbxheight.Text.IndexOf(".") AndAlso txtbxheight.SelectionLength = 0 Then
                     If txtbxheight.Text.Split("."c)(1).Length < 2 Then
                         ' A second "." after the point is refused, but digits are accepted.
@@ -95,6 +95,7 @@ Public Class wfhcalculator
                 'check if the value already contains a "." 
                 'If the value is only one decimal place
                 'Else reject the input
+                If e.KeyChar = "." AndAlso txtbxBdis.Text.Contains(".") AndAlso Not txtbxBdis.SelectedText.Contains(".") Then e.Handled = True
                 If txtbxBdis.Text.Contains(".") AndAlso txtbxBdis.SelectionStart > txtbxBdis.Text.IndexOf(".") AndAlso txtbxBdis.SelectionLength = 0 Then
                     If txtbxBdis.Text.Split("."c)(1).Length < 2 Then
                         If Not Char.IsDigit(e.KeyChar) Then e.Handled = True
@@ -114,6 +115,7 @@ Public Class wfhcalculator
                 'check if the value already contains a "." 
                 'If the value is only one decimal place
                 'Else reject the input
+                If e.KeyChar = "." AndAlso txtbxroofangle.Text.Contains(".") AndAlso Not txtbxroofangle.SelectedText.Contains(".") Then e.Handled = True
                 If txtbxroofangle.Text.Contains(".") AndAlso txtbxroofangle.SelectionStart > txtbxroofangle.Text.IndexOf(".") AndAlso txtbxroofangle.SelectionLength = 0 Then
                     If txtbxroofangle.Text.Split("."c)(1).Length < 2 Then
                         If Not Char.IsDigit(e.KeyChar) Then e.Handled = True

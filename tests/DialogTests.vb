@@ -15,6 +15,10 @@ Public Class DialogTests
         calc.txtbxheight.Text = "20"
         calc.btnCalculateh.PerformClick()
         Assert.Equal("h = 25.77", calc.lblheight.Text)
+        ' The eave height box starts empty; empty counts as 0.
+        calc.txtbxheight.Text = ""
+        calc.btnCalculateh.PerformClick()
+        Assert.Equal("h = 5.77", calc.lblheight.Text)
         calc.Close()
     End Sub
 
@@ -38,6 +42,14 @@ Public Class DialogTests
         main.BtnMultiLevel.PerformClick()
         Dim heights = Forms.wfMultilevel
         Assert.Equal(23.34, heights.dgvMultiLevel.Rows(3).Cells(1).Value)
+        ' A cleared story height counts as 0 in the running heights above it.
+        Dim endEdit = Sub(value As Object)
+                          heights.dgvMultiLevel.Rows(1).Cells(1).Value = value
+                          GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(heights.dgvMultiLevel, {New DataGridViewCellEventArgs(1, 1)})
+                      End Sub
+        endEdit(DBNull.Value)
+        Assert.Equal(46.67, heights.dgvMultiLevel.Rows(3).Cells(0).Value)
+        endEdit(23.33)
         heights.btnOK.PerformClick()
         Assert.Equal({0F, 23.33F, 46.66F, 70.0F}, WindSimple.MainDataVariables.totallevelheights)
         main.TlStripBtnCalculate.PerformClick()
