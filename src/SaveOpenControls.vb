@@ -61,9 +61,10 @@ Public Module SaveOpenControls
 
     Public Sub openfile(ByVal i As Integer)
 
-        ' File number i must not already be open. The same number is closed at the end.
+        ' File number i must not already be open. The same number is closed at the end, also
+        ' when a line fails to read.
         FileOpen(i, prjfilepath, OpenMode.Input)
-
+        Try
         Do While Not EOF(i)
             Dim l As String = LineInput(i)
             Dim mybuf As String
@@ -177,19 +178,19 @@ Public Module SaveOpenControls
                 wfMain.TxtBxMultiLevel.Text = Mid(l, 40, 75)
             End If
 
-            'Multi-level heights
-            If mybuf = "MTHT" Then
+            'Multi-level heights; savefile leaves them blank when they were never set.
+            If mybuf = "MTHT" And Mid(l, 40, 1000) <> "" Then
                 ' Story heights are read up to 1000 characters, not 75, because the comma list can
                 ' be long.
                 Dim bufAllStoryHts As String = Mid(l, 40, 1000)
                 Dim words As String() = bufAllStoryHts.Split(New Char() {","c})
-                ' ReDim to N gives N + 1 slots (0..N), so up to N + 1 heights fit. This reads
-                ' MTLN, so MTLN must come before MTHT in the file, as savefile writes it.
-                ReDim AllStoryHts(wfMain.TxtBxMultiLevel.Text)
-                ReDim totallevelheights(wfMain.TxtBxMultiLevel.Text)
+                ' One slot per height in the file. Heights saved for another story count are
+                ' dropped where they are used, as wfMultilevel and MultiLevelForces check the count.
+                ReDim AllStoryHts(words.Count - 1)
+                ReDim totallevelheights(words.Count - 1)
                 ' Each slot holds the running total. For "10,12,12" the totals are 10, 22 and 34.
                 For n As Integer = 0 To words.Count - 1
-                    ' A non-numeric entry throws here, before FileClose is reached.
+                    ' A non-numeric entry throws here; FileClose still runs.
                     AllStoryHts(n) = Convert.ToSingle(words(n))
                     If n = 0 Then
                         totallevelheights(n) = AllStoryHts(n)
@@ -219,15 +220,10 @@ Public Module SaveOpenControls
                     wfMain.ChckBxKztUserDefined.Checked = True
                 Else
                     wfMain.ChckBxKztUserDefined.Checked = False
-                    If mybuf = "KWAL" Then
-                        wfMain.TxtBxKztWall.Text = ""
-                    End If
-                    If mybuf = "KROF" Then
-                        wfMain.TxtBxKztRoof.Text = ""
-                    End If
-                    If mybuf = "KPAR" Then
-                        wfMain.TxtBxKztParapet.Text = ""
-                    End If
+                    ' savefile writes no KWAL, KROF or KPAR line then, so these fields are cleared.
+                    wfMain.TxtBxKztWall.Text = ""
+                    wfMain.TxtBxKztRoof.Text = ""
+                    wfMain.TxtBxKztParapet.Text = ""
 
                 End If
             End If
@@ -273,7 +269,9 @@ Public Module SaveOpenControls
 
 
         Loop
-        FileClose(i)
+        Finally
+            FileClose(i)
+        End Try
 
     End Sub
 
@@ -323,7 +321,7 @@ Public Module SaveOpenControls
         'Multi level
         If wfMain.ChckBxMultiLevel.Checked = True Then
             PrintLine((i), "MTLV. Multiple levels?", TAB(40), "YES")
-            ' MTLN must stay ahead of MTHT, because openfile sizes the height arrays from it.
+            ' MTLN is the story count that the MTHT heights are for.
             PrintLine((i), "MTLN. Number of levels", TAB(40), wfMain.TxtBxMultiLevel.Text)
             PrintLine((i), "MTHT. Story heights", TAB(40), StoryHtString)
 
