@@ -45,7 +45,7 @@ Public Module MainDataVariables
 
     ' Topographic factor and exposure adjustment.
     Public KztWall, KztRoof, KztParapet, KztOverhang As Single
-    Public K1, K1Table, K2, K3Wall, K3Roof, KztHLhRatio, KztzWall, KztzRoof, mu, row As Single
+    Public K1, K1Table, K2, K3Wall, K3Roof, K3Parapet, KztHLhRatio, KztzWall, KztzRoof, mu, row As Single
     Public EAF As Single
     Public blnThereIsParapet, blnThereIsSSW As Boolean
 

@@ -43,8 +43,8 @@ Public Module WindLoadCalculation
     ''' <summary>
     ''' Kzt of walls, roof, parapet and overhang: typed in, or Kzt = (1 + K1 K2 K3)^2 of Figure
     ''' 26.8-1 with K1 = K1/(H/Lh) * H/Lh, K2 = 1 - |x|/(mu Lh), K3 = 1/e^(gamma z/Lh), exactly as
-    ''' WriteKztCalcs (pdfReportText.9.vb) prints them: walls at z = 0.33h, roof at z = h, and the
-    ''' parapet with the K3 that line prints for it (the one at h). The overhang takes the roof's.
+    ''' WriteKztCalcs (pdfReportText.9.vb) prints them: walls at z = 0.33h, roof at z = h and the
+    ''' parapet at z = hp. The overhang takes the roof's.
     ''' </summary>
     Private Sub CalculateKzt()
         If wfMain.ChckBxKztUserDefined.Checked Then
@@ -63,9 +63,10 @@ Public Module WindLoadCalculation
             KztzRoof = h
             K3Wall = CSng(1 / Math.Exp(row * KztzWall / KztLh))
             K3Roof = CSng(1 / Math.Exp(row * KztzRoof / KztLh))
+            K3Parapet = CSng(1 / Math.Exp(row * Parapetheight / KztLh))
             KztWall = (1 + K1 * K2 * K3Wall) ^ 2
             KztRoof = (1 + K1 * K2 * K3Roof) ^ 2
-            KztParapet = (1 + K1 * K2 * K3Roof) ^ 2
+            KztParapet = (1 + K1 * K2 * K3Parapet) ^ 2
         End If
         KztOverhang = KztRoof
     End Sub

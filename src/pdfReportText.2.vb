@@ -71,22 +71,26 @@ Partial Public Module pdfReportText
         ' The MWFRS paint handler runs with writingreport = 1 here and with 2 at the second call.
         ' Each assignment must come before its call, and each call before the DrawImage of
         ' savemwfrs that follows it.
-        wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(wfDrawingMWFRS.MWFRSDrawing.CreateGraphics(), wfDrawingMWFRS.MWFRSDrawing.Bounds))
+        Using drawingGraphics As Graphics = wfDrawingMWFRS.MWFRSDrawing.CreateGraphics
+            wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, wfDrawingMWFRS.MWFRSDrawing.Bounds))
+        End Using
 
-        If pdfVariables.dispYLOC + 250 + 45 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
-        pdfOutput.Heading(doc, page, gfx, "LONGITUDINAL")
-
-        pdfOutput.NewLine(doc, page, gfx)
         figwidth = 400
         ' The height is scaled from the plan dimensions for a 400-wide image. For example, L = 100
         ' and B = 50 give (33 + 70 + 100) * 400 / (96 + 38 + 100) = 203 * 400 / 234 ≈ 347.
         figlength = (0.66 * MainDataVariables.B + 0.7 * MainDataVariables.L + 100) * 400 / (0.96 * MainDataVariables.L + 0.76 * MainDataVariables.B + 100)
+        If pdfVariables.dispYLOC + figlength + 45 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+        pdfOutput.Heading(doc, page, gfx, "LONGITUDINAL")
+
+        pdfOutput.NewLine(doc, page, gfx)
         gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, figwidth, figlength)
-        ' The cursor moves a fixed 250 whatever figlength is. The page-break checks at 69 and 80
-        ' reserve 250 plus heading room on the same basis.
-        pdfVariables.dispYLOC = pdfVariables.dispYLOC + 250
+        ' The page-break check above reserves figlength plus heading room, and the cursor moves
+        ' past the whole image.
+        pdfVariables.dispYLOC = pdfVariables.dispYLOC + figlength
         writingreport = 2
-        wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(wfDrawingMWFRS.MWFRSDrawing.CreateGraphics(), wfDrawingMWFRS.MWFRSDrawing.Bounds))
+        Using drawingGraphics As Graphics = wfDrawingMWFRS.MWFRSDrawing.CreateGraphics
+            wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, wfDrawingMWFRS.MWFRSDrawing.Bounds))
+        End Using
 
         If pdfVariables.dispYLOC + 250 + 45 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.Heading(doc, page, gfx, "TRANSVERSE")
@@ -120,7 +124,9 @@ Partial Public Module pdfReportText
             DrawCCOverhangTable(doc, page, gfx)
         End If
 
-        wfDrawingCC.CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(wfDrawingCC.CCDrawing.CreateGraphics(), wfDrawingCC.CCDrawing.Bounds))
+        Using drawingGraphics As Graphics = wfDrawingCC.CCDrawing.CreateGraphics
+            wfDrawingCC.CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, wfDrawingCC.CCDrawing.Bounds))
+        End Using
         ' Smoothing is set before the cladding image is drawn onto the PDF.
         gfx.SmoothingMode = XSmoothingMode.HighQuality
 

@@ -73,11 +73,11 @@ Partial Public Module pdfReportText
         ' and 2 are reported as interpolated. Below 0.2 or above 5 no note is printed, but the
         ' blank lines after it still are.
         If MainDataVariables.LBRatio >= 0.2 And MainDataVariables.LBRatio <= 1 Then
-            pdfOutput.italic(doc, page, gfx, "          (leeward and side factors as defined by Table 27.6-1)", 11)
+            pdfOutput.italic(doc, page, gfx, "          (leeward and side factors as defined by " & ASCETable & ")", 11)
         ElseIf MainDataVariables.LBRatio >= 2 And MainDataVariables.LBRatio <= 5 Then
-            pdfOutput.italic(doc, page, gfx, "          (leeward and side factors as defined by Table 27.6-1)", 11)
+            pdfOutput.italic(doc, page, gfx, "          (leeward and side factors as defined by " & ASCETable & ")", 11)
         ElseIf MainDataVariables.LBRatio > 1 And MainDataVariables.LBRatio < 2 Then
-            pdfOutput.italic(doc, page, gfx, "          (leeward and side factors are interpolated for L/B = " & MainDataVariables.LBRatio, 11)
+            pdfOutput.italic(doc, page, gfx, "          (leeward and side factors are interpolated for L/B = " & MainDataVariables.LBRatio & ")", 11)
         End If
         pdfOutput.NewLine(doc, page, gfx, 2)
 

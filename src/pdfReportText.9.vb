@@ -136,9 +136,9 @@ Partial Public Module pdfReportText
         pdfOutput.reg(doc, page, gfx, ") = 1 / ", 11)
         pdfOutput.regsupreg(doc, page, gfx, "e", "γz/Lh")
         pdfOutput.reg(doc, page, gfx, " = 1 / ", 11)
-        tempstr = "(" & row & ")(" & KztzRoof & ") / " & KztLh
+        tempstr = "(" & row & ")(" & Parapetheight & ") / " & KztLh
         pdfOutput.regsupreg(doc, page, gfx, "e", tempstr)
-        pdfOutput.reg(doc, page, gfx, " = " & K3Roof, 11)
+        pdfOutput.reg(doc, page, gfx, " = " & K3Parapet, 11)
 
         pdfOutput.NewLine(doc, page, gfx)
         pdfOutput.regsubreg(doc, page, gfx, "K", "ztWall")

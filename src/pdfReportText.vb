@@ -66,7 +66,9 @@ Partial Public Module pdfReportText
         ' paint and DrawImage in this order for each view.
         writingreport = 1
         pdfOutput.NewLine(document, page, gfx)
-        wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New PaintEventArgs(wfDrawingMWFRS.MWFRSDrawing.CreateGraphics, wfDrawingMWFRS.MWFRSDrawing.Bounds))
+        Using drawingGraphics As Graphics = wfDrawingMWFRS.MWFRSDrawing.CreateGraphics
+            wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New PaintEventArgs(drawingGraphics, wfDrawingMWFRS.MWFRSDrawing.Bounds))
+        End Using
 
         If dispYLOC + 250 + 45 > bodybot Then
             pdfOutput.Addpage(document, page, gfx)
@@ -77,7 +79,9 @@ Partial Public Module pdfReportText
         ' Move the cursor past the 250-high image so the next block starts below it.
         dispYLOC = dispYLOC + 250
         writingreport = 2
-        wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New PaintEventArgs(wfDrawingMWFRS.MWFRSDrawing.CreateGraphics, wfDrawingMWFRS.MWFRSDrawing.Bounds))
+        Using drawingGraphics As Graphics = wfDrawingMWFRS.MWFRSDrawing.CreateGraphics
+            wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New PaintEventArgs(drawingGraphics, wfDrawingMWFRS.MWFRSDrawing.Bounds))
+        End Using
 
         If dispYLOC + 250 + 45 > bodybot Then
             pdfOutput.Addpage(document, page, gfx)
@@ -203,7 +207,9 @@ Partial Public Module pdfReportText
             End If
         End If
 
-        wfDrawingCC.CCDrawing_Paint(New Object, New PaintEventArgs(wfDrawingCC.CCDrawing.CreateGraphics, wfDrawingCC.CCDrawing.Bounds))
+        Using drawingGraphics As Graphics = wfDrawingCC.CCDrawing.CreateGraphics
+            wfDrawingCC.CCDrawing_Paint(New Object, New PaintEventArgs(drawingGraphics, wfDrawingCC.CCDrawing.Bounds))
+        End Using
         ' Smoothing is set before the drawing is placed.
         gfx.SmoothingMode = PdfSharp.Drawing.XSmoothingMode.HighQuality
 

@@ -55,8 +55,11 @@ Public Class CalculateTests
         Dim k1k2 As Double = factors(0) * 60 / 150 * (1 - 50 / (factors(2) * 150))
         Dim kztRoof As Double = (1 + k1k2 * Math.Exp(-factors(1) * 70 / 150)) ^ 2
         Dim kztWall As Double = (1 + k1k2 * Math.Exp(-factors(1) * 0.33 * 70 / 150)) ^ 2
+        Dim kztParapet As Double = (1 + k1k2 * Math.Exp(-factors(1) * 74 / 150)) ^ 2
         Assert.Equal(kztRoof, MainDataVariables.KztRoof, 4)
         Assert.Equal(kztWall, MainDataVariables.KztWall, 4)
+        ' The parapet's at the top of the parapet, hp = 74 ft.
+        Assert.Equal(kztParapet, MainDataVariables.KztParapet, 4)
         Assert.Equal(MainDataVariables.KztRoof, MainDataVariables.KztOverhang)
         Assert.Equal(Shown(MainDataVariables.KztWall, 4), main.lblKzt_walls.Text)
         ' The walls' net pressure carries Kzt at 0.33h.
