@@ -422,6 +422,7 @@ Partial Class wfMain
         'TlStripBtnReport
         '
         Me.TlStripBtnReport.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.TlStripBtnReport.Enabled = False
         Me.TlStripBtnReport.Text = "Report"
         Me.TlStripBtnReport.Name = "TlStripBtnReport"
         '

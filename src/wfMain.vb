@@ -124,6 +124,8 @@ Public Class wfMain
             Dim mwfrsWindow As IntPtr = wfDrawingMWFRS.Handle
         End If
         wfDrawingMWFRS.MWFRSDrawing.Invalidate()
+        ' The report prints the last calculation and its drawings, so it waits for the first one.
+        TlStripBtnReport.Enabled = True
         If ChckBxMultiLevel.Checked Then wfMultilevelResults.Show()
     End Sub
 

@@ -8,5 +8,9 @@ Public Class StartTests
         Assert.Equal(70.0F, WindSimple.MainDataVariables.h)
         Assert.Equal("Class 2 Building", main.LblBuildingClass.Text)
         Assert.True(main.TlStripBtnCalculate.Enabled)
+        ' The report waits for a calculation to print.
+        Using fresh As New WindSimple.wfMain()
+            Assert.False(fresh.TlStripBtnReport.Enabled)
+        End Using
     End Sub
 End Class
