@@ -24,29 +24,29 @@ Public Class Overhang_Gable_CC
         Me.TranZ2ePos.BackColor = Color2e
         Me.TranZ3ePos.BackColor = Color3e
 
-        ' Val returns 0 for text that does not start with a number. Indices 6 and 7 hold zones 4
-        ' and 5, index 2 holds zone 2n, and indices 4 and 5 hold zones 3e and 3r.
-        lbl_CC_pr_W1_Z4.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(6))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z5.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(7))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z2n.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(2))), 1, MidpointRounding.AwayFromZero)
-        ' The 1.15 factor is applied after rounding, so 20.3 shows as 23.345.
-        lbl_CC_pr_W1_Z3e.Text = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(4))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z3r.Text = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(5))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z4.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(6))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z5.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(7))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z2n.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(2))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z3e.Text = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(4))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z3r.Text = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(5))), 1, MidpointRounding.AwayFromZero)
+        ' NulNumtoNA shows "NA" for a zone without a value. Indices 6 and 7 hold zones 4 and 5,
+        ' index 2 holds zone 2n, and indices 4 and 5 hold zones 3e and 3r.
+        lbl_CC_pr_W1_Z4.Text = DataChecker.NulNumtoNA(arrCCPCase1(6))
+        lbl_CC_pr_W1_Z5.Text = DataChecker.NulNumtoNA(arrCCPCase1(7))
+        lbl_CC_pr_W1_Z2n.Text = DataChecker.NulNumtoNA(arrCCPCase1(2))
+        ' The 1.15 factor is applied before rounding, so 20.3 shows as 23.3.
+        lbl_CC_pr_W1_Z3e.Text = DataChecker.NulNumtoNA(1.15 * arrCCPCase1(4))
+        lbl_CC_pr_W1_Z3r.Text = DataChecker.NulNumtoNA(1.15 * arrCCPCase1(5))
+        lbl_CC_pr_W2_Z4.Text = DataChecker.NulNumtoNA(arrCCPCase2(6))
+        lbl_CC_pr_W2_Z5.Text = DataChecker.NulNumtoNA(arrCCPCase2(7))
+        lbl_CC_pr_W2_Z2n.Text = DataChecker.NulNumtoNA(arrCCPCase2(2))
+        lbl_CC_pr_W2_Z3e.Text = DataChecker.NulNumtoNA(1.15 * arrCCPCase2(4))
+        lbl_CC_pr_W2_Z3r.Text = DataChecker.NulNumtoNA(1.15 * arrCCPCase2(5))
 
-        lbl_CC_pr_W1_Z4T.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(6))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z5T.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(7))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_W1_Z4T.Text = DataChecker.NulNumtoNA(arrCCPCase1(6))
+        lbl_CC_pr_W1_Z5T.Text = DataChecker.NulNumtoNA(arrCCPCase1(7))
         ' The width table reads index 1 for zone 2e where the length table reads index 2.
-        lbl_CC_pr_W1_Z2eT.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(1))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z3eT.Text = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(4))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z4T.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(6))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z5T.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(7))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z2eT.Text = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(1))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z3eT.Text = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(4))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_W1_Z2eT.Text = DataChecker.NulNumtoNA(arrCCPCase1(1))
+        lbl_CC_pr_W1_Z3eT.Text = DataChecker.NulNumtoNA(1.15 * arrCCPCase1(4))
+        lbl_CC_pr_W2_Z4T.Text = DataChecker.NulNumtoNA(arrCCPCase2(6))
+        lbl_CC_pr_W2_Z5T.Text = DataChecker.NulNumtoNA(arrCCPCase2(7))
+        lbl_CC_pr_W2_Z2eT.Text = DataChecker.NulNumtoNA(arrCCPCase2(1))
+        lbl_CC_pr_W2_Z3eT.Text = DataChecker.NulNumtoNA(1.15 * arrCCPCase2(4))
 
 
         ' This takes effect because StartPosition is Manual.

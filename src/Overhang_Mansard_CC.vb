@@ -32,38 +32,38 @@ Public Class Overhang_Mansard_CC
         TranZ3ePos.BackColor = Color3e
         '=================================================================================================================
 
-        lbl_CC_pr_W1_Z4.Text = Math.Round(Val(NulNumtoNA(arrCCPCase1(9))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z5.Text = Math.Round(Val(NulNumtoNA(arrCCPCase1(10))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z2n.Text = Math.Round(Val(NulNumtoNA(arrCCPCase1(2))), 1, MidpointRounding.AwayFromZero)
-        ' The 1.15 factor multiplies the already rounded value, so the shown figure can have more
-        ' decimals: -20.3 shows as -23.345. Zones 3e, 3r and 3" all get this factor.
-        lbl_CC_pr_W1_Z3e.Text = 1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase1(4))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z3r.Text = 1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase1(5))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_W1_Z4.Text = NulNumtoNA(arrCCPCase1(9))
+        lbl_CC_pr_W1_Z5.Text = NulNumtoNA(arrCCPCase1(10))
+        lbl_CC_pr_W1_Z2n.Text = NulNumtoNA(arrCCPCase1(2))
+        ' The 1.15 factor multiplies the value before it is rounded, so the shown figure keeps one
+        ' decimal: -20.3 shows as -23.3. Zones 3e, 3r and 3" all get this factor.
+        lbl_CC_pr_W1_Z3e.Text = NulNumtoNA(1.15 * arrCCPCase1(4))
+        lbl_CC_pr_W1_Z3r.Text = NulNumtoNA(1.15 * arrCCPCase1(5))
 
 
-        lbl_CC_pr_W1_Z2p.Text = Math.Round(Val(NulNumtoNA(arrCCPCase1(7))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z3p.Text = 1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase1(8))), 1, MidpointRounding.AwayFromZero) '3p"
+        lbl_CC_pr_W1_Z2p.Text = NulNumtoNA(arrCCPCase1(7))
+        lbl_CC_pr_W1_Z3p.Text = NulNumtoNA(1.15 * arrCCPCase1(8)) '3p"
 
-        lbl_CC_pr_W2_Z4.Text = Math.Round(Val(NulNumtoNA(arrCCPCase2(9))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z5.Text = Math.Round(Val(NulNumtoNA(arrCCPCase2(10))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z2n.Text = Math.Round(Val(NulNumtoNA(arrCCPCase2(2))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z3e.Text = 1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase2(4))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z3r.Text = 1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase2(5))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_W2_Z4.Text = NulNumtoNA(arrCCPCase2(9))
+        lbl_CC_pr_W2_Z5.Text = NulNumtoNA(arrCCPCase2(10))
+        lbl_CC_pr_W2_Z2n.Text = NulNumtoNA(arrCCPCase2(2))
+        lbl_CC_pr_W2_Z3e.Text = NulNumtoNA(1.15 * arrCCPCase2(4))
+        lbl_CC_pr_W2_Z3r.Text = NulNumtoNA(1.15 * arrCCPCase2(5))
 
-        lbl_CC_pr_W2_Z2p.Text = Math.Round(Val(NulNumtoNA(arrCCPCase2(7))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z3p.Text = 1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase2(8))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_W2_Z2p.Text = NulNumtoNA(arrCCPCase2(7))
+        lbl_CC_pr_W2_Z3p.Text = NulNumtoNA(1.15 * arrCCPCase2(8))
 
-        lbl_CC_pr_W1_Z4T.Text = Math.Round(Val(NulNumtoNA(arrCCPCase1(9))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z5T.Text = Math.Round(Val(NulNumtoNA(arrCCPCase1(10))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_W1_Z4T.Text = NulNumtoNA(arrCCPCase1(9))
+        lbl_CC_pr_W1_Z5T.Text = NulNumtoNA(arrCCPCase1(10))
         ' Along the width, zone 2e reads index 1; along the length, zone 2n reads index 2. Both
         ' tables read index 4 for 3e, and 9 and 10 for zones 4 and 5.
-        lbl_CC_pr_W1_Z2eT.Text = Math.Round(Val(NulNumtoNA(arrCCPCase1(1))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W1_Z3eT.Text = 1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase1(4))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_W1_Z2eT.Text = NulNumtoNA(arrCCPCase1(1))
+        lbl_CC_pr_W1_Z3eT.Text = NulNumtoNA(1.15 * arrCCPCase1(4))
 
-        lbl_CC_pr_W2_Z4T.Text = Math.Round(Val(NulNumtoNA(arrCCPCase2(9))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z5T.Text = Math.Round(Val(NulNumtoNA(arrCCPCase2(10))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z2eT.Text = Math.Round(Val(NulNumtoNA(arrCCPCase2(1))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_W2_Z3eT.Text = 1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase2(4))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_W2_Z4T.Text = NulNumtoNA(arrCCPCase2(9))
+        lbl_CC_pr_W2_Z5T.Text = NulNumtoNA(arrCCPCase2(10))
+        lbl_CC_pr_W2_Z2eT.Text = NulNumtoNA(arrCCPCase2(1))
+        lbl_CC_pr_W2_Z3eT.Text = NulNumtoNA(1.15 * arrCCPCase2(4))
 
         Dim frmMainLoc As System.Drawing.Point = wfMain.Location
         ' Takes effect because StartPosition is Manual, so the dialog opens at the main window's

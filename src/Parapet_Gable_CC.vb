@@ -31,10 +31,10 @@ Public Class Parapet_Gable_CC
         ' Rounded to one decimal, with halves away from zero: 12.25 shows as 12.3, not 12.2.
         lbl_CC_pr_WA_W4.Text = Math.Round(CCPParapetCAWindward(0), 1, MidpointRounding.AwayFromZero)
         lbl_CC_pr_WA_W5.Text = Math.Round(CCPParapetCAWindward(1), 1, MidpointRounding.AwayFromZero)
-        ' Val returns 0 for text that does not start with a number, so such an entry shows as 0.
-        lbl_CC_pr_WA_L2n.Text = Math.Round(Val(NulNumtoNA(CCPParapetC1(2))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L3e.Text = Math.Round(Val(NulNumtoNA(CCPParapetC1(4))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L3r.Text = Math.Round(Val(NulNumtoNA(CCPParapetC1(5))), 1, MidpointRounding.AwayFromZero)
+        ' NulNumtoNA shows "NA" for a zone without a value.
+        lbl_CC_pr_WA_L2n.Text = NulNumtoNA(CCPParapetC1(2))
+        lbl_CC_pr_WA_L3e.Text = NulNumtoNA(CCPParapetC1(4))
+        lbl_CC_pr_WA_L3r.Text = NulNumtoNA(CCPParapetC1(5))
 
         lbl_CC_pr_WB_W4.Text = Math.Round(CCPParapetCBWindward(0), 1, MidpointRounding.AwayFromZero)
         lbl_CC_pr_WB_W5.Text = Math.Round(CCPParapetCBWindward(1), 1, MidpointRounding.AwayFromZero)
@@ -46,8 +46,8 @@ Public Class Parapet_Gable_CC
         ' (zone 2e) in place of index 2, with no 3r row.
         lbl_CC_pr_WA_W4T.Text = Math.Round(CCPParapetCAWindward(0), 1, MidpointRounding.AwayFromZero)
         lbl_CC_pr_WA_W5T.Text = Math.Round(CCPParapetCAWindward(1), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L2eT.Text = Math.Round(Val(NulNumtoNA(CCPParapetC1(1))), 1, MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L3eT.Text = Math.Round(Val(NulNumtoNA(CCPParapetC1(4))), 1, MidpointRounding.AwayFromZero)
+        lbl_CC_pr_WA_L2eT.Text = NulNumtoNA(CCPParapetC1(1))
+        lbl_CC_pr_WA_L3eT.Text = NulNumtoNA(CCPParapetC1(4))
 
         lbl_CC_pr_WB_W4T.Text = Math.Round(CCPParapetCBWindward(0), 1, MidpointRounding.AwayFromZero)
         lbl_CC_pr_WB_W5T.Text = Math.Round(CCPParapetCBWindward(1), 1, MidpointRounding.AwayFromZero)

@@ -35,13 +35,12 @@ Public Class Parapet_Mansard_CC
         lbl_CC_pr_WA_W4.Text = Math.Round(MainDataVariables.CCPParapetCAWindward(0), 1, System.MidpointRounding.AwayFromZero)
         lbl_CC_pr_WA_W5.Text = Math.Round(MainDataVariables.CCPParapetCAWindward(1), 1, System.MidpointRounding.AwayFromZero)
 
-        ' Val returns 0 for text with no leading number, so a non-numeric result from NulNumtoNA
-        ' shows as 0, not as text.
-        lbl_CC_pr_WA_L2n.Text = Math.Round(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(2))), 1, System.MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L3e.Text = Math.Round(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(4))), 1, System.MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L3r.Text = Math.Round(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(5))), 1, System.MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L2p.Text = Math.Round(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(7))), 1, System.MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L3p.Text = Math.Round(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(8))), 1, System.MidpointRounding.AwayFromZero)
+        ' NulNumtoNA shows "NA" for a zone without a value.
+        lbl_CC_pr_WA_L2n.Text = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(2))
+        lbl_CC_pr_WA_L3e.Text = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(4))
+        lbl_CC_pr_WA_L3r.Text = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(5))
+        lbl_CC_pr_WA_L2p.Text = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(7))
+        lbl_CC_pr_WA_L3p.Text = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(8))
 
         lbl_CC_pr_WB_W4.Text = Math.Round(MainDataVariables.CCPParapetCBWindward(0), 1, System.MidpointRounding.AwayFromZero)
         lbl_CC_pr_WB_W5.Text = Math.Round(MainDataVariables.CCPParapetCBWindward(1), 1, System.MidpointRounding.AwayFromZero)
@@ -52,8 +51,8 @@ Public Class Parapet_Mansard_CC
         ' table, so both tables show identical values there.
         lbl_CC_pr_WA_W4T.Text = Math.Round(MainDataVariables.CCPParapetCAWindward(0), 1, System.MidpointRounding.AwayFromZero)
         lbl_CC_pr_WA_W5T.Text = Math.Round(MainDataVariables.CCPParapetCAWindward(1), 1, System.MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L2eT.Text = Math.Round(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(1))), 1, System.MidpointRounding.AwayFromZero)
-        lbl_CC_pr_WA_L3eT.Text = Math.Round(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(4))), 1, System.MidpointRounding.AwayFromZero)
+        lbl_CC_pr_WA_L2eT.Text = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(1))
+        lbl_CC_pr_WA_L3eT.Text = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(4))
 
         lbl_CC_pr_WB_W4T.Text = Math.Round(MainDataVariables.CCPParapetCBWindward(0), 1, System.MidpointRounding.AwayFromZero)
         lbl_CC_pr_WB_W5T.Text = Math.Round(MainDataVariables.CCPParapetCBWindward(1), 1, System.MidpointRounding.AwayFromZero)

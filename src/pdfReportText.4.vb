@@ -249,22 +249,24 @@ Partial Public Module pdfReportText
         width = dispXLOC + 4 * columnwidth + (columnwidth - size.Width) / 2
         gfx.DrawString(text, font_small, XBrushes.Black, width, height)
 
-        ' Val reads only a leading number from its string, so a returned text with no leading
-        ' digits prints as 0.00 rather than as that text. CCPParapetC1 indices here: 2 for Zone
-        ' 2n, 4 for Zone 3e, 5 for Zone 3r.
-        text = Format(Val(NulNumtoNA(CCPParapetC1(2))), "0.00")
+        ' NulNumtoNA's text prints as is when it is "NA", and to two decimals otherwise.
+        ' CCPParapetC1 indices here: 2 for Zone 2n, 4 for Zone 3e, 5 for Zone 3r.
+        text = NulNumtoNA(CCPParapetC1(2))
+        If IsNumeric(text) Then text = Format(Val(text), "0.00")
         size = gfx.MeasureString(text, font_bold)
         height = dispYLOC + 3.5 * rowwidth + (rowwidth - size.Height) / 2
         width = dispXLOC + 4 * columnwidth + (columnwidth - size.Width) / 2
         gfx.DrawString(text, font_small, XBrushes.Black, width, height)
         'rLeeward
-        text = Format(Val(NulNumtoNA(CCPParapetC1(4))), "0.00")
+        text = NulNumtoNA(CCPParapetC1(4))
+        If IsNumeric(text) Then text = Format(Val(text), "0.00")
         size = gfx.MeasureString(text, font_bold)
         height = dispYLOC + 4.5 * rowwidth + (rowwidth - size.Height) / 2
         width = dispXLOC + 4 * columnwidth + (columnwidth - size.Width) / 2
         gfx.DrawString(text, font_small, XBrushes.Black, width, height)
 
-        text = Format(Val(NulNumtoNA(CCPParapetC1(5))), "0.00")
+        text = NulNumtoNA(CCPParapetC1(5))
+        If IsNumeric(text) Then text = Format(Val(text), "0.00")
         size = gfx.MeasureString(text, font_bold)
         height = dispYLOC + 5.5 * rowwidth + (rowwidth - size.Height) / 2
         width = dispXLOC + 4 * columnwidth + (columnwidth - size.Width) / 2
@@ -490,13 +492,15 @@ Partial Public Module pdfReportText
 
         ' CCPParapetC1 index 1 feeds Zone 2e here. Index 4 (Zone 3e) is the same entry the width-B
         ' table prints.
-        text = Format(Val(NulNumtoNA(CCPParapetC1(1))), "0.00")
+        text = NulNumtoNA(CCPParapetC1(1))
+        If IsNumeric(text) Then text = Format(Val(text), "0.00")
         size = gfx.MeasureString(text, font_bold)
         height = dispYLOC + 3.5 * rowwidth + (rowwidth - size.Height) / 2
         width = dispXLOC + 4 * columnwidth + (columnwidth - size.Width) / 2
         gfx.DrawString(text, font_small, XBrushes.Black, width, height)
         'rLeeward
-        text = Format(Val(NulNumtoNA(CCPParapetC1(4))), "0.00")
+        text = NulNumtoNA(CCPParapetC1(4))
+        If IsNumeric(text) Then text = Format(Val(text), "0.00")
         size = gfx.MeasureString(text, font_bold)
         height = dispYLOC + 4.5 * rowwidth + (rowwidth - size.Height) / 2
         width = dispXLOC + 4 * columnwidth + (columnwidth - size.Width) / 2

@@ -288,34 +288,39 @@ Partial Public Module pdfReportText
         x = PdfVariables.dispXLOC + 4 * PdfVariables.columnwidth + (1 * PdfVariables.columnwidth - txtSize.Width) / 2
         gfx.DrawString(txt, tableFont, PdfSharp.Drawing.XBrushes.Black, x, y)
 
-        ' Val turns the string from NulNumtoNA back into a number. A string with no leading digits
-        ' gives 0, which prints as 0.00. Index 2 of CCPParapetC1 belongs to zone 2n. The second
-        ' table reads index 1 for zone 2e, so these indices are not interchangeable.
-        txt = Format(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(2))), "0.00")
+        ' NulNumtoNA's "NA" prints as is; a number prints to two decimals. Index 2 of
+        ' CCPParapetC1 belongs to zone 2n. The second table reads index 1 for zone 2e, so these
+        ' indices are not interchangeable.
+        txt = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(2))
+        If IsNumeric(txt) Then txt = Format(Val(txt), "0.00")
         txtSize = gfx.MeasureString(txt, titleFont)
         y = PdfVariables.dispYLOC + 3.5 * PdfVariables.rowwidth + (1 * PdfVariables.rowwidth - txtSize.Height) / 2
         x = PdfVariables.dispXLOC + 4 * PdfVariables.columnwidth + (1 * PdfVariables.columnwidth - txtSize.Width) / 2
         gfx.DrawString(txt, tableFont, PdfSharp.Drawing.XBrushes.Black, x, y)
 
-        txt = Format(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(4))), "0.00")
+        txt = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(4))
+        If IsNumeric(txt) Then txt = Format(Val(txt), "0.00")
         txtSize = gfx.MeasureString(txt, titleFont)
         y = PdfVariables.dispYLOC + 4.5 * PdfVariables.rowwidth + (1 * PdfVariables.rowwidth - txtSize.Height) / 2
         x = PdfVariables.dispXLOC + 4 * PdfVariables.columnwidth + (1 * PdfVariables.columnwidth - txtSize.Width) / 2
         gfx.DrawString(txt, tableFont, PdfSharp.Drawing.XBrushes.Black, x, y)
 
-        txt = Format(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(5))), "0.00")
+        txt = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(5))
+        If IsNumeric(txt) Then txt = Format(Val(txt), "0.00")
         txtSize = gfx.MeasureString(txt, titleFont)
         y = PdfVariables.dispYLOC + 5.5 * PdfVariables.rowwidth + (1 * PdfVariables.rowwidth - txtSize.Height) / 2
         x = PdfVariables.dispXLOC + 4 * PdfVariables.columnwidth + (1 * PdfVariables.columnwidth - txtSize.Width) / 2
         gfx.DrawString(txt, tableFont, PdfSharp.Drawing.XBrushes.Black, x, y)
 
-        txt = Format(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(7))), "0.00")
+        txt = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(7))
+        If IsNumeric(txt) Then txt = Format(Val(txt), "0.00")
         txtSize = gfx.MeasureString(txt, titleFont)
         y = PdfVariables.dispYLOC + 6.5 * PdfVariables.rowwidth + (1 * PdfVariables.rowwidth - txtSize.Height) / 2
         x = PdfVariables.dispXLOC + 4 * PdfVariables.columnwidth + (1 * PdfVariables.columnwidth - txtSize.Width) / 2
         gfx.DrawString(txt, tableFont, PdfSharp.Drawing.XBrushes.Black, x, y)
 
-        txt = Format(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(8))), "0.00")
+        txt = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(8))
+        If IsNumeric(txt) Then txt = Format(Val(txt), "0.00")
         txtSize = gfx.MeasureString(txt, titleFont)
         y = PdfVariables.dispYLOC + 7.5 * PdfVariables.rowwidth + (1 * PdfVariables.rowwidth - txtSize.Height) / 2
         x = PdfVariables.dispXLOC + 4 * PdfVariables.columnwidth + (1 * PdfVariables.columnwidth - txtSize.Width) / 2
@@ -556,13 +561,15 @@ Partial Public Module pdfReportText
 
         ' Index 1 here pairs with the "Zone 2e (-)" label. The first table uses index 2 for its 2n
         ' row.
-        txt = Format(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(1))), "0.00")
+        txt = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(1))
+        If IsNumeric(txt) Then txt = Format(Val(txt), "0.00")
         txtSize = gfx.MeasureString(txt, titleFont)
         y = PdfVariables.dispYLOC + 3.5 * PdfVariables.rowwidth + (1 * PdfVariables.rowwidth - txtSize.Height) / 2
         x = PdfVariables.dispXLOC + 4 * PdfVariables.columnwidth + (1 * PdfVariables.columnwidth - txtSize.Width) / 2
         gfx.DrawString(txt, tableFont, PdfSharp.Drawing.XBrushes.Black, x, y)
 
-        txt = Format(Val(DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(4))), "0.00")
+        txt = DataChecker.NulNumtoNA(MainDataVariables.CCPParapetC1(4))
+        If IsNumeric(txt) Then txt = Format(Val(txt), "0.00")
         txtSize = gfx.MeasureString(txt, titleFont)
         y = PdfVariables.dispYLOC + 4.5 * PdfVariables.rowwidth + (1 * PdfVariables.rowwidth - txtSize.Height) / 2
         x = PdfVariables.dispXLOC + 4 * PdfVariables.columnwidth + (1 * PdfVariables.columnwidth - txtSize.Width) / 2

@@ -63,30 +63,29 @@ Partial Public Module pdfReportText
                                "Load Case 1",
                                "Heading", "Center", dispXLOC + 0 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
-        ' Val reads only a leading number, and text that does not start with one gives 0.
-        ' AwayFromZero rounds midpoints outward, so 0.25 becomes 0.3 and -0.25 becomes -0.3, not
-        ' 0.2.
+        ' NulNumtoNA prints "NA" for a zone without a value and rounds the others to one decimal,
+        ' midpoints outward, so 0.25 becomes 0.3 and -0.25 becomes -0.3, not 0.2.
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase1(2))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase1(2)),
                                "Regular", "Center", dispXLOC + 1 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
-        ' The 1.15 factor is applied after rounding, so this cell is not held to one decimal. For
-        ' example, a stored -2.3 prints as -2.645. Zones 3e and 3r get this factor in both load
-        ' cases and both tables. The other zones are printed as rounded.
+        ' The 1.15 factor is applied before rounding, so this cell keeps one decimal. For
+        ' example, a stored -2.3 prints as -2.6. Zones 3e and 3r get this factor in both load
+        ' cases and both tables.
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               CStr(1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase1(4))), 1, MidpointRounding.AwayFromZero)),
+                               NulNumtoNA(1.15 * arrCCPCase1(4)),
                                "Regular", "Center", dispXLOC + 2 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               CStr(1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase1(5))), 1, MidpointRounding.AwayFromZero)),
+                               NulNumtoNA(1.15 * arrCCPCase1(5)),
                                "Regular", "Center", dispXLOC + 3 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase1(6))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase1(6)),
                                "Regular", "Center", dispXLOC + 4 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase1(7))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase1(7)),
                                "Regular", "Center", dispXLOC + 5 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
 
@@ -96,23 +95,23 @@ Partial Public Module pdfReportText
                                "Heading", "Center", dispXLOC + 0 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase2(2))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase2(2)),
                                "Regular", "Center", dispXLOC + 1 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               CStr(1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase2(4))), 1, MidpointRounding.AwayFromZero)),
+                               NulNumtoNA(1.15 * arrCCPCase2(4)),
                                "Regular", "Center", dispXLOC + 2 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               CStr(1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase2(5))), 1, MidpointRounding.AwayFromZero)),
+                               NulNumtoNA(1.15 * arrCCPCase2(5)),
                                "Regular", "Center", dispXLOC + 3 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase2(6))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase2(6)),
                                "Regular", "Center", dispXLOC + 4 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase2(7))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase2(7)),
                                "Regular", "Center", dispXLOC + 5 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
 
@@ -167,21 +166,21 @@ Partial Public Module pdfReportText
         ' one layout: 1 = 2e, 2 = 2n, 4 = 3e, 5 = 3r, 6 = zone 4, 7 = zone 5. Index 3 is not read
         ' here.
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase1(1))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase1(1)),
                                "Regular", "Center", dispXLOC + 1 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         ' Zone 3e reads the same index 4 as in the width table, so both tables show the same 3e
         ' value for a given case.
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               CStr(1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase1(4))), 1, MidpointRounding.AwayFromZero)),
+                               NulNumtoNA(1.15 * arrCCPCase1(4)),
                                "Regular", "Center", dispXLOC + 2 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase1(6))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase1(6)),
                                "Regular", "Center", dispXLOC + 3 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase1(7))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase1(7)),
                                "Regular", "Center", dispXLOC + 4 * columnwidth, dispYLOC + 3 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
 
@@ -190,19 +189,19 @@ Partial Public Module pdfReportText
                                "Heading", "Center", dispXLOC + 0 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase2(1))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase2(1)),
                                "Regular", "Center", dispXLOC + 1 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               CStr(1.15 * Math.Round(Val(NulNumtoNA(arrCCPCase2(4))), 1, MidpointRounding.AwayFromZero)),
+                               NulNumtoNA(1.15 * arrCCPCase2(4)),
                                "Regular", "Center", dispXLOC + 2 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase2(6))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase2(6)),
                                "Regular", "Center", dispXLOC + 3 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
         pdfOutput.Draw_textbox(doc, page, gfx,
-                               Math.Round(Val(NulNumtoNA(arrCCPCase2(7))), 1, MidpointRounding.AwayFromZero),
+                               NulNumtoNA(arrCCPCase2(7)),
                                "Regular", "Center", dispXLOC + 4 * columnwidth, dispYLOC + 4 * rowwidth, 1 * rowwidth, 1 * columnwidth,
                                Nothing)
 

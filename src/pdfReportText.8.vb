@@ -142,11 +142,10 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        ' Val reads only a leading number, so any non-numeric text coming back from NulNumtoNA
-        ' prints as 0 rather than as that text. Rounding is to one decimal with halves away from
-        ' zero, so 12.25 gives 12.3 and -12.25 gives -12.3. The Double is stored in the String by
-        ' implicit conversion, in the current culture's number format.
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(2))), 1, MidpointRounding.AwayFromZero)
+        ' NulNumtoNA prints "NA" for a zone without a value. Rounding is to one decimal with
+        ' halves away from zero, so 12.25 gives 12.3 and -12.25 gives -12.3, in the current
+        ' culture's number format.
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase1(2))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 1 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -154,10 +153,9 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        ' The 1.15 factor is applied after rounding, so the printed value can carry more than one
-        ' decimal: a rounded 20.3 prints as about 23.345. In this table only the Zone 3e, 3r and
-        ' 3" cells take the factor.
-        tCaptionText = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(4))), 1, MidpointRounding.AwayFromZero)
+        ' The 1.15 factor is applied before rounding, so the printed value keeps one decimal:
+        ' 20.3 prints as 23.3. In this table only the Zone 3e, 3r and 3" cells take the factor.
+        tCaptionText = DataChecker.NulNumtoNA(1.15 * arrCCPCase1(4))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 2 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -165,7 +163,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(5))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(1.15 * arrCCPCase1(5))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 3 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -176,7 +174,7 @@ Partial Public Module pdfReportText
         ' The Load Case 1 row of the width-B table reads indices 2, 4, 5, 7, 8, 9 and 10 for Zones
         ' 2n, 3e, 3r, 2", 3", 4 and 5 in that order. Reordering the cells means changing these
         ' indices in step.
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(7))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase1(7))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 4 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -184,7 +182,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(8))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(1.15 * arrCCPCase1(8))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 5 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -192,7 +190,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(9))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase1(9))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 6 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -200,7 +198,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(10))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase1(10))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 7 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -216,7 +214,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(2))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase2(2))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 1 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -224,7 +222,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(4))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(1.15 * arrCCPCase2(4))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 2 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -232,7 +230,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(5))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(1.15 * arrCCPCase2(5))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 3 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -240,7 +238,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(7))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase2(7))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 4 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -248,7 +246,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(8))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(1.15 * arrCCPCase2(8))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 5 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -256,7 +254,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(9))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase2(9))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 6 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -264,7 +262,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(10))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase2(10))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 7 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -366,7 +364,7 @@ Partial Public Module pdfReportText
 
         ' This table reads index 1 for Zone 2e and shares index 4 (Zone 3e, with the 1.15 factor)
         ' with the width-B table. Indices 9 and 10 fill Zones 4 and 5.
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(1))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase1(1))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 1 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -374,7 +372,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(4))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(1.15 * arrCCPCase1(4))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 2 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -382,7 +380,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(9))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase1(9))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 3 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -390,7 +388,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase1(10))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase1(10))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 4 * columnwidth
         YLocation = dispYLOC + 3 * rowwidth
@@ -406,7 +404,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(1))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase2(1))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 1 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -414,7 +412,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = 1.15 * Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(4))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(1.15 * arrCCPCase2(4))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 2 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -422,7 +420,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(9))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase2(9))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 3 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth
@@ -430,7 +428,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth)
 
-        tCaptionText = Math.Round(Val(DataChecker.NulNumtoNA(arrCCPCase2(10))), 1, MidpointRounding.AwayFromZero)
+        tCaptionText = DataChecker.NulNumtoNA(arrCCPCase2(10))
         tHeadingText = "Regular"
         XLocation = dispXLOC + 4 * columnwidth
         YLocation = dispYLOC + 4 * rowwidth

@@ -28,12 +28,26 @@ Public Class ReportTests
         dialog.btnReport.PerformClick()
         closer.Dispose()
         Assert.True(IO.File.Exists(file))
-        Dim info As New ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Return System.Text.RegularExpressions.Regex.Replace(PdfToText("-layout """ & file & """"), "\s+", "")
+    End Function
+
+    Private Shared Function PdfToText(arguments As String) As String
+        Dim info As New ProcessStartInfo("pdftotext", arguments & " -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using p = Process.Start(info)
             Dim text = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
-            Return System.Text.RegularExpressions.Regex.Replace(text, "\s+", "")
+            Return text
         End Using
+    End Function
+
+    ' The page and the top of a heading, from the word boxes pdftotext gives.
+    Private Shared Function HeadingPlace(file As String, heading As String) As (page As Integer, y As Double)
+        Dim pages = PdfToText("-bbox """ & file & """").Split({"<page "}, StringSplitOptions.None)
+        For i = 1 To pages.Length - 1
+            Dim m = System.Text.RegularExpressions.Regex.Match(pages(i), "yMin=""([\d.]+)""[^>]*>" & heading & "<")
+            If m.Success Then Return (i, Double.Parse(m.Groups(1).Value, Globalization.CultureInfo.InvariantCulture))
+        Next
+        Return (0, 0)
     End Function
 
     ' A project without levels, as openfile leaves it for "MTLV NO".
@@ -103,6 +117,12 @@ Public Class ReportTests
             Holds(text, "γ = " & MainDataVariables.row)
             Holds(text, "μ = " & MainDataVariables.mu)
             Holds(text, "(@ h)) 2 = " & MainDataVariables.KztRoof)
+            ' K3 of the parapet is taken at hp = 74 ft.
+            Holds(text, "(@ h p) = 1 / eγz/Lh = 1 / e(" & MainDataVariables.row & ")(74) / 150 = " & MainDataVariables.K3Parapet)
+            ' The next heading comes after the whole longitudinal drawing, 347 high for L = B.
+            Dim longitudinal = HeadingPlace("WindSimple_SummaryReport.pdf", "LONGITUDINAL")
+            Dim transverse = HeadingPlace("WindSimple_SummaryReport.pdf", "TRANSVERSE")
+            Assert.True(longitudinal.page < transverse.page OrElse transverse.y - longitudinal.y > 347)
             Holds(text, "Zone 1 Zone 2 Zone 3 Zone 4 Zone 5 Load Case 1 " & String.Join(" ", MainDataVariables.arrCCPCase1.Select(AddressOf Shown)))
         Finally
             ' A multi-level Calculate opens the floor forces, which holds the main window disabled.
@@ -122,10 +142,13 @@ Public Class ReportTests
         Dim text = Report(True, "WindSimple_Report.pdf")
 
         Dim c1 = MainDataVariables.arrCCPCase1, c2 = MainDataVariables.arrCCPCase2
-        Dim r = Function(v As Single) CStr(Math.Round(Val(Shown(v)), 1, MidpointRounding.AwayFromZero))
+        ' Zones 3e, 3r and 3" take 1.15 times the roof pressure, rounded like the others.
+        Dim f = Function(v As Single) Shown(1.15F * v)
+        ' Width-B table, Load Case 2: zones 2n, 3e, 3r, 2", 3", 4 and 5.
+        Holds(text, "Load Case 2 " & String.Join(" ", Shown(c2(2)), f(c2(4)), f(c2(5)), Shown(c2(7)), f(c2(8)), Shown(c2(9)), Shown(c2(10))))
         ' Length-L table: zones 2e, 3e, 4 and 5 for both load cases.
-        Holds(text, "Load Case 1 " & r(c1(1)) & " " & CStr(1.15 * Val(r(c1(4)))) & " " & r(c1(9)) & " " & r(c1(10)))
-        Holds(text, "Load Case 2 " & r(c2(1)) & " " & CStr(1.15 * Val(r(c2(4)))) & " " & r(c2(9)) & " " & r(c2(10)))
+        Holds(text, "Load Case 1 " & String.Join(" ", Shown(c1(1)), f(c1(4)), Shown(c1(9)), Shown(c1(10))))
+        Holds(text, "Load Case 2 " & String.Join(" ", Shown(c2(1)), f(c2(4)), Shown(c2(9)), Shown(c2(10))))
     End Sub
 
 End Class
