@@ -549,7 +549,7 @@ Partial Class Overhang_Gable_CC
         Me.tableOverhang_CC.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.tableOverhang_CC.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.tableOverhang_CC.Controls.Add(Me.lbl_CC_pr_W2_Z3r, 3, 9)
-        Me.tableOverhang_CC.Controls.Add(Me.LongZ3rPos, 0, 9)
+        Me.tableOverhang_CC.Controls.Add(Me.LongZ3rPos, 2, 9)
         Me.tableOverhang_CC.Controls.Add(Me.lbl_CC_pr_W1_Z3r, 3, 4)
         Me.tableOverhang_CC.Controls.Add(Me.LongZ3rNeg, 2, 4)
         Me.tableOverhang_CC.Controls.Add(Me.Label33, 1, 0)

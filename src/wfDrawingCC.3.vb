@@ -280,6 +280,8 @@ Partial Public Class wfDrawingCC
             g.DrawString(a, f, brush, aDim9pr1.X * xscale + aha * Math.Cos(angle) / 2, aDim9pr1.Y * yscale + aha * Math.Sin(angle) / 2 - a1Dim.Height / 2 * Math.Sin(angle))
 
         End If
+        f.Dispose()
+        brush.Dispose()
 
     End Sub
 

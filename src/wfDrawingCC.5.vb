@@ -130,7 +130,9 @@ Partial Public Class wfDrawingCC
         Call DrawCCWallAreas()
         Call DrawCCRoofAreas()
         Call DrawCCWallAreaDimensions()
-        Call PcBxCCDrawingDetails_Paint(New Object, New System.Windows.Forms.PaintEventArgs(PcBxCCDrawingDetails.CreateGraphics, PcBxCCDrawingDetails.Bounds))
+        Using drawingGraphics As Graphics = PcBxCCDrawingDetails.CreateGraphics
+            Call PcBxCCDrawingDetails_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, PcBxCCDrawingDetails.Bounds))
+        End Using
     End Sub
 
     Public Sub CCDrawing_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles CCDrawing.Paint
@@ -145,20 +147,23 @@ Partial Public Class wfDrawingCC
         Try
             ' A zero width or height (e.g. a minimised form) makes the Bitmap constructor throw.
             ' The handler then returns after the on-screen pass, and savecc keeps its previous
-            ' image.
+            ' image, which is released only once the new one exists.
+            Dim previousImage As Bitmap = savecc
             savecc = New Bitmap(CCDrawing.Width, CCDrawing.Height)
+            If previousImage IsNot Nothing Then previousImage.Dispose()
         Catch ex As Exception
             Exit Sub
         End Try
         ' Second pass redraws everything into savecc. PlotCC ends by pointing g at the details
-        ' box, so the project text goes there rather than into the bitmap. The Dispose below then
-        ' releases that details-box Graphics.
-        g = Graphics.FromImage(savecc)
+        ' box, so the project text goes there rather than into the bitmap. The Dispose below
+        ' releases the bitmap's own Graphics, which g no longer points at.
+        Dim bitmapGraphics As Graphics = Graphics.FromImage(savecc)
+        g = bitmapGraphics
         g.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.Bicubic
         g.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighQuality
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         Call PlotCC()
-        g.Dispose()
+        bitmapGraphics.Dispose()
 
         Dim desiredWidth As Integer = 600
         ' Crop height that keeps the control's proportions at a 600 px width. Example: an 800 x
@@ -173,17 +178,23 @@ Partial Public Class wfDrawingCC
             g.DrawImage(savecc, New Rectangle(0, 0, croppedArea.Width, croppedArea.Height), croppedArea, GraphicsUnit.Pixel)
         End Using
 
+        ' The full-size bitmap is released once its crop is taken.
+        savecc.Dispose()
         savecc = destBitmap
 
     End Sub
 
     Private Sub nubCC_ValueChanged(sender As Object, e As EventArgs)
-        CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(CCDrawing.CreateGraphics, CCDrawing.Bounds))
+        Using drawingGraphics As Graphics = CCDrawing.CreateGraphics
+            CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, CCDrawing.Bounds))
+        End Using
     End Sub
 
     Public Sub CCDrawing_SizeChanged(sender As Object, e As EventArgs) Handles CCDrawing.SizeChanged
 
-        CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(CCDrawing.CreateGraphics, CCDrawing.Bounds))
+        Using drawingGraphics As Graphics = CCDrawing.CreateGraphics
+            CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, CCDrawing.Bounds))
+        End Using
     End Sub
 
     Private Sub DrawCC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -194,7 +205,9 @@ Partial Public Class wfDrawingCC
         Me.ControlBox = False
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.Dock = DockStyle.Fill
-        CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(CCDrawing.CreateGraphics, CCDrawing.Bounds))
+        Using drawingGraphics As Graphics = CCDrawing.CreateGraphics
+            CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, CCDrawing.Bounds))
+        End Using
 
         wfMain.pnlCCImage.Controls.Add(Me)
 
@@ -220,7 +233,9 @@ Partial Public Class wfDrawingCC
         ' Stores the new size in the shared PcBxHeight and PcBxWidth before repainting.
         PcBxHeight = Me.Height
         PcBxWidth = Me.Width
-        CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(CCDrawing.CreateGraphics, CCDrawing.Bounds))
+        Using drawingGraphics As Graphics = CCDrawing.CreateGraphics
+            CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, CCDrawing.Bounds))
+        End Using
 
     End Sub
 
@@ -240,7 +255,9 @@ Partial Public Class wfDrawingCC
             OvalBtnCase.BackColor = Color.White
             LblCaseType.BackColor = Color.White
         End If
-        CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(CCDrawing.CreateGraphics, CCDrawing.Bounds))
+        Using drawingGraphics As Graphics = CCDrawing.CreateGraphics
+            CCDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, CCDrawing.Bounds))
+        End Using
     End Sub
 
     Private Sub LblCaseType_Click(sender As Object, e As EventArgs) Handles LblCaseType.Click

@@ -611,7 +611,9 @@ Public Class wfDrawingStructure
     ''' </summary>
     Public Sub Maindrawing_SizeChanged(sender As Object, e As EventArgs) Handles Maindrawing.SizeChanged
         ' When the picturebox object is resized, replot and re-display the contents
-        Maindrawing_Paint(New Object, New PaintEventArgs(Maindrawing.CreateGraphics(), Maindrawing.Bounds))
+        Using drawingGraphics As Graphics = Maindrawing.CreateGraphics
+            Maindrawing_Paint(New Object, New PaintEventArgs(drawingGraphics, Maindrawing.Bounds))
+        End Using
     End Sub
 
     Private Sub pnlBuildingImage_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
@@ -622,7 +624,9 @@ Public Class wfDrawingStructure
         PcBxWidth = Me.Width
 
         ' When the panel contents is resized, replot and re-display the contents
-        Maindrawing_Paint(New Object, New PaintEventArgs(Maindrawing.CreateGraphics(), Maindrawing.Bounds))
+        Using drawingGraphics As Graphics = Maindrawing.CreateGraphics
+            Maindrawing_Paint(New Object, New PaintEventArgs(drawingGraphics, Maindrawing.Bounds))
+        End Using
     End Sub
 
     ''' <summary>

@@ -29,5 +29,11 @@ Public Class wfKztMapPicture
 
     End Sub
 
+    ''' <summary>
+    ''' The image holds its file open until it is disposed; the form is loaded again at each show.
+    ''' </summary>
+    Private Sub wfKztMapPicture_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Me.PcBxKztImage.Image.Dispose()
+    End Sub
 
 End Class
