@@ -29,6 +29,10 @@ Public Class DrawingTests
         ' As the report joins them: paint through CreateGraphics, then take the saved pictures.
         cc.CCDrawing_Paint(Nothing, New PaintEventArgs(cc.CCDrawing.CreateGraphics(), cc.CCDrawing.Bounds))
         Assert.Equal(New Size(600, CInt(600.0 * cc.CCDrawing.Height / cc.CCDrawing.Width)), cc.savecc.Size)
+        ' The next paint releases the picture it replaces.
+        Dim earlier = cc.savecc
+        cc.CCDrawing_Paint(Nothing, New PaintEventArgs(cc.CCDrawing.CreateGraphics(), cc.CCDrawing.Bounds))
+        Assert.ThrowsAny(Of ArgumentException)(Function() earlier.Width)
         mwfrs.MWFRSDrawing_Paint(Nothing, New PaintEventArgs(mwfrs.MWFRSDrawing.CreateGraphics(), mwfrs.MWFRSDrawing.Bounds))
         Assert.Equal(mwfrs.MWFRSDrawing.Height, mwfrs.savemwfrs.Height)
         For Each view In {1, 2}
