@@ -32,6 +32,9 @@ Partial Public Class wfDrawingCC
             g.DrawString("4", N_Fnt, N_SbrIn, lgndA4N1.X, lgndA4N1.Y)
             g.DrawString("5", N_Fnt, N_SbrIn, lgndA5N1.X, lgndA5N1.Y)
         Next
+        N_Fnt.Dispose()
+        N_Sbrush.Dispose()
+        N_SbrIn.Dispose()
 
     End Sub
 
@@ -118,6 +121,8 @@ Partial Public Class wfDrawingCC
         ' combined.
         g.DrawString(VelString, N_Fnt, N_Sbrush, 10, SizF1.Height)
         g.DrawString(ExpCatString, N_Fnt, N_Sbrush, 10, SizF2.Height + SizF1.Height)
+        N_Fnt.Dispose()
+        N_Sbrush.Dispose()
 
     End Sub
 
@@ -265,7 +270,8 @@ Partial Public Class wfDrawingCC
     End Sub
 
     Private Sub OvalBtnCase_MouseHover(sender As Object, e As EventArgs) Handles OvalBtnCase.MouseHover
-        Dim toolTipdata As New ToolTip()
+        ' One tooltip per form, released with the form's components; each hover only sets it again.
+        Static toolTipdata As New ToolTip(Me.components)
         toolTipdata.ToolTipTitle = "Load Case"
         toolTipdata.UseFading = True
         toolTipdata.UseAnimation = True

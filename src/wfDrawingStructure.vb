@@ -70,6 +70,8 @@ Public Class wfDrawingStructure
         g.DrawString(Lstring, f, drawBrush, Lx, Ly)
         g.DrawString(Bstring, f, drawBrush, Bx, By)
         g.DrawString(hstring, f, drawBrush, hx, hy)
+        f.Dispose()
+        drawBrush.Dispose()
     End Sub
 
     ' Returns all elements for displaying the dimensions (including ones without dimension text)
@@ -583,6 +585,8 @@ Public Class wfDrawingStructure
         ' and 30. CStr(V) is joined without a space, so 110 gives "Velocity = 110mph".
         g.DrawString(SecondRecord, FirstFont, drawBrush, 10, FirstSize.Height)
         g.DrawString(ThirdRecord, FirstFont, drawBrush, 10, SecondSize.Height + FirstSize.Height)
+        FirstFont.Dispose()
+        drawBrush.Dispose()
     End Sub
 
     ''' <summary>
