@@ -34,7 +34,8 @@ Public Module FiguresDrawingVariables
     Public DashedDimensionLine As New Pen(Color.Black, 1)
     Public LegendLine As New Pen(Color.Black, 1)
     Public redline As New Pen(Color.Red, 1)
-    Public BrushColor As Brush = Brushes.White
+    ' The zone colour setters dispose the brush they replace, so this one is not a system brush.
+    Public BrushColor As Brush = New SolidBrush(Color.White)
 
     ' Zone colours, one per zone in every drawing, table and dialog.
     Public Color416 As Color = Color.FromArgb(255, 99, 71)

@@ -24,6 +24,7 @@ Partial Public Class wfDrawingCC
             Case "4" : c = Color416
             Case Else : c = Color516
         End Select
+        BrushColor.Dispose()
         BrushColor = New SolidBrush(c)
     End Sub
 

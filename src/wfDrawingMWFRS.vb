@@ -62,6 +62,7 @@ Public Class wfDrawingMWFRS
 
     ''' <summary>Sets BrushColor to the fill of MWFRS roof zone Zn.</summary>
     Public Sub DefineMWFRSAreaColors(Zn As Integer)
+        BrushColor.Dispose()
         BrushColor = New SolidBrush({Color3e, Color3r, Color416, Color516, Color2}(Zn - 1))
     End Sub
 
@@ -102,6 +103,7 @@ Public Class wfDrawingMWFRS
         g.ResetTransform()
         g.DrawString(If(direction = 1, "Wind along L", "Wind along B"), f, Brushes.Black, 124, 94)
         g.Dispose()
+        f.Dispose()
         Dim view As Bitmap = full.Clone(New Rectangle(120, 90, width, height), full.PixelFormat)
         full.Dispose()
         Return view

@@ -679,6 +679,8 @@ Public Class wfDrawingStructure
         g.DrawString(varHeight, varFont, drawBrush, 10, 0)
         g.DrawString(varWidth, varFont, drawBrush, 10, xSize.Height)
         g.DrawString(varD, varFont, drawBrush, 10, xSize.Height + xSize.Height)
+        varFont.Dispose()
+        drawBrush.Dispose()
     End Sub
 
 
