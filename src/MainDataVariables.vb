@@ -5,7 +5,7 @@
 Public Module MainDataVariables
     ' Inputs (ReadInput.ReadAll); h is the mean roof height from CalculateMeanRoofHeight.
     Public Code, ExpCat, RFType, KztShape, KztDirection As String
-    Public ProjectTitle, Preparedy, Company, Phone, Email As String
+    Public ProjectTitle, PreparedBy, Company, Phone, Email As String
     Public V, he, h, B, L, RFAngle, SlopeSideWidth, Parapetheight, EWA As Single
     Public KztH, Kztx, KztLh As Single
     Public StoryNumber As Integer

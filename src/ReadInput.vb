@@ -36,7 +36,7 @@ Public Module ReadInput
 
     Sub ReadProjectInformation()
         ProjectTitle = wfMain.TxtBxProjectTitle.Text
-        Preparedy = wfMain.TxtBxPreparedBy.Text
+        PreparedBy = wfMain.TxtBxPreparedBy.Text
         Company = wfMain.TxtBxCompany.Text
         Phone = wfMain.TxtBxPhone.Text
         Email = wfMain.TxtBxEmail.Text

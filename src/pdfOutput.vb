@@ -43,7 +43,7 @@ Public Module pdfOutput
         Dim right As PdfSharp.Drawing.XStringFormat = PdfSharp.Drawing.XStringFormats.TopRight
         gfx.DrawString(Title & " " & PrVersion & " - Wind Loads (" & MainDataVariables.Code & ")", fb, br, New PdfSharp.Drawing.XRect(headerleft, headertop, w, 12), left)
         gfx.DrawString("Project: " & MainDataVariables.ProjectTitle, fb, br, New PdfSharp.Drawing.XRect(headerleft, headertop, w, 12), right)
-        gfx.DrawString("Prepared by: " & MainDataVariables.Preparedy, f, br, New PdfSharp.Drawing.XRect(headerleft, headertop + 14, w, 11), left)
+        gfx.DrawString("Prepared by: " & MainDataVariables.PreparedBy, f, br, New PdfSharp.Drawing.XRect(headerleft, headertop + 14, w, 11), left)
         gfx.DrawString("Company: " & MainDataVariables.Company, f, br, New PdfSharp.Drawing.XRect(headerleft, headertop + 14, w, 11), right)
         gfx.DrawString("Phone: " & MainDataVariables.Phone, f, br, New PdfSharp.Drawing.XRect(headerleft, headertop + 26, w, 11), left)
         gfx.DrawString("Email: " & MainDataVariables.Email, f, br, New PdfSharp.Drawing.XRect(headerleft, headertop + 26, w, 11), right)
