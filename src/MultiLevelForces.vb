@@ -18,7 +18,7 @@ Public Module MultiLevelForces
     ''' wfMain.ChckBxIncludeInternalPr checked it is added to the windward pressure, as the "+/-"
     ''' internal pressure beside the table says.
     ''' </summary>
-    Public Sub CalculateMultiLevelForces2()
+    Public Sub CalculateMultiLevelForces()
         ' Heights never set in wfMultilevel get its default: equal stories, the remainder on top;
         ' the report prints the story heights.
         If totallevelheights Is Nothing OrElse totallevelheights.Length <> StoryNumber + 1 Then

@@ -23,7 +23,7 @@ Public Class wfMultilevelResults
         Me.MinimumSize = New Size(Me.Width, Me.Height)
         Me.MaximumSize = New Size(Me.Width, Me.Height)
 
-        CalculateMultiLevelForces2()
+        CalculateMultiLevelForces()
         writeResultstolabels()
         writeResultstotable()
 
@@ -96,7 +96,7 @@ Public Class wfMultilevelResults
         Else
             wfMain.ChckBxIncludeInternalPr.Checked = False
         End If
-        CalculateMultiLevelForces2()
+        CalculateMultiLevelForces()
         writeResultstolabels()
         writeResultstotable()
     End Sub
