@@ -1,4 +1,3 @@
-Imports System.Math
 Imports System.Data.OleDb
 ''' <summary>
 ''' Each lookup opens its own connection to the database file named by MainDataVariables.Code plus
@@ -30,11 +29,11 @@ Public Module ExtractData
         Dim E2 As Single
         ' Column names are built from the velocity text. For example, Velocity 115 gives "115-1"
         ' through "115-5". Each named column must exist in the table, or the reader lookup throws.
-        Dim CaseXAreaSelect As String = CStr(Velocity & "-1")
-        Dim CaseYAreaSelect As String = CStr(Velocity & "-2")
-        Dim CaseY2AreaSelect As String = CStr(Velocity & "-3")
-        Dim CaseY3AreaSelect As String = CStr(Velocity & "-4")
-        Dim CaseY4AreaSelect As String = CStr(Velocity & "-5")
+        Dim CaseZone1AreaSelect As String = Velocity & "-1"
+        Dim CaseZone2AreaSelect As String = Velocity & "-2"
+        Dim CaseZone3AreaSelect As String = Velocity & "-3"
+        Dim CaseZone4AreaSelect As String = Velocity & "-4"
+        Dim CaseZone5AreaSelect As String = Velocity & "-5"
 
         Dim cn As OleDbConnection = New OleDbConnection
         Dim cmd As OleDbCommand
@@ -59,17 +58,17 @@ Public Module ExtractData
             ' second set.
             Cases = Val(rs("Cases").ToString)
             If Cases = 1 Then
-                A1 = DataChecker.NAtoNulNum(rs(CaseXAreaSelect).ToString)
-                B1 = DataChecker.NAtoNulNum(rs(CaseYAreaSelect).ToString)
-                C1 = DataChecker.NAtoNulNum(rs(CaseY2AreaSelect).ToString)
-                D1 = DataChecker.NAtoNulNum(rs(CaseY3AreaSelect).ToString)
-                E1 = DataChecker.NAtoNulNum(rs(CaseY4AreaSelect).ToString)
+                A1 = DataChecker.NAtoNulNum(rs(CaseZone1AreaSelect).ToString)
+                B1 = DataChecker.NAtoNulNum(rs(CaseZone2AreaSelect).ToString)
+                C1 = DataChecker.NAtoNulNum(rs(CaseZone3AreaSelect).ToString)
+                D1 = DataChecker.NAtoNulNum(rs(CaseZone4AreaSelect).ToString)
+                E1 = DataChecker.NAtoNulNum(rs(CaseZone5AreaSelect).ToString)
             Else
-                A2 = DataChecker.NAtoNulNum(rs(CaseXAreaSelect).ToString)
-                B2 = DataChecker.NAtoNulNum(rs(CaseYAreaSelect).ToString)
-                C2 = DataChecker.NAtoNulNum(rs(CaseY2AreaSelect).ToString)
-                D2 = DataChecker.NAtoNulNum(rs(CaseY3AreaSelect).ToString)
-                E2 = DataChecker.NAtoNulNum(rs(CaseY4AreaSelect).ToString)
+                A2 = DataChecker.NAtoNulNum(rs(CaseZone1AreaSelect).ToString)
+                B2 = DataChecker.NAtoNulNum(rs(CaseZone2AreaSelect).ToString)
+                C2 = DataChecker.NAtoNulNum(rs(CaseZone3AreaSelect).ToString)
+                D2 = DataChecker.NAtoNulNum(rs(CaseZone4AreaSelect).ToString)
+                E2 = DataChecker.NAtoNulNum(rs(CaseZone5AreaSelect).ToString)
             End If
         End While
         cn.Close()
@@ -89,9 +88,9 @@ Public Module ExtractData
         Dim B2 As Single
         Dim C1 As Single
         Dim C2 As Single
-        Dim CaseHalfAreaSelect As String = CStr(Velocity & "-half")
-        Dim CaseXAreaSelect As String = CStr(Velocity & "-1")
-        Dim CaseYAreaSelect As String = CStr(Velocity & "-2")
+        Dim CaseHalfAreaSelect As String = Velocity & "-half"
+        Dim CaseOneAreaSelect As String = Velocity & "-1"
+        Dim CaseTwoAreaSelect As String = Velocity & "-2"
         Dim cn As OleDbConnection = New OleDbConnection
         Dim cmd As OleDbCommand
         Dim rs As OleDbDataReader
@@ -113,12 +112,12 @@ Public Module ExtractData
                 ' Val is used here instead of NAtoNulNum, so a non-numeric cell such as "NA"
                 ' becomes 0.
                 A1 = Val(rs(CaseHalfAreaSelect).ToString)
-                B1 = Val(rs(CaseXAreaSelect).ToString)
-                C1 = Val(rs(CaseYAreaSelect).ToString)
+                B1 = Val(rs(CaseOneAreaSelect).ToString)
+                C1 = Val(rs(CaseTwoAreaSelect).ToString)
             Else
                 A2 = Val(rs(CaseHalfAreaSelect).ToString)
-                B2 = Val(rs(CaseXAreaSelect).ToString)
-                C2 = Val(rs(CaseYAreaSelect).ToString)
+                B2 = Val(rs(CaseOneAreaSelect).ToString)
+                C2 = Val(rs(CaseTwoAreaSelect).ToString)
             End If
         End While
         cn.Close()
@@ -143,11 +142,11 @@ Public Module ExtractData
         Dim G3part2 As Single
         Dim H1 As Single
         Dim H2 As Single
-        Dim CaseZone1AreaSelect As String = CStr(Velocity & "-1")
-        Dim CaseZone2AreaSelect As String = CStr(Velocity & "-2")
-        Dim CaseZone3AreaSelect As String = CStr(Velocity & "-3")
-        Dim CaseZone4AreaSelect As String = CStr(Velocity & "-4")
-        Dim CaseZone5AreaSelect As String = CStr(Velocity & "-5")
+        Dim CaseZone1AreaSelect As String = Velocity & "-1"
+        Dim CaseZone2AreaSelect As String = Velocity & "-2"
+        Dim CaseZone3AreaSelect As String = Velocity & "-3"
+        Dim CaseZone4AreaSelect As String = Velocity & "-4"
+        Dim CaseZone5AreaSelect As String = Velocity & "-5"
         Dim cn As OleDbConnection = New OleDbConnection
         Dim cmd As OleDbCommand
         Dim rs As OleDbDataReader
@@ -204,7 +203,7 @@ Public Module ExtractData
         Dim Pwd As String = "Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
         cn.ConnectionString = Provider & DbName & Pwd
         cn.Open()
-        'Now get the Muy muyh and K1 values
+        'Now get the K1, row and mu values
         sql = "SELECT * FROM Kzt WHERE HillShape = ?"
         cmd = New OleDbCommand(sql, cn)
         cmd.Parameters.AddWithValue("@HillShape", If(MainDataVariables.KztShape, ""))
@@ -214,10 +213,8 @@ Public Module ExtractData
             row = Val(rs("row").ToString)
             mu = Val(rs(MuCase).ToString)
         End While
-        Dim Kzt(2) As Single
-        Kzt = {k1, row, mu}
         cn.Close()
-        Return Kzt
+        Return {k1, row, mu}
     End Function
 
 
@@ -265,11 +262,11 @@ Public Module ExtractData
         Dim E2 As String
         ' These are passed as strings, so the reader looks up columns named "1" to "5" by name
         ' rather than by ordinal position.
-        Dim CaseCenterAreaSelect As String = CStr(1)
-        Dim CaseEndZoneAreaSelect As String = CStr(2)
-        Dim CaseEndCornerAreaSelect As String = CStr(3)
-        Dim CaseBackCornerAreaSelect As String = CStr(4)
-        Dim CaseBackZoneAreaSelect As String = CStr(5)
+        Dim CaseCenterAreaSelect As String = "1"
+        Dim CaseEndZoneAreaSelect As String = "2"
+        Dim CaseEndCornerAreaSelect As String = "3"
+        Dim CaseBackCornerAreaSelect As String = "4"
+        Dim CaseBackZoneAreaSelect As String = "5"
 
         Dim cn As OleDbConnection = New OleDbConnection
         Dim cmd As OleDbCommand
@@ -347,11 +344,11 @@ Public Module ExtractData
         Dim G3part2 As Single
         Dim H1 As Single
         Dim H2 As Single
-        Dim CaseZone1AreaSelect As String = CStr(Velocity & "-1")
-        Dim CaseZone2AreaSelect As String = CStr(Velocity & "-2")
-        Dim CaseZone3AreaSelect As String = CStr(Velocity & "-3")
-        Dim CaseZone4AreaSelect As String = CStr(Velocity & "-4")
-        Dim CaseZone5AreaSelect As String = CStr(Velocity & "-5")
+        Dim CaseZone1AreaSelect As String = Velocity & "-1"
+        Dim CaseZone2AreaSelect As String = Velocity & "-2"
+        Dim CaseZone3AreaSelect As String = Velocity & "-3"
+        Dim CaseZone4AreaSelect As String = Velocity & "-4"
+        Dim CaseZone5AreaSelect As String = Velocity & "-5"
 
         Dim cn As OleDbConnection = New OleDbConnection
         Dim cmd As OleDbCommand
