@@ -91,7 +91,6 @@ Public Module DataChecker
     Public Function FindValueLimits(BoundingArray() As Single, Variable As Single) As Single()
         Dim VariableLower As Single, VariableUpper As Single, VariableExists As Integer
         Dim BoundaryUpperLimit As Integer = BoundingArray.Length - 1
-        Dim VariableData() As Single
         ' A value equal to either end is an exact hit, so lower and upper both equal the value.
         If Variable = BoundingArray(0) Or Variable = BoundingArray(BoundaryUpperLimit) Then
             VariableLower = Variable
@@ -127,8 +126,7 @@ Public Module DataChecker
                 VariableExists = 1
             Next
         End If
-        VariableData = {VariableExists, Variable, VariableLower, VariableUpper}
-        Return VariableData
+        Return {VariableExists, Variable, VariableLower, VariableUpper}
     End Function
     Public Sub CheckFlatRoofCondition()
         ' Comparisons bind tighter than Not, so this reads (not Flat) And (angle <= 7). Val
@@ -202,7 +200,6 @@ Public Module DataChecker
         EnableCalculateButton()
     End Sub
     Public Function ThereIsInputError() As Boolean
-        Dim inputerrorsum As Integer
         Dim inputerrors() As Integer = {
             MainDataVariables.InputErrorV,
             MainDataVariables.InputErrorh,
@@ -221,8 +218,7 @@ Public Module DataChecker
         }
         ' Any flag of 1 makes the sum positive. This works because the flags shown here are only
         ' ever set to 0 or 1.
-        inputerrorsum = inputerrors.Sum
-        If inputerrorsum > 0 Then
+        If inputerrors.Sum > 0 Then
             Return True
         Else
             Return False
