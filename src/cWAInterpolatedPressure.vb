@@ -273,7 +273,7 @@ Public Class cWAInterpolatedPressure
     End Function
 
     ''' <summary>
-    ''' Gets Coefficient & Components Pressures
+    ''' Gets Components & Cladding Pressures
     ''' </summary>
     ''' <returns>2-dimensional array</returns>
     ''' <remarks>Interpolation Techniques</remarks>
@@ -337,10 +337,10 @@ Public Class cWAInterpolatedPressure
     End Function
 
     ''' <summary>
-    ''' Gets Coefficient & Components pressures for
+    ''' Gets Components & Cladding pressures for
     ''' a range less than or equal to 60ft (18m)
     ''' </summary>
-    ''' <returns>2-dimensional array of data containing Coefficient & Components Pressures for range <= 60 ft</returns>
+    ''' <returns>2-dimensional array of data containing Components & Cladding Pressures for range <= 60 ft</returns>
     Public Function GetCCPart4Array() As Single(,)
 
         'Get the spot in the matrix
@@ -410,7 +410,7 @@ Public Class cWAInterpolatedPressure
     End Function
 
     ''' <summary>
-    ''' Gets Coefficient & Components air pressures
+    ''' Gets Components & Cladding air pressures
     ''' </summary>
     ''' <returns>A two-dimensional array of Coefficient Component air pressures</returns>
     Public Function GetCCPart2Array() As Single(,)
@@ -532,7 +532,7 @@ Public Class cWAInterpolatedPressure
     End Function
 
     ''' <summary>
-    ''' Gets Coefficient & Components air pressures for the walls at all tributary areas
+    ''' Gets Components & Cladding air pressures for the walls at all tributary areas
     ''' </summary>
     ''' <returns>A two-dimensional array of Coefficient Component air pressures</returns>
     Public Function GetCCPart2WallArray() As Single(,)
@@ -598,11 +598,10 @@ Public Class cWAInterpolatedPressure
     End Function
 
     ''' <summary>
-    ''' Gets the enclosed regression line constant
+    ''' Gets the exposure adjustment factor (EAF) at the height h
     ''' </summary>
     ''' <returns>A single number</returns>
     Public Function GetEAFValue() As Single
-        'Get the spot in the matrix
         Dim sngEAF As Single
 
         ' Below the lowest height the factor is read at _hLower, not at _h. Small heights
@@ -616,11 +615,11 @@ Public Class cWAInterpolatedPressure
                 Else
                     ' Both bounding factors are read and blended linearly on height. With bounds
                     ' 15 and 20 and h = 17, the weight on the upper value is 0.4.
-                    Dim arSpot1 As Single = ExtractData.ExtractExposureAdjustmentFactor(_hLower)
-                    Dim arSpot2 As Single = ExtractData.ExtractExposureAdjustmentFactor(_hUpper)
+                    Dim eafLower As Single = ExtractData.ExtractExposureAdjustmentFactor(_hLower)
+                    Dim eafUpper As Single = ExtractData.ExtractExposureAdjustmentFactor(_hUpper)
                     ' This returns a single factor, not a matrix, so the scalar helper is used
                     ' instead of the matrix one.
-                    sngEAF = MathHelpers.LinearInterpolate(_hLower, _hUpper, arSpot1, arSpot2, _h)
+                    sngEAF = MathHelpers.LinearInterpolate(_hLower, _hUpper, eafLower, eafUpper, _h)
                 End If
             Case 2 'h is greater than 160
                 MsgBox("Height input is higher than limit value h = 160 ft")
@@ -630,13 +629,10 @@ Public Class cWAInterpolatedPressure
     End Function
 
     ''' <summary>
-    ''' Gets the regression line determinant
+    ''' Gets lambda, the adjustment factor for building height and exposure
     ''' </summary>
     ''' <returns>A single number</returns>
     Public Function GetLambdaValue() As Single
-        'Gets the regression line determinant
-
-        'Get the spot in the matrix
         Dim sngLambda As Single
 
         ' This follows the same height handling as GetEAFValue: clamp below the table, read
@@ -648,11 +644,11 @@ Public Class cWAInterpolatedPressure
                 If _h = _hLower Then
                     sngLambda = ExtractData.ExtractLambda(_h)
                 Else
-                    Dim arSpot1 As Single = ExtractData.ExtractLambda(_hLower)
-                    Dim arSpot2 As Single = ExtractData.ExtractLambda(_hUpper)
+                    Dim lambdaLower As Single = ExtractData.ExtractLambda(_hLower)
+                    Dim lambdaUpper As Single = ExtractData.ExtractLambda(_hUpper)
                     ' This is blended on height alone. Velocity and roof angle do not enter this
                     ' value.
-                    sngLambda = MathHelpers.LinearInterpolate(_hLower, _hUpper, arSpot1, arSpot2, _h)
+                    sngLambda = MathHelpers.LinearInterpolate(_hLower, _hUpper, lambdaLower, lambdaUpper, _h)
                 End If
             Case 2 'h is higher than the highest limit
                 MsgBox("Height input is higher than limit value h = 160 ft")
