@@ -342,9 +342,6 @@ Partial Public Class wfDrawingCC
 
             Dim node7Base As PointF = MirrorNodeAlongl(node9Base, FiguresDrawingVariables.sngLength)
 
-            Dim node9Offset As New PointF(node9Base.X - (1.5 * FiguresDrawingVariables.aha * Math.Sin(FiguresDrawingVariables.angle)), node9Base.Y - (1.5 * FiguresDrawingVariables.aha * Math.Cos(FiguresDrawingVariables.angle)))
-            Dim node8Offset As PointF = MirrorNodeAlongl(node9Offset, FiguresDrawingVariables.sngLength)
-
             ' node39 is where the line through node9 with slope dcoslope crosses the line through
             ' node19 with slope dcoslope2. It comes from solving dcoslope·(x - node9.X) + node9.Y
             ' = dcoslope2·(x - node19.X) + node19.Y for x. If the two slopes are equal the
@@ -769,9 +766,6 @@ asce16:
             Dim node9Base As New PointF(-FiguresDrawingVariables.sngB / 2 * Math.Cos(Math.PI / 2 - FiguresDrawingVariables.angle), -FiguresDrawingVariables.sngB / 2 * Math.Sin(Math.PI / 2 - FiguresDrawingVariables.angle) - FiguresDrawingVariables.hsw)
 
             Dim node7Base As PointF = MirrorNodeAlongl(node9Base, FiguresDrawingVariables.sngLength)
-
-            Dim node9Offset As New PointF(node9Base.X - (1.5 * FiguresDrawingVariables.aha * Math.Sin(FiguresDrawingVariables.angle)), node9Base.Y - (1.5 * FiguresDrawingVariables.aha * Math.Cos(FiguresDrawingVariables.angle)))
-            Dim node8Offset As PointF = MirrorNodeAlongl(node9Offset, FiguresDrawingVariables.sngLength)
 
             ' Same crossing of the node9 and node19 lines. Equal slopes give NaN or an infinity.
             FiguresDrawingVariables.node39.X = (dcoslope * FiguresDrawingVariables.node9.X - dcoslope2 * FiguresDrawingVariables.node19.X + FiguresDrawingVariables.node19.Y - FiguresDrawingVariables.node9.Y) / (dcoslope - dcoslope2)

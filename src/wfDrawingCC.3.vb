@@ -11,15 +11,13 @@ Partial Public Class wfDrawingCC
         ' result is infinite or NaN rather than an error.
         pt.X = (m1 * pt1.X - m2 * pt2.X + pt2.Y - pt1.Y) / (m1 - m2)
         pt.Y = (pt.X - pt1.X) * m1 + pt1.Y
-        Return New PointF(pt.X, pt.Y)
+        Return pt
     End Function
 
     Public Function slope(ByVal pt1 As PointF,
                           ByVal pt2 As PointF)
-        Dim m As Single
         ' A vertical segment (equal X values) divides by zero and gives an infinite or NaN slope.
-        m = (pt1.Y - pt2.Y) / (pt1.X - pt2.X)
-        Return m
+        Return (pt1.Y - pt2.Y) / (pt1.X - pt2.X)
     End Function
 
     Public Function getoffsetpoint(ByVal pt1 As PointF,
@@ -31,9 +29,7 @@ Partial Public Class wfDrawingCC
         endpoint.X = pt1.X + d / Math.Sqrt(1 + m ^ 2)
         endpoint.Y = pt1.Y + m * (d / Math.Sqrt(1 + m ^ 2))
 
-        Dim Slopeupdateafteroffset = slope(endpoint, pt1)
-
-        Return New PointF(endpoint.X, endpoint.Y)
+        Return endpoint
     End Function
 
     'Chapter 5 CC : Simplified method
@@ -173,12 +169,12 @@ Partial Public Class wfDrawingCC
 
     Sub DrawCCWallAreaDimensions()
 
-        Dim area As IEnumerable(Of Element) = GetCCWallAreasDimensions()
+        Dim dimensions As IEnumerable(Of Element) = GetCCWallAreasDimensions()
 
-        For Each Areas As Element In area
+        For Each dimension As Element In dimensions
 
-            sp = New PointF(Areas.Sn.X * xscale, Areas.Sn.Y * yscale)
-            ep = New PointF(Areas.En.X * xscale, Areas.En.Y * yscale)
+            sp = New PointF(dimension.Sn.X * xscale, dimension.Sn.Y * yscale)
+            ep = New PointF(dimension.En.X * xscale, dimension.En.Y * yscale)
 
             g.DrawLine(DimensionLine, sp, ep)
 
@@ -186,39 +182,36 @@ Partial Public Class wfDrawingCC
 
         ' Values are joined with default number formatting, so a product like 0.2 * 7 can print as
         ' 1.4000000000000001.
-        Dim a As String = "a = " & aha
-        Dim a1 As String = "2a = " & 2 * aha
-        Dim a2 As String = "4a = " & 4 * aha
+        Dim aLabel As String = "a = " & aha
+        Dim twoALabel As String = "2a = " & 2 * aha
+        Dim fourALabel As String = "4a = " & 4 * aha
 
         ' Needs an exact match on Code, and it replaces the 2a label with 0.6h.
         If strRoofType = "Flat" And Code = "ASCE 7-16" And h <= 60 Then
-            a1 = "0.6h = " & 0.6 * h
+            twoALabel = "0.6h = " & 0.6 * h
         End If
 
-        Dim a1Dim As New SizeF
-        Dim a2dim As New SizeF
-        Dim a3dim As New SizeF
+        Dim aLabelSize As New SizeF
+        Dim fourALabelSize As New SizeF
 
         ' GraphicsUnit.World makes the font size follow the Graphics transform.
         Dim f As New Font("Microsoft Sans Serif", 12, FontStyle.Regular, GraphicsUnit.World)
         ' The measured sizes offset the labels so that the text sits beside the dimension lines.
-        a1Dim = g.MeasureString(a, f)
-        'use the measurestring function with font f to return the size of the text in a
-        a2dim = g.MeasureString(a1, f)
-        a3dim = g.MeasureString(a2, f)
+        aLabelSize = g.MeasureString(aLabel, f)
+        fourALabelSize = g.MeasureString(fourALabel, f)
 
         Dim brush As SolidBrush = New SolidBrush(Color.Black)
 
         'Draw A Dimensions
 
         'Cs1
-        g.DrawString(a, f, brush, aDim1pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 - a1Dim.Width, aDim1pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - a1Dim.Height / 2 * Math.Sin(angle))
+        g.DrawString(aLabel, f, brush, aDim1pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 - aLabelSize.Width, aDim1pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - aLabelSize.Height / 2 * Math.Sin(angle))
         'Cs3
-        g.DrawString(a, f, brush, aDim3pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 - a1Dim.Width, aDim3pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - a1Dim.Height / 2 * Math.Sin(angle))
+        g.DrawString(aLabel, f, brush, aDim3pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 - aLabelSize.Width, aDim3pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - aLabelSize.Height / 2 * Math.Sin(angle))
         'Cs5
-        g.DrawString(a, f, brush, aDim5pr1.X * xscale + aha * Math.Cos(angle) / 2, aDim5pr1.Y * yscale + aha * Math.Sin(angle) / 2 - a1Dim.Height / 2 * Math.Sin(angle))
+        g.DrawString(aLabel, f, brush, aDim5pr1.X * xscale + aha * Math.Cos(angle) / 2, aDim5pr1.Y * yscale + aha * Math.Sin(angle) / 2 - aLabelSize.Height / 2 * Math.Sin(angle))
         'Cs7
-        g.DrawString(a, f, brush, aDim7pr1.X * xscale + aha * Math.Cos(angle) / 2, aDim7pr1.Y * yscale + aha * Math.Sin(angle) / 2 - a1Dim.Height / 2 * Math.Sin(angle))
+        g.DrawString(aLabel, f, brush, aDim7pr1.X * xscale + aha * Math.Cos(angle) / 2, aDim7pr1.Y * yscale + aha * Math.Sin(angle) / 2 - aLabelSize.Height / 2 * Math.Sin(angle))
 
         ' Only flat and monoslope roofs get 2a labels, and only monoslope roofs get 4a labels.
         If strRoofType = "Flat" Then
@@ -226,16 +219,16 @@ Partial Public Class wfDrawingCC
             'Draw 2a dimensions
 
             'Cs1
-            g.DrawString(a1, f, brush, aDim9pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim9pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - a1Dim.Height)
+            g.DrawString(twoALabel, f, brush, aDim9pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim9pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - aLabelSize.Height)
             'Cs3
-            g.DrawString(a1, f, brush, aDim11pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim11pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - a1Dim.Height)
+            g.DrawString(twoALabel, f, brush, aDim11pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim11pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - aLabelSize.Height)
 
             ' The 0.2h label appears only for a flat roof under ASCE 7-16 with h up to 60.
             If Code = "ASCE 7-16" And h <= 60 Then
                 'Draw 0.2h dimensions
 
                 'Cs5
-                g.DrawString("0.2h = " & 0.2 * h, f, brush, aDim13pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim13pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - a1Dim.Height)
+                g.DrawString("0.2h = " & 0.2 * h, f, brush, aDim13pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim13pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - aLabelSize.Height)
 
             End If
 
@@ -243,41 +236,41 @@ Partial Public Class wfDrawingCC
             'Draw 2a dimensions
 
             'Cs1
-            g.DrawString(a1, f, brush, aDim9pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim9pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - a1Dim.Height)
+            g.DrawString(twoALabel, f, brush, aDim9pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim9pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - aLabelSize.Height)
             'Cs3
-            g.DrawString(a1, f, brush, aDim11pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim11pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - a1Dim.Height)
+            g.DrawString(twoALabel, f, brush, aDim11pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) + aha, aDim11pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) - aLabelSize.Height)
 
             'Draw 4a dimensions
             'Cs5
-            g.DrawString(a2, f, brush, aDim13pr1.X * xscale + 2 * aha * Math.Cos(angle) - a3dim.Width, aDim13pr1.Y * yscale - 2 * aha * Math.Sin(angle) - a3dim.Height - aha)
+            g.DrawString(fourALabel, f, brush, aDim13pr1.X * xscale + 2 * aha * Math.Cos(angle) - fourALabelSize.Width, aDim13pr1.Y * yscale - 2 * aha * Math.Sin(angle) - fourALabelSize.Height - aha)
             'Cs7
-            g.DrawString(a2, f, brush, aDim15pr1.X * xscale + 2 * aha * Math.Cos(angle) - a3dim.Width, aDim15pr1.Y * yscale - 2 * aha * Math.Sin(angle) - a3dim.Height - aha)
+            g.DrawString(fourALabel, f, brush, aDim15pr1.X * xscale + 2 * aha * Math.Cos(angle) - fourALabelSize.Width, aDim15pr1.Y * yscale - 2 * aha * Math.Sin(angle) - fourALabelSize.Height - aha)
 
         ElseIf strRoofType = "Gable" Then
 
             'Draw a dmensions
             'Cs9
-            g.DrawString(a, f, brush, aDim9pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim9pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - a1Dim.Height)
+            g.DrawString(aLabel, f, brush, aDim9pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim9pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - aLabelSize.Height)
             'Cs10
-            g.DrawString(a, f, brush, aDim10pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim10pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - a1Dim.Height)
+            g.DrawString(aLabel, f, brush, aDim10pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim10pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - aLabelSize.Height)
 
         ElseIf strRoofType = "Mansard" Then
 
             'Draw a dmensions
             'Cs9
-            g.DrawString(a, f, brush, aDim9pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim9pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - a1Dim.Height)
+            g.DrawString(aLabel, f, brush, aDim9pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim9pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - aLabelSize.Height)
             'Cs10
-            g.DrawString(a, f, brush, aDim10pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim10pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - a1Dim.Height)
+            g.DrawString(aLabel, f, brush, aDim10pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim10pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - aLabelSize.Height)
             'Cs12
-            g.DrawString(a, f, brush, aDim12pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim12pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - a1Dim.Height)
+            g.DrawString(aLabel, f, brush, aDim12pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim12pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - aLabelSize.Height)
             'Cs13
-            g.DrawString(a, f, brush, aDim13pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim13pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - a1Dim.Height)
+            g.DrawString(aLabel, f, brush, aDim13pr1.X * xscale - aha * Math.Cos(Math.PI / 2 - angle) / 2 + aha, aDim13pr1.Y * yscale - aha * Math.Sin(Math.PI / 2 - angle) / 2 - aLabelSize.Height)
 
         ElseIf strRoofType = "Hip" Then
 
             'Draw a dmensions
             'Cs9
-            g.DrawString(a, f, brush, aDim9pr1.X * xscale + aha * Math.Cos(angle) / 2, aDim9pr1.Y * yscale + aha * Math.Sin(angle) / 2 - a1Dim.Height / 2 * Math.Sin(angle))
+            g.DrawString(aLabel, f, brush, aDim9pr1.X * xscale + aha * Math.Cos(angle) / 2, aDim9pr1.Y * yscale + aha * Math.Sin(angle) / 2 - aLabelSize.Height / 2 * Math.Sin(angle))
 
         End If
         f.Dispose()
