@@ -6,21 +6,14 @@ Partial Public Class wfDrawingCC
     Public Sub DrawCCLegend()
         DefineCCDataArrays()
         Dim T As String = "Component & Cladding Wind Pressure, (psf)"
-        Dim Sizf As New SizeF
         Dim LgndCC = GetCCLegend()
         Dim N_Fnt As New Font("Calibri", 9, FontStyle.Regular)
         Dim N_Sbrush As New SolidBrush(Color.Black)
         Dim N_SbrIn As New SolidBrush(Color.White)
 
-        Sizf = g.MeasureString(T, N_Fnt)
-
         g.DrawString(T, N_Fnt, N_Sbrush, 0, 0)
         For Each lgndN As ZoneArea In LgndCC
-            Dim v1 = New PointF(lgndN.n1.X, lgndN.n1.Y)
-            Dim v2 = New PointF(lgndN.n2.X, lgndN.n2.Y)
-            Dim v3 = New PointF(lgndN.n3.X, lgndN.n3.Y)
-            Dim v4 = New PointF(lgndN.n4.X, lgndN.n4.Y)
-            Dim points As PointF() = {v1, v2, v3, v4}
+            Dim points As PointF() = {lgndN.n1, lgndN.n2, lgndN.n3, lgndN.n4}
             g.DrawPolygon(LegendLine, points)
             DefineCCAreaColors(lgndN.Zn)
             g.FillPolygon(BrushColor, points)
@@ -53,7 +46,7 @@ Partial Public Class wfDrawingCC
     End Function
 
     Sub DefineCCLegendNodes()
-        ' Swatches are 20 x 20. Each starts 35 px (ey + lb0) right of the previous one, leaving 15
+        ' Swatches are 20 x 20. Each starts 35 px (ex + lb0) right of the previous one, leaving 15
         ' px gaps: x = 7.5, 42.5, 77.5, 112.5, 147.5 and y 22.5..42.5, below the title drawn at y
         ' 0.
         Dim ey As Single = 20
@@ -70,7 +63,7 @@ Partial Public Class wfDrawingCC
         lgndA1N4.Y = lgndA1N3.Y
 
         lgndA2N1.Y = lgndA1N1.Y
-        lgndA2N1.X = lgndA1N1.X + ey + lb0
+        lgndA2N1.X = lgndA1N1.X + ex + lb0
         lgndA2N2.X = lgndA2N1.X + ex
         lgndA2N2.Y = lgndA2N1.Y
         lgndA2N3.X = lgndA2N1.X
@@ -79,7 +72,7 @@ Partial Public Class wfDrawingCC
         lgndA2N4.Y = lgndA2N3.Y
 
         lgndA3N1.Y = lgndA1N1.Y
-        lgndA3N1.X = lgndA2N1.X + ey + lb0
+        lgndA3N1.X = lgndA2N1.X + ex + lb0
         lgndA3N2.X = lgndA3N1.X + ex
         lgndA3N2.Y = lgndA3N1.Y
         lgndA3N3.X = lgndA3N1.X
@@ -88,7 +81,7 @@ Partial Public Class wfDrawingCC
         lgndA3N4.Y = lgndA3N3.Y
 
         lgndA4N1.Y = lgndA1N1.Y
-        lgndA4N1.X = lgndA3N1.X + ey + lb0
+        lgndA4N1.X = lgndA3N1.X + ex + lb0
         lgndA4N2.X = lgndA4N1.X + ex
         lgndA4N2.Y = lgndA4N1.Y
         lgndA4N3.X = lgndA4N1.X
@@ -97,7 +90,7 @@ Partial Public Class wfDrawingCC
         lgndA4N4.Y = lgndA4N3.Y
 
         lgndA5N1.Y = lgndA1N1.Y
-        lgndA5N1.X = lgndA4N1.X + ey + lb0
+        lgndA5N1.X = lgndA4N1.X + ex + lb0
         lgndA5N2.X = lgndA5N1.X + ex
         lgndA5N2.Y = lgndA5N1.Y
         lgndA5N3.X = lgndA5N1.X
@@ -173,9 +166,9 @@ Partial Public Class wfDrawingCC
         Dim desiredWidth As Integer = 600
         ' Crop height that keeps the control's proportions at a 600 px width. Example: an 800 x
         ' 600 control gives 450, so the crop covers x 120..720 and y 90..540.
-        Dim aspectRatio As Double = (600 * CCDrawing.Height) / CCDrawing.Width
+        Dim croppedHeight As Double = (desiredWidth * CCDrawing.Height) / CCDrawing.Width
         ' The Double height is converted to Integer here, rounding to the nearest whole pixel.
-        Dim croppedArea As New Rectangle(120, 90, desiredWidth, aspectRatio)
+        Dim croppedArea As New Rectangle(120, 90, desiredWidth, croppedHeight)
         Dim destBitmap As New Bitmap(croppedArea.Width, croppedArea.Height)
         ' This local g shadows the shared g only inside the Using block.
         Using g As Graphics = Graphics.FromImage(destBitmap)
@@ -234,7 +227,7 @@ Partial Public Class wfDrawingCC
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         Call WriteProjectDetails()
     End Sub
-    Private Sub pnlCCImage_SizeChanged(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub wfDrawingCC_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         ' Stores the new size in the shared PcBxHeight and PcBxWidth before repainting.
         PcBxHeight = Me.Height
         PcBxWidth = Me.Width
@@ -250,13 +243,13 @@ Partial Public Class wfDrawingCC
         If OvalBtnCase.Left <= 150 Then
             TimerCase1.Start()
             ' The label shows the target case as soon as the slide starts.
-            LblCaseType.Text = 2
+            LblCaseType.Text = "2"
             OvalBtnCase.BackColor = Color.LightGray
             LblCaseType.BackColor = Color.LightGray
         End If
         If OvalBtnCase.Left >= 165 Then
             TimerCase2.Start()
-            LblCaseType.Text = 1
+            LblCaseType.Text = "1"
             OvalBtnCase.BackColor = Color.White
             LblCaseType.BackColor = Color.White
         End If
