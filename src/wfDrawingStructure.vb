@@ -17,17 +17,17 @@ Public Class wfDrawingStructure
         Next
 
         ' Mirror node1 over sngHeight line (if any) and h line
-        Dim heDimNode2pr2 As PointF
+        Dim heLineEnd As PointF
         ' This local point is computed from node1 here, not taken from the he nodes built in
         ' DefineBuildingDimensionNodes. If he > h neither branch runs, so it stays (0, 0), node1's
         ' position, and hstring below stays Nothing.
-        If he < h Then heDimNode2pr2 = MirrorNodeAlongh(node1, sngHeight)
-        If he = h Then heDimNode2pr2 = MirrorNodeAlongh(node1, he)
+        If he < h Then heLineEnd = MirrorNodeAlongh(node1, sngHeight)
+        If he = h Then heLineEnd = MirrorNodeAlongh(node1, he)
 
         ' Special line for dimension the length to (purlin height) he
         DashedDimensionLine.DashStyle = Drawing2D.DashStyle.DashDot
         sp = New Point(hDimNode2pr2.X * xscale, hDimNode2pr2.Y * yscale)
-        ep = New Point(heDimNode2pr2.X * xscale, heDimNode2pr2.Y * yscale)
+        ep = New Point(heLineEnd.X * xscale, heLineEnd.Y * yscale)
         g.DrawLine(DashedDimensionLine, sp, ep)
 
         ' Get length, width and mid-eaves height strings
@@ -80,7 +80,7 @@ Public Class wfDrawingStructure
         DefineBuildingDimensionNodes()
 
         ' Define the dimension lines and their extension lines (we are using 3*aha)
-        Dim bElements As New List(Of Element) From {
+        Return New List(Of Element) From {
                                                          New Element(1, LDimNode1, LDimNode2),
                                                          New Element(2, LDimNode1pr2, LDimNode1pr1),
                                                          New Element(3, LDimNode2pr2, LDimNode2pr1),
@@ -91,9 +91,6 @@ Public Class wfDrawingStructure
                                                          New Element(8, hDimNode1pr2, hDimNode1pr1),
                                                          New Element(9, hDimNode2pr2, hDimNode2pr1)
                                                     }
-
-        ' Returning all elements
-        Return bElements
     End Function
 
     ''' <summary>
@@ -199,7 +196,7 @@ Public Class wfDrawingStructure
             ' nodes placed for another roof. "Gable" and any unlisted name fall to Case Else,
             ' which adds the ridge edge node9 to node12.
             Case "Flat"
-                Dim bElements As New List(Of Element) From {
+                Return New List(Of Element) From {
                                                          New Element(1, node1, node2),
                                                          New Element(2, node1, node3),
                                                          New Element(3, node1, node4),
@@ -216,9 +213,8 @@ Public Class wfDrawingStructure
                                                          New Element(14, node12, node13),
                                                          New Element(15, node13, node7)
                                                         }
-                Return bElements
             Case "Mansard"
-                Dim bElements As New List(Of Element) From {
+                Return New List(Of Element) From {
                                                          New Element(1, node1, node2),
                                                          New Element(2, node1, node3),
                                                          New Element(3, node1, node4),
@@ -237,9 +233,8 @@ Public Class wfDrawingStructure
                                                          New Element(16, node8, node11),
                                                          New Element(16, node10, node13)
                                                         }
-                Return bElements
             Case "Hip"
-                Dim bElements As New List(Of Element) From {
+                Return New List(Of Element) From {
                                                          New Element(1, node1, node2),
                                                          New Element(2, node1, node3),
                                                          New Element(3, node1, node4),
@@ -259,9 +254,8 @@ Public Class wfDrawingStructure
                                                          New Element(16, node2, node6),
                                                          New Element(16, node5, node7)
                                                         }
-                Return bElements
             Case "Monoslope"
-                Dim bElements As New List(Of Element) From {
+                Return New List(Of Element) From {
                                                          New Element(1, node1, node2),
                                                          New Element(2, node1, node3),
                                                          New Element(3, node1, node4),
@@ -278,9 +272,8 @@ Public Class wfDrawingStructure
                                                          New Element(14, node12, node13),
                                                          New Element(15, node13, node7)
                                                         }
-                Return bElements
             Case Else
-                Dim bElements As New List(Of Element) From {
+                Return New List(Of Element) From {
                                                          New Element(1, node1, node2),
                                                          New Element(2, node1, node3),
                                                          New Element(3, node1, node4),
@@ -298,7 +291,6 @@ Public Class wfDrawingStructure
                                                          New Element(15, node13, node7),
                                                          New Element(16, node9, node12)
                                                         }
-                Return bElements
         End Select
     End Function
 
@@ -379,10 +371,8 @@ Public Class wfDrawingStructure
             node10.Y = -(3 * sngB / 4) * Math.Sin(Math.PI / 2 - angle) - (sngHeight + hfw) / 2
 
             'NODE 6: end of b side momentarily without height (node 4)  
-            Dim node4height As Single = -sngB * Math.Sin(Math.PI / 2 - angle) - hfw
-
             node6.X = -sngB * Math.Cos(Math.PI / 2 - angle)
-            node6.Y = node4height
+            node6.Y = -sngB * Math.Sin(Math.PI / 2 - angle) - hfw
 
             'NODE 5: End of corresponding l or L side 
             node5.X = node2.X + sngLength * Math.Cos(angle)
@@ -421,10 +411,8 @@ Public Class wfDrawingStructure
             node10.Y = -(3 * sngB / 4) * Math.Sin(Math.PI / 2 - angle) - sngHeight
 
             'NODE 6: end of b side momentarily without height (node 4)  
-            Dim node4height As Single = -sngB * Math.Sin(Math.PI / 2 - angle) - hsw
-
             node6.X = -sngB * Math.Cos(Math.PI / 2 - angle)
-            node6.Y = node4height
+            node6.Y = -sngB * Math.Sin(Math.PI / 2 - angle) - hsw
 
             'NODE 5: End of corresponding l or L side 
             node5.X = node2.X + sngLength * Math.Cos(angle)
@@ -444,7 +432,7 @@ Public Class wfDrawingStructure
 
         ElseIf strRoofType = "Hip" Then
             ' Hip offset along the length
-            Dim a As Single = sngLength / 4
+            Dim hipOffset As Single = sngLength / 4
 
             'NODE 2: hsw below node 1
             node2.X = 0
@@ -455,12 +443,12 @@ Public Class wfDrawingStructure
             node6.Y = -sngB * Math.Sin(Math.PI / 2 - angle) - hsw
 
             'NODE 8:
-            node8.X = -sngB / 4 * Math.Cos(Math.PI / 2 - angle) + a / 2 * Math.Cos(angle)
-            node8.Y = -sngB / 4 * Math.Sin(Math.PI / 2 - angle) - sngHeight - Math.Sin(angle) * a / 2
+            node8.X = -sngB / 4 * Math.Cos(Math.PI / 2 - angle) + hipOffset / 2 * Math.Cos(angle)
+            node8.Y = -sngB / 4 * Math.Sin(Math.PI / 2 - angle) - sngHeight - Math.Sin(angle) * hipOffset / 2
 
             'NODE 9 via divisor b/2 from node 4
-            node9.X = -sngB / 2 * Math.Cos(Math.PI / 2 - angle) + a * Math.Cos(angle)
-            node9.Y = -sngB / 2 * Math.Sin(Math.PI / 2 - angle) - hrt - a * Math.Sin(angle)
+            node9.X = -sngB / 2 * Math.Cos(Math.PI / 2 - angle) + hipOffset * Math.Cos(angle)
+            node9.Y = -sngB / 2 * Math.Sin(Math.PI / 2 - angle) - hrt - hipOffset * Math.Sin(angle)
 
             'NODE 10:
             node10.X = node8.X - sngB / 2 * Math.Cos(Math.PI / 2 - angle)
@@ -475,12 +463,12 @@ Public Class wfDrawingStructure
             node7.Y = node6.Y - sngLength * Math.Sin(angle)
 
             'NODE 11,12,13 guided by the divisors
-            node11.X = node8.X + (sngLength - a) * Math.Cos(angle)
-            node11.Y = node8.Y - (sngLength - a) * Math.Sin(angle)
-            node12.X = node9.X + (sngLength - 2 * a) * Math.Cos(angle)
-            node12.Y = node9.Y - (sngLength - 2 * a) * Math.Sin(angle)
-            node13.X = node10.X + (sngLength - a) * Math.Cos(angle)
-            node13.Y = node10.Y - (sngLength - a) * Math.Sin(angle)
+            node11.X = node8.X + (sngLength - hipOffset) * Math.Cos(angle)
+            node11.Y = node8.Y - (sngLength - hipOffset) * Math.Sin(angle)
+            node12.X = node9.X + (sngLength - 2 * hipOffset) * Math.Cos(angle)
+            node12.Y = node9.Y - (sngLength - 2 * hipOffset) * Math.Sin(angle)
+            node13.X = node10.X + (sngLength - hipOffset) * Math.Cos(angle)
+            node13.Y = node10.Y - (sngLength - hipOffset) * Math.Sin(angle)
         ElseIf strRoofType = "Mansard" Then
             ' Mansard divisor along the width
             Dim c As Single = sngB / 3
@@ -620,7 +608,7 @@ Public Class wfDrawingStructure
         End Using
     End Sub
 
-    Private Sub pnlBuildingImage_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub wfDrawingStructure_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         ' These are stored before the replot, so anything reading PcBxHeight and PcBxWidth during
         ' that paint sees the new size. They hold the form's outer size, not the picture box's.
