@@ -42,25 +42,25 @@ Partial Public Module pdfReportText
         ' Start a new page unless the heading and the table fit above bodybot. 30 + 7.92 + 7 * 7.2
         ' = 88.32 points are reserved below dispYLOC, so the title is never left alone at the foot
         ' of a page.
-        If pdfVariables.dispYLOC + 30 + (7.92 + 7 * 7.2) > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+        If PdfVariables.dispYLOC + 30 + (7.92 + 7 * 7.2) > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.bold(doc, page, gfx, "MWFRS Wall Pressure:")
 
         DrawMWFRSWallTable(doc, page, gfx)
         WriteMWFRSWallCalculations(doc, page, gfx)
 
-        If pdfVariables.dispYLOC + 30 + (7.92 + 7 * 7.2) > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+        If PdfVariables.dispYLOC + 30 + (7.92 + 7 * 7.2) > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.bold(doc, page, gfx, "MWFRS Roof Pressure:")
         DrawMWFRSRoofTable(doc, page, gfx)
 
         If blnThereIsParapet Then
-            If pdfVariables.dispYLOC + 30 + 38.88 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+            If PdfVariables.dispYLOC + 30 + 38.88 > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
 
             pdfOutput.bold(doc, page, gfx, "MWFRS Parapet Pressure:")
             DrawMWFRSParapetTable(doc, page, gfx)
         End If
 
         If blnThereIsSSW Then
-            If pdfVariables.dispYLOC + 30 + (7.92 + 7 * 7.2) > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+            If PdfVariables.dispYLOC + 30 + (7.92 + 7 * 7.2) > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
             pdfOutput.bold(doc, page, gfx, "MWFRS Overhang Pressure:")
             DrawMWFRSOverhangTable(doc, page, gfx)
         End If
@@ -79,37 +79,37 @@ Partial Public Module pdfReportText
         ' The height is scaled from the plan dimensions for a 400-wide image. For example, L = 100
         ' and B = 50 give (33 + 70 + 100) * 400 / (96 + 38 + 100) = 203 * 400 / 234 ≈ 347.
         figlength = (0.66 * MainDataVariables.B + 0.7 * MainDataVariables.L + 100) * 400 / (0.96 * MainDataVariables.L + 0.76 * MainDataVariables.B + 100)
-        If pdfVariables.dispYLOC + figlength + 45 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+        If PdfVariables.dispYLOC + figlength + 45 > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.Heading(doc, page, gfx, "LONGITUDINAL")
 
         pdfOutput.NewLine(doc, page, gfx)
-        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, figwidth, figlength)
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), PdfVariables.dispXLOC + 20, PdfVariables.dispYLOC, figwidth, figlength)
         ' The page-break check above reserves figlength plus heading room, and the cursor moves
         ' past the whole image.
-        pdfVariables.dispYLOC = pdfVariables.dispYLOC + figlength
+        PdfVariables.dispYLOC = PdfVariables.dispYLOC + figlength
         writingreport = 2
         Using drawingGraphics As Graphics = wfDrawingMWFRS.MWFRSDrawing.CreateGraphics
             wfDrawingMWFRS.MWFRSDrawing_Paint(New Object, New System.Windows.Forms.PaintEventArgs(drawingGraphics, wfDrawingMWFRS.MWFRSDrawing.Bounds))
         End Using
 
-        If pdfVariables.dispYLOC + 250 + 45 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+        If PdfVariables.dispYLOC + 250 + 45 > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.Heading(doc, page, gfx, "TRANSVERSE")
         pdfOutput.NewLine(doc, page, gfx)
-        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, 375, 250)
-        pdfVariables.dispYLOC = pdfVariables.dispYLOC + 250
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingMWFRS.savemwfrs), PdfVariables.dispXLOC + 20, PdfVariables.dispYLOC, 375, 250)
+        PdfVariables.dispYLOC = PdfVariables.dispYLOC + 250
         wfDrawingMWFRS.MWFRSDrawing.Refresh()
 
         pdfOutput.NewLine(doc, page, gfx)
 
-        If pdfVariables.dispYLOC + 45 + (7.92 + 7 * 7.2) > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+        If PdfVariables.dispYLOC + 45 + (7.92 + 7 * 7.2) > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.Heading(doc, page, gfx, "COMPONENT AND CLADDING")
         pdfOutput.NewLine(doc, page, gfx)
-        If pdfVariables.dispYLOC + 30 + (7.92 + 7 * 7.2) > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+        If PdfVariables.dispYLOC + 30 + (7.92 + 7 * 7.2) > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.bold(doc, page, gfx, "C&C Wall and Roof Pressure:")
         DrawCCPressureTable(doc, page, gfx)
         pdfOutput.NewLine(doc, page, gfx)
         If blnThereIsParapet Then
-            If pdfVariables.dispYLOC + 30 + 126.72 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+            If PdfVariables.dispYLOC + 30 + 126.72 > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
             pdfOutput.bold(doc, page, gfx, "C&C Parapet Pressure:")
             DrawCCParapetTable(doc, page, gfx)
         End If
@@ -119,7 +119,7 @@ Partial Public Module pdfReportText
 
 
         If blnThereIsSSW Then
-            If pdfVariables.dispYLOC + 30 + 77.76 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+            If PdfVariables.dispYLOC + 30 + 77.76 > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
             pdfOutput.bold(doc, page, gfx, "C&C Overhang Pressure:")
             DrawCCOverhangTable(doc, page, gfx)
         End If
@@ -130,27 +130,27 @@ Partial Public Module pdfReportText
         ' Smoothing is set before the cladding image is drawn onto the PDF.
         gfx.SmoothingMode = XSmoothingMode.HighQuality
 
-        If pdfVariables.dispYLOC + 250 + 30 > pdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
+        If PdfVariables.dispYLOC + 250 + 30 > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
         pdfOutput.Heading(doc, page, gfx, "COMPONENT AND CLADDING")
         pdfOutput.NewLine(doc, page, gfx)
-        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingCC.savecc), pdfVariables.dispXLOC + 20, pdfVariables.dispYLOC, 300, 250)
-        pdfVariables.dispYLOC = pdfVariables.dispYLOC + 250
+        gfx.DrawImage(pdfOutput.ToXImage(wfDrawingCC.savecc), PdfVariables.dispXLOC + 20, PdfVariables.dispYLOC, 300, 250)
+        PdfVariables.dispYLOC = PdfVariables.dispYLOC + 250
 
         ' Clear the flag before saving so that later on-screen paints see 0.
         writingreport = 0
         ' Page numbers are written last, once every page has been added.
         pdfOutput.writePageNo(doc, page, gfx)
         ' If saving fails, for example because the file is open in a viewer, or if opening it
-        ' fails, control jumps to label 31. The file name has no folder, so it is written to the
+        ' fails, control jumps to SaveFailed. The file name has no folder, so it is written to the
         ' current working directory.
-        On Error GoTo 31
+        On Error GoTo SaveFailed
         doc.Save(ReportFileName)
         Process.Start(ReportFileName)
 
 
         ' Exit here so that a successful save does not fall through into the error message.
         Exit Sub
-31:
+SaveFailed:
         MessageBox.Show("Please close any previous Wind Simple PDF report or save as different filename and click on report button again.")
 
     End Sub

@@ -43,7 +43,7 @@ Partial Public Module pdfReportText
 
         ' Start a new page unless a 30 line plus 58.32 of table still fits above bodybot, so the
         ' title and its table stay on one page.
-        If dispYLOC + 30 + 58.32000000000001 > bodybot Then
+        If dispYLOC + 30 + 58.32 > bodybot Then
             pdfOutput.Addpage(document, page, gfx)
         End If
 
@@ -55,7 +55,7 @@ Partial Public Module pdfReportText
 
         DrawMWFRSWallTable(document, page, gfx)
 
-        If dispYLOC + 30 + 58.32000000000001 > bodybot Then
+        If dispYLOC + 30 + 58.32 > bodybot Then
             pdfOutput.Addpage(document, page, gfx)
         End If
 
@@ -127,13 +127,13 @@ Partial Public Module pdfReportText
         End If
 
         pdfOutput.NewLine(document, page, gfx)
-        If dispYLOC + 45 + 58.32000000000001 > bodybot Then
+        If dispYLOC + 45 + 58.32 > bodybot Then
             pdfOutput.Addpage(document, page, gfx)
         End If
         pdfOutput.Heading(document, page, gfx, "COMPONENT AND CLADDING")
         pdfOutput.NewLine(document, page, gfx, 2)
 
-        If dispYLOC + 30 + 58.32000000000001 > bodybot Then
+        If dispYLOC + 30 + 58.32 > bodybot Then
             pdfOutput.Addpage(document, page, gfx)
         End If
 
@@ -156,7 +156,7 @@ Partial Public Module pdfReportText
                 DrawCCParapetTable_Gable(document, page, gfx)
 
             ElseIf RFType = "Mansard" And Code = "ASCE 7-16" Then
-                If dispYLOC + 30 + 190.07999999999998 > bodybot Then
+                If dispYLOC + 30 + 190.08 > bodybot Then
                     pdfOutput.Addpage(document, page, gfx)
                 End If
 
@@ -224,7 +224,7 @@ Partial Public Module pdfReportText
         writingreport = 0
         pdfOutput.writePageNo(document, page, gfx)
         ' Now, save the document to a file
-        On Error GoTo nomoreon
+        On Error GoTo SaveFailed
 
         ' If the save or the viewer launch fails, usually because the old report is still open,
         ' control jumps to the message below.
@@ -234,8 +234,7 @@ Partial Public Module pdfReportText
         Process.Start(filename)
         ' Without this exit, a successful save would fall through into the error message.
         Exit Sub
-nomoreon:
-54:
+SaveFailed:
         MessageBox.Show("Please close any previous Wind Simple PDF report or save as different filename and click on report button again.")
     End Sub
 
