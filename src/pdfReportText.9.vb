@@ -150,7 +150,7 @@ Partial Public Module pdfReportText
         pdfOutput.regsubreg(doc, page, gfx, "K", "3 (@ 0.33h)")
         ' The closing bracket carries a superscript 2, so Kzt = (1 + K1·K2·K3)². For example, 0.3
         ' · 0.8 · 0.687 = 0.165, which gives 1.165² ≈ 1.357.
-        pdfOutput.regsupreg(doc, page, gfx, ")", 2)
+        pdfOutput.regsupreg(doc, page, gfx, ")", "2")
         pdfOutput.reg(doc, page, gfx, " = " & KztWall, 11)
 
         pdfOutput.NewLine(doc, page, gfx)
@@ -161,7 +161,7 @@ Partial Public Module pdfReportText
         pdfOutput.regsubreg(doc, page, gfx, "K", "2")
         pdfOutput.reg(doc, page, gfx, " * ", 11)
         pdfOutput.regsubreg(doc, page, gfx, "K", "3 (@ h)")
-        pdfOutput.regsupreg(doc, page, gfx, ")", 2)
+        pdfOutput.regsupreg(doc, page, gfx, ")", "2")
         pdfOutput.reg(doc, page, gfx, " = " & KztRoof, 11)
 
         If (blnThereIsParapet) Then
@@ -173,7 +173,7 @@ Partial Public Module pdfReportText
             pdfOutput.regsubreg(doc, page, gfx, "K", "2")
             pdfOutput.reg(doc, page, gfx, " * ", 11)
             pdfOutput.regsubreg(doc, page, gfx, "K", "3 (@ hp)")
-            pdfOutput.regsupreg(doc, page, gfx, ")", 2)
+            pdfOutput.regsupreg(doc, page, gfx, ")", "2")
             pdfOutput.reg(doc, page, gfx, " = " & KztParapet, 11)
         End If
 
@@ -203,9 +203,7 @@ Partial Public Module pdfReportText
             If (i = 1) Then
                 pdfOutput.reg(doc, page, gfx, "Story Heights - Story " & i & ": " & AllStoryHts(i) & " ft ", 11)
             Else
-                If (Not i = 1) Then
-                    pdfOutput.reg(doc, page, gfx, "Story " & i & ": " & AllStoryHts(i) & " ft ", 11)
-                End If
+                pdfOutput.reg(doc, page, gfx, "Story " & i & ": " & AllStoryHts(i) & " ft ", 11)
             End If
         Next
     End Sub
