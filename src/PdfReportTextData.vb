@@ -26,7 +26,6 @@ Partial Public Module pdfReportText
         Dim mypen As New XPen(XColors.Black, 1)
         Dim myfill As New XSolidBrush
         Dim cfont As New XFont("Times New Roman", 10, XFontStyle.Bold)
-        Dim cfont2 As New XFont("Times New Roman", 9, XFontStyle.Bold)
         Dim firstfont As New XFont("Times New Roman", 10, XFontStyle.Regular)
         myfill.Color = XColor.FromArgb(Color416.ToArgb())
         Dim xstart As XSize

@@ -130,27 +130,27 @@ Partial Public Module pdfReportText
         totalWidth = 7.5 * columnwidth
         totalHeight = 5 * rowwidth
 
-        Dim redpen As New XPen(XColors.Black, 1)
+        Dim blackPen As New XPen(XColors.Black, 1)
         Dim boldfont As New XFont("Times New Roman", 11, XFontStyle.Bold)
         Dim boldfontsmall As New XFont("Times New Roman", 9, XFontStyle.Bold)
         Dim regularfont As New XFont("Times New Roman", 11, XFontStyle.Regular)
 
-        gfx.DrawRectangle(redpen, dispXLOC, dispYLOC, totalWidth, totalHeight)
-        gfx.DrawLine(redpen, dispXLOC, dispYLOC + rowwidth, dispXLOC + totalWidth, dispYLOC + rowwidth)
+        gfx.DrawRectangle(blackPen, dispXLOC, dispYLOC, totalWidth, totalHeight)
+        gfx.DrawLine(blackPen, dispXLOC, dispYLOC + rowwidth, dispXLOC + totalWidth, dispYLOC + rowwidth)
         ' The row split only covers 1.5 to 4.5 columns (Pressure, Net, Windward). Leeward, Side
         ' and Internal cells span both rows of a direction, so their values are centred on the
         ' split line.
-        gfx.DrawLine(redpen, dispXLOC + 1.5 * columnwidth, dispYLOC + 2 * rowwidth, dispXLOC + totalWidth - 3 * columnwidth, dispYLOC + 2 * rowwidth)
-        gfx.DrawLine(redpen, dispXLOC, dispYLOC + 3 * rowwidth, dispXLOC + totalWidth, dispYLOC + 3 * rowwidth)
-        gfx.DrawLine(redpen, dispXLOC + 1.5 * columnwidth, dispYLOC + 4 * rowwidth, dispXLOC + totalWidth - 3 * columnwidth, dispYLOC + 4 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC + 1.5 * columnwidth, dispYLOC + 2 * rowwidth, dispXLOC + totalWidth - 3 * columnwidth, dispYLOC + 2 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC, dispYLOC + 3 * rowwidth, dispXLOC + totalWidth, dispYLOC + 3 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC + 1.5 * columnwidth, dispYLOC + 4 * rowwidth, dispXLOC + totalWidth - 3 * columnwidth, dispYLOC + 4 * rowwidth)
         ' Vertical lines run the full height at 1.5, 2.5 … 6.5 columns. The outer rectangle
         ' supplies the edges at 0 and 7.5.
-        gfx.DrawLine(redpen, dispXLOC + 1.5 * columnwidth, dispYLOC, dispXLOC + 1.5 * columnwidth, dispYLOC + 5 * rowwidth)
-        gfx.DrawLine(redpen, dispXLOC + 2.5 * columnwidth, dispYLOC, dispXLOC + 2.5 * columnwidth, dispYLOC + 5 * rowwidth)
-        gfx.DrawLine(redpen, dispXLOC + 3.5 * columnwidth, dispYLOC, dispXLOC + 3.5 * columnwidth, dispYLOC + 5 * rowwidth)
-        gfx.DrawLine(redpen, dispXLOC + 4.5 * columnwidth, dispYLOC, dispXLOC + 4.5 * columnwidth, dispYLOC + 5 * rowwidth)
-        gfx.DrawLine(redpen, dispXLOC + 5.5 * columnwidth, dispYLOC, dispXLOC + 5.5 * columnwidth, dispYLOC + 5 * rowwidth)
-        gfx.DrawLine(redpen, dispXLOC + 6.5 * columnwidth, dispYLOC, dispXLOC + 6.5 * columnwidth, dispYLOC + 5 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC + 1.5 * columnwidth, dispYLOC, dispXLOC + 1.5 * columnwidth, dispYLOC + 5 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC + 2.5 * columnwidth, dispYLOC, dispXLOC + 2.5 * columnwidth, dispYLOC + 5 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC + 3.5 * columnwidth, dispYLOC, dispXLOC + 3.5 * columnwidth, dispYLOC + 5 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC + 4.5 * columnwidth, dispYLOC, dispXLOC + 4.5 * columnwidth, dispYLOC + 5 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC + 5.5 * columnwidth, dispYLOC, dispXLOC + 5.5 * columnwidth, dispYLOC + 5 * rowwidth)
+        gfx.DrawLine(blackPen, dispXLOC + 6.5 * columnwidth, dispYLOC, dispXLOC + 6.5 * columnwidth, dispYLOC + 5 * rowwidth)
 
         Dim printstring As String = "Direction"
         pos1 = gfx.MeasureString(printstring, boldfont)

@@ -1,8 +1,6 @@
-Imports System.Math
 Imports PdfSharp
 Imports PdfSharp.Pdf
 Imports PdfSharp.Drawing
-Imports PdfSharp.Fonts
 Partial Public Module pdfReportText
 #Region "    DrawCCParapetTable_Gable"
     ''' <summary>
@@ -25,63 +23,62 @@ Partial Public Module pdfReportText
 
         Dim pen As New XPen(XColors.Black, 1)
         Dim font_bold As New XFont("Times New Roman", 10, XFontStyle.Bold)
-        Dim font_bold_small As New XFont("Times New Roman", 9, XFontStyle.Bold)
         Dim font_small As New XFont("Times New Roman", 10, XFontStyle.Regular)
 
         Dim XLOC, YLOC As Single
 
-        Dim mybraush3 As New XSolidBrush() '设置背景颜色
+        Dim fillBrush As New XSolidBrush() '设置背景颜色
 
         '图例
         '第一个 3 红
-        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color416.ToArgb())
         ' Zone-name cells in column 3 are filled before the frame and grid lines, so the fills do
         ' not paint over the borders. One brush is reused and its colour reset before each fill;
         ' colours follow the zone number, so every Zone 4 row uses Color416 and every Zone 5 row
         ' Color516.
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 1 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
         '第二个 3 橙
-        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 2 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
         '第三个 3绿
-        mybraush3.Color = XColor.FromArgb(Color2n.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color2n.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 3 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
         '第四个 3 蓝绿
-        mybraush3.Color = XColor.FromArgb(Color3e.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color3e.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 4 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
         '第五个 3
-        mybraush3.Color = XColor.FromArgb(Color3r.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color3r.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 5 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color416.ToArgb()) '设置背景颜色
+        fillBrush.Color = XColor.FromArgb(Color416.ToArgb()) '设置背景颜色
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 6 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color516.ToArgb()) '设置背景颜色
+        fillBrush.Color = XColor.FromArgb(Color516.ToArgb()) '设置背景颜色
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 7 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color416.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 8 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 9 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
         '画表格
         gfx.DrawRectangle(pen, dispXLOC, dispYLOC, totalw, totalh)
         ' Width-B table rows: row 0 title, rows 1–5 Load Case A (windward face 1–2, leeward face
@@ -309,45 +306,45 @@ Partial Public Module pdfReportText
         If dispYLOC + 30 + 142.56 > bodybot Then pdfOutput.Addpage(doc, page, gfx)
 
         '二、侧面
-        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color416.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 1 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 2 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color2e.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color2e.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 3 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color3e.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color3e.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 4 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color416.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 5 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 6 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color416.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color416.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 7 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
-        mybraush3.Color = XColor.FromArgb(Color516.ToArgb())
+        fillBrush.Color = XColor.FromArgb(Color516.ToArgb())
         XLOC = dispXLOC + 3 * columnwidth
         YLOC = dispYLOC + 8 * rowwidth
-        gfx.DrawRectangle(mybraush3, XLOC, YLOC, columnwidth, rowwidth)
+        gfx.DrawRectangle(fillBrush, XLOC, YLOC, columnwidth, rowwidth)
 
         ' The length-L table has 9 rows (1.98 inch), so totalh is reset before its frame is drawn;
         ' the cursor advance at the end then uses this value, not the 10-row height.

@@ -15,7 +15,6 @@ Partial Public Module pdfReportText
         ' exists after this call.
         pdfOutput.NewLine(doc, page, gfx, 1)
         Dim titleFont As PdfSharp.Drawing.XFont
-        Dim titleFontDef As PdfSharp.Drawing.XFont
         Dim tableFont As PdfSharp.Drawing.XFont
         Dim boxBrush As PdfSharp.Drawing.XSolidBrush
         Dim txtSize As PdfSharp.Drawing.XSize
@@ -31,15 +30,14 @@ Partial Public Module pdfReportText
         ' drawing after this method reads 0.27, 0.22 and 0.8 inch unless it sets them again.
         PdfVariables.rowwidth = 0.22 * PdfVariables.inch
         PdfVariables.columnwidth = 0.8 * PdfVariables.inch
-        ' The Integer type holds the rounded product, so tblWidth and tblLength are whole units.
+        ' The Integer type holds the rounded product, so tblWidth and tblHeight are whole units.
         ' The grid lines use unrounded multiples of columnwidth and rowwidth.
         Dim tblWidth As Integer = 5 * PdfVariables.columnwidth
-        Dim tblLength As Integer = 12 * PdfVariables.rowwidth
+        Dim tblHeight As Integer = 12 * PdfVariables.rowwidth
 
         'Set up drawing pens for table shapes, lines, and text
         Dim BlackPen As New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColors.Black, 1)
         titleFont = New PdfSharp.Drawing.XFont("Times New Roman", 10, PdfSharp.Drawing.XFontStyle.Bold)
-        titleFontDef = New PdfSharp.Drawing.XFont("Times New Roman", 9, PdfSharp.Drawing.XFontStyle.Bold)
         tableFont = New PdfSharp.Drawing.XFont("Times New Roman", 10, PdfSharp.Drawing.XFontStyle.Regular)
 
         'Draw colors in wall boxes
@@ -107,7 +105,7 @@ Partial Public Module pdfReportText
         gfx.DrawRectangle(boxBrush, x, y, PdfVariables.columnwidth, PdfVariables.rowwidth)
 
         'Draw table shape and lines
-        gfx.DrawRectangle(BlackPen, PdfVariables.dispXLOC, PdfVariables.dispYLOC, tblWidth, tblLength)
+        gfx.DrawRectangle(BlackPen, PdfVariables.dispXLOC, PdfVariables.dispYLOC, tblWidth, tblHeight)
 
         'Draw lines in WS table
         gfx.DrawLine(BlackPen, PdfVariables.dispXLOC, PdfVariables.dispYLOC + PdfVariables.rowwidth, PdfVariables.dispXLOC + tblWidth, PdfVariables.dispYLOC + PdfVariables.rowwidth)
@@ -357,10 +355,10 @@ Partial Public Module pdfReportText
         PdfVariables.dispXLOC = PdfVariables.dispLeftMarg + 0.062 * PdfVariables.inch
         ' The room check just below this advance compares dispYLOC + 30 + 142.56 with bodybot. It
         ' runs before any part of the second table is drawn, so the second table is never split
-        ' across two pages. The sum is a fixed number, not tblLength, so it does not follow
+        ' across two pages. The sum is a fixed number, not tblHeight, so it does not follow
         ' changes to rowwidth or to the second table's row count. If a page is added, the second
         ' table starts from whatever dispYLOC and dispXLOC hold once Addpage returns.
-        PdfVariables.dispYLOC = PdfVariables.dispYLOC + tblLength + PdfVariables.tablemargin
+        PdfVariables.dispYLOC = PdfVariables.dispYLOC + tblHeight + PdfVariables.tablemargin
 
         'Check to see if there is room on page for this table
         If PdfVariables.dispYLOC + 30 + 142.56 > PdfVariables.bodybot Then pdfOutput.Addpage(doc, page, gfx)
@@ -412,10 +410,10 @@ Partial Public Module pdfReportText
         ' Set after the room check and before the outline is drawn. The outline and the final
         ' advance of dispYLOC both use this value, so the second table must keep exactly 9 rows
         ' (one title row and eight data rows).
-        tblLength = 9 * PdfVariables.rowwidth
+        tblHeight = 9 * PdfVariables.rowwidth
 
         'Draw table shape and lines
-        gfx.DrawRectangle(BlackPen, PdfVariables.dispXLOC, PdfVariables.dispYLOC, tblWidth, tblLength)
+        gfx.DrawRectangle(BlackPen, PdfVariables.dispXLOC, PdfVariables.dispYLOC, tblWidth, tblHeight)
 
         'Draw lines in WS table
         gfx.DrawLine(BlackPen, PdfVariables.dispXLOC, PdfVariables.dispYLOC + PdfVariables.rowwidth, PdfVariables.dispXLOC + tblWidth, PdfVariables.dispYLOC + PdfVariables.rowwidth)
@@ -603,7 +601,7 @@ Partial Public Module pdfReportText
         PdfVariables.dispXLOC = PdfVariables.dispLeftMarg + 0.062 * PdfVariables.inch
         ' Leaves dispYLOC below the second table plus its margin for whatever is drawn next. With
         ' 9 rows the advance is 9 * 0.22 + 0.27 = 2.25 inch.
-        PdfVariables.dispYLOC = PdfVariables.dispYLOC + tblLength + PdfVariables.tablemargin
+        PdfVariables.dispYLOC = PdfVariables.dispYLOC + tblHeight + PdfVariables.tablemargin
 
     End Sub
 End Module

@@ -19,8 +19,6 @@ Partial Public Module pdfReportText
 
         Dim tCaptionText, tHeadingText, tAlign As String
         Dim XLocation, YLocation, theight, twidth As Single
-        Dim Color2n_v1, Color3r_v1, Color3e_v1 As System.Drawing.Color
-        Dim Color2pp_v1, Color3pp_v1 As System.Drawing.Color
 
         tCaptionText = "For overhang along building width B"
         tHeadingText = "Heading"
@@ -71,8 +69,7 @@ Partial Public Module pdfReportText
         theight = 1 * rowwidth
         ' Zone heading cells pass a colour from FiguresDrawingVariables as the last argument.
         ' Label and value cells omit it.
-        Color2n_v1 = FiguresDrawingVariables.Color2n
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color2n_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color2n)
 
         tCaptionText = "Zone 3e"
         tHeadingText = "Heading"
@@ -80,8 +77,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Color3e_v1 = FiguresDrawingVariables.Color3e
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color3e_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color3e)
 
         tCaptionText = "Zone 3r"
         tHeadingText = "Heading"
@@ -89,8 +85,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Color3r_v1 = FiguresDrawingVariables.Color3r
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color3r_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color3r)
 
         ' Chr(34) is a double quote, so this caption reads Zone 2" followed by a space. Zone 3"
         ' below is built the same way.
@@ -100,8 +95,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Color2pp_v1 = FiguresDrawingVariables.Color2pp
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color2pp_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color2pp)
 
         tCaptionText = "Zone 3" & Chr(34) & " "
         tHeadingText = "Heading"
@@ -109,8 +103,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Color3pp_v1 = FiguresDrawingVariables.Color3pp
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color3pp_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color3pp)
 
         tCaptionText = "Zone 4"
         tHeadingText = "Heading"
@@ -118,11 +111,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        ' Color416_v1 and Color516_v1 are declared here and assigned again in the length-L table.
-        ' These declarations must stay ahead of that reuse and at procedure level.
-        Dim Color416_v1 As System.Drawing.Color
-        Color416_v1 = FiguresDrawingVariables.Color416
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color416_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color416)
 
         tCaptionText = "Zone 5"
         tHeadingText = "Heading"
@@ -130,9 +119,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Dim Color516_v1 As System.Drawing.Color
-        Color516_v1 = FiguresDrawingVariables.Color516
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color516_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color516)
 
         tCaptionText = "Load Case 1"
         tHeadingText = "Heading"
@@ -323,9 +310,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Dim Color2e_v1 As System.Drawing.Color
-        Color2e_v1 = FiguresDrawingVariables.Color2e
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color2e_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color2e)
 
         tCaptionText = "Zone 3e"
         tHeadingText = "Heading"
@@ -333,8 +318,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Color3e_v1 = FiguresDrawingVariables.Color3e
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color3e_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color3e)
 
         tCaptionText = "Zone 4"
         tHeadingText = "Heading"
@@ -342,8 +326,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Color416_v1 = FiguresDrawingVariables.Color416
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color416_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color416)
 
         tCaptionText = "Zone 5"
         tHeadingText = "Heading"
@@ -351,8 +334,7 @@ Partial Public Module pdfReportText
         YLocation = dispYLOC + 2 * rowwidth
         twidth = 1 * columnwidth
         theight = 1 * rowwidth
-        Color516_v1 = FiguresDrawingVariables.Color516
-        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, Color516_v1)
+        pdfOutput.Draw_textbox(doc, page, gfx, tCaptionText, tHeadingText, tAlign, XLocation, YLocation, theight, twidth, FiguresDrawingVariables.Color516)
 
         tCaptionText = "Load Case 1"
         tHeadingText = "Heading"
