@@ -40,7 +40,7 @@ Public Class Overhang_Gable_CC
 
         lbl_CC_pr_W1_Z4T.Text = DataChecker.NulNumtoNA(arrCCPCase1(6))
         lbl_CC_pr_W1_Z5T.Text = DataChecker.NulNumtoNA(arrCCPCase1(7))
-        ' The width table reads index 1 for zone 2e where the length table reads index 2.
+        ' The length table reads index 1 for zone 2e where the width table reads index 2.
         lbl_CC_pr_W1_Z2eT.Text = DataChecker.NulNumtoNA(arrCCPCase1(1))
         lbl_CC_pr_W1_Z3eT.Text = DataChecker.NulNumtoNA(1.15 * arrCCPCase1(4))
         lbl_CC_pr_W2_Z4T.Text = DataChecker.NulNumtoNA(arrCCPCase2(6))
@@ -50,9 +50,7 @@ Public Class Overhang_Gable_CC
 
 
         ' This takes effect because StartPosition is Manual.
-        Dim length As System.Drawing.Point
-        length = wfMain.Location
-        Me.Location = length
+        Me.Location = wfMain.Location
 
     End Sub
 

@@ -55,7 +55,7 @@ Public Class Overhang_Mansard_CC
 
         lbl_CC_pr_W1_Z4T.Text = NulNumtoNA(arrCCPCase1(9))
         lbl_CC_pr_W1_Z5T.Text = NulNumtoNA(arrCCPCase1(10))
-        ' Along the width, zone 2e reads index 1; along the length, zone 2n reads index 2. Both
+        ' Along the length, zone 2e reads index 1; along the width, zone 2n reads index 2. Both
         ' tables read index 4 for 3e, and 9 and 10 for zones 4 and 5.
         lbl_CC_pr_W1_Z2eT.Text = NulNumtoNA(arrCCPCase1(1))
         lbl_CC_pr_W1_Z3eT.Text = NulNumtoNA(1.15 * arrCCPCase1(4))
@@ -65,10 +65,9 @@ Public Class Overhang_Mansard_CC
         lbl_CC_pr_W2_Z2eT.Text = NulNumtoNA(arrCCPCase2(1))
         lbl_CC_pr_W2_Z3eT.Text = NulNumtoNA(1.15 * arrCCPCase2(4))
 
-        Dim frmMainLoc As System.Drawing.Point = wfMain.Location
         ' Takes effect because StartPosition is Manual, so the dialog opens at the main window's
         ' top-left corner.
-        Me.Location = frmMainLoc
+        Me.Location = wfMain.Location
     End Sub
 
     Private Sub Overhang_Mansard_CC_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing

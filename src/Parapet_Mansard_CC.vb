@@ -1,5 +1,5 @@
 Public Class Parapet_Mansard_CC
-    Private Sub Parapet_Gable_CC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Parapet_Mansard_CC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The main window stays disabled until Closing re-enables it, so the two handlers must
         ' stay paired.
         wfMain.Enabled = False
@@ -67,9 +67,7 @@ Public Class Parapet_Mansard_CC
         ' Every close path passes through here, including the Close button and the title-bar X.
         wfMain.Enabled = True
     End Sub
-#Disable Warning IDE1006 ' Naming Styles
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-#Enable Warning IDE1006 ' Naming Styles
         Me.Close()
     End Sub
 

@@ -6,9 +6,8 @@ Public Class wfKztMapPicture
         Dim hPoint As Point = wfMain.PcBxKztTTip.PointToScreen(New Point(0, 0))
         Dim hWinPntAbsPntX As Integer = hPoint.X + (wfMain.PcBxKztTTip.Width / 2)
         Dim hWinPntAbsPntY As Integer = hPoint.Y + (wfMain.PcBxKztTTip.Height / 2)
-        Dim ptLoc As Point = New Point(hWinPntAbsPntX, hWinPntAbsPntY)
         ' This sets the form's top-left corner, which lands on the icon centre.
-        Me.Location = ptLoc
+        Me.Location = New Point(hWinPntAbsPntX, hWinPntAbsPntY)
 
         '---------------------------------------------------------------------------------------------------
         ' Get KZT image
