@@ -41,8 +41,7 @@ Public Module SaveOpenControls
             'Roof data
             wfMain.CmbBxRoofType.SelectedIndex = 0
             wfMain.TxtBxRFAngle.Text = "0"
-            ' The integer 0 is assigned here and converted to the text "0".
-            wfMain.TxtBxSlopeSideWidth.Text = 0
+            wfMain.TxtBxSlopeSideWidth.Text = "0"
 
             'Parapet
             wfMain.ChckBxParapetHeight.Checked = True

@@ -1,5 +1,4 @@
 Public Class wfMultilevel
-    Private blnUpdated As Boolean
 
     Private Sub wfMultilevel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         wfMain.Enabled = False
@@ -7,10 +6,10 @@ Public Class wfMultilevel
         ' roof.
         dgvMultiLevel.Rows.Add(StoryNumber + 1)
         ' The grid grows 25 px per storey up to 15 storeys; beyond that it scrolls.
-        Dim intdgvrowHeight As Integer = 15
-        If StoryNumber > intdgvrowHeight Then
-            dgvMultiLevel.Height += (intdgvrowHeight * 25)
-            Me.Height += (intdgvrowHeight * 25)
+        Dim intMaxGrowthRows As Integer = 15
+        If StoryNumber > intMaxGrowthRows Then
+            dgvMultiLevel.Height += (intMaxGrowthRows * 25)
+            Me.Height += (intMaxGrowthRows * 25)
         Else
             dgvMultiLevel.Height += (StoryNumber * 25)
             Me.Height += (StoryNumber * 25)
@@ -50,39 +49,39 @@ Public Class wfMultilevel
     End Sub
 
     Public Sub AutofillStoryHeights()
-        Dim iAccess As Integer = 0
+        Dim useSavedHeights As Integer = 0
         ' Saved heights are reused only with one entry per row; a changed storey count clears both
         ' arrays and falls back to even defaults.
         If AllStoryHts IsNot Nothing Then
             If AllStoryHts.Count > 0 Then
-                iAccess = 1
+                useSavedHeights = 1
                 If AllStoryHts.Count - 1 <> StoryNumber Then
                     AllStoryHts = Nothing
                     totallevelheights = Nothing
-                    iAccess = 0
+                    useSavedHeights = 0
                 End If
             End If
         End If
         dgvMultiLevel.Rows(0).Cells(1).Value = 0
         For r As Integer = 1 To StoryNumber
             Dim row As DataGridViewRow = dgvMultiLevel.Rows(r)
-            If iAccess = 0 Then
+            If useSavedHeights = 0 Then
                 row.Cells(1).Value = Math.Round(h / StoryNumber, 2)
                 ' The top storey takes the rounding remainder so the total equals h; e.g. h = 10
                 ' over 3 storeys gives 3.33, 3.33 and 3.34.
                 If r = StoryNumber Then row.Cells(1).Value = Math.Round(h - (r - 1) * Math.Round(h / StoryNumber, 2), 2)
             End If
-            If iAccess = 1 Then row.Cells(1).Value = AllStoryHts(r)
+            If useSavedHeights = 1 Then row.Cells(1).Value = AllStoryHts(r)
         Next
     End Sub
 
     Public Sub AutofillzHeight()
-        Dim row1 As DataGridViewRow = dgvMultiLevel.Rows(0)
-        row1.Cells(0).Value = row1.Cells(1).Value
+        Dim groundRow As DataGridViewRow = dgvMultiLevel.Rows(0)
+        groundRow.Cells(0).Value = groundRow.Cells(1).Value
         For r As Integer = 1 To StoryNumber
-            Dim row0 As DataGridViewRow = dgvMultiLevel.Rows(r - 1)
+            Dim rowBelow As DataGridViewRow = dgvMultiLevel.Rows(r - 1)
             Dim row As DataGridViewRow = dgvMultiLevel.Rows(r)
-            row.Cells(0).Value = Math.Round(row0.Cells(0).Value + row.Cells(1).Value, 2)
+            row.Cells(0).Value = Math.Round(rowBelow.Cells(0).Value + row.Cells(1).Value, 2)
         Next
     End Sub
 

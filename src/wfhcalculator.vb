@@ -25,15 +25,15 @@ Public Class wfhcalculator
         ' A roof type that matches no case, including an empty one, leaves hrdis at 0, so h equals
         ' the eave height.
         Select Case rftype
-            Case Is = "Flat"
+            Case "Flat"
                 hrdis = 0
-            Case Is = "Monoslope"
+            Case "Monoslope"
                 hrdis = Bdis / 2
-            Case Is = "Gable"
+            Case "Gable"
                 hrdis = Bdis / 4
-            Case Is = "Mansard"
+            Case "Mansard"
                 hrdis = (Bdis / 3) / 2
-            Case Is = "Hip"
+            Case "Hip"
                 hrdis = Bdis / 4
 
 
@@ -63,7 +63,6 @@ Public Class wfhcalculator
         cmbbxrooftype.SelectedItem = wfMain.CmbBxRoofType.SelectedItem
         txtbxroofangle.Text = wfMain.TxtBxRFAngle.Text
         txtbxBdis.Text = wfMain.TxtbxB.Text
-        rftype = cmbbxrooftype.Text
 
     End Sub
 
