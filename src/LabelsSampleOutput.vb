@@ -70,7 +70,7 @@ Public Module LabelsSampleOutput
 
         wfMain.lblKzt_roofs.Text = Math.Round(MainDataVariables.KztRoof, 3, MidpointRounding.AwayFromZero)
 
-        wfMain.lblEAF_MFWRS_Roof.Text = Math.Round(MainDataVariables.EAF, 1, MidpointRounding.AwayFromZero)
+        wfMain.lblEAF_MWFRS_Roof.Text = Math.Round(MainDataVariables.EAF, 1, MidpointRounding.AwayFromZero)
 
         wfMain.lbl_LB_p.Text = Math.Round(1.0, 1, MidpointRounding.AwayFromZero)
         wfMain.lbl_p_p.Text = Math.Round(MainDataVariables.MWFRSPParapetTotal, 1, MidpointRounding.AwayFromZero)
@@ -89,20 +89,20 @@ Public Module LabelsSampleOutput
             wfMain.lblp_ovh_3.Text = DataChecker.NulNumtoNA(CSng(CStr(Math.Round(MainDataVariables.MWFRSPOverhangZ1(0), 1, MidpointRounding.AwayFromZero))))
             ' Captions are set in every branch, so changing roof type never leaves a zone name
             ' from the previous run.
-            wfMain.rtbOvh_Z3.Text = "Overhang along length L (Zone 1):"
-            wfMain.rtbOvh_Z1.Text = "Overhang along width B (Zone 1):"
+            wfMain.rtbOvh_L.Text = "Overhang along length L (Zone 1):"
+            wfMain.rtbOvh_B.Text = "Overhang along width B (Zone 1):"
         ElseIf MainDataVariables.RFType = "Flat" Then
             ' Flat shows the Zone 3 result on both overhang labels.
             wfMain.lblp_ovh_1.Text = DataChecker.NulNumtoNA(CSng(CStr(Math.Round(MainDataVariables.MWFRSPOverhangZ3(0), 1, MidpointRounding.AwayFromZero))))
             wfMain.lblp_ovh_3.Text = DataChecker.NulNumtoNA(CSng(CStr(Math.Round(MainDataVariables.MWFRSPOverhangZ3(0), 1, MidpointRounding.AwayFromZero))))
-            wfMain.rtbOvh_Z3.Text = "Overhang along length L (Zone 3):"
-            wfMain.rtbOvh_Z1.Text = "Overhang along width B (Zone 3):"
+            wfMain.rtbOvh_L.Text = "Overhang along length L (Zone 3):"
+            wfMain.rtbOvh_B.Text = "Overhang along width B (Zone 3):"
         Else
             ' Any other roof type shows Zone 1 on lblp_ovh_1 and Zone 3 on lblp_ovh_3.
             wfMain.lblp_ovh_1.Text = DataChecker.NulNumtoNA(CSng(CStr(Math.Round(MainDataVariables.MWFRSPOverhangZ1(0), 1, MidpointRounding.AwayFromZero))))
             wfMain.lblp_ovh_3.Text = DataChecker.NulNumtoNA(CSng(CStr(Math.Round(MainDataVariables.MWFRSPOverhangZ3(0), 1, MidpointRounding.AwayFromZero))))
-            wfMain.rtbOvh_Z3.Text = "Overhang along length L (Zone 1):"
-            wfMain.rtbOvh_Z1.Text = "Overhang along width B (Zone 3):"
+            wfMain.rtbOvh_L.Text = "Overhang along length L (Zone 1):"
+            wfMain.rtbOvh_B.Text = "Overhang along width B (Zone 3):"
         End If
 
         'C&C labels

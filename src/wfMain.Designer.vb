@@ -168,7 +168,7 @@ Partial Class wfMain
         Me.Label54 = New System.Windows.Forms.Label()
         Me.lblKzt_roofs = New System.Windows.Forms.Label()
         Me.Label55 = New System.Windows.Forms.Label()
-        Me.lblEAF_MFWRS_Roof = New System.Windows.Forms.Label()
+        Me.lblEAF_MWFRS_Roof = New System.Windows.Forms.Label()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.tableMWFRSParapet = New System.Windows.Forms.TableLayoutPanel()
         Me.Label57 = New System.Windows.Forms.Label()
@@ -182,9 +182,9 @@ Partial Class wfMain
         Me.Label61 = New System.Windows.Forms.Label()
         Me.lblKzt_parapets = New System.Windows.Forms.Label()
         Me.Label62 = New System.Windows.Forms.Label()
-        Me.rtbOvh_Z3 = New System.Windows.Forms.RichTextBox()
+        Me.rtbOvh_L = New System.Windows.Forms.RichTextBox()
         Me.lblp_ovh_1 = New System.Windows.Forms.Label()
-        Me.rtbOvh_Z1 = New System.Windows.Forms.RichTextBox()
+        Me.rtbOvh_B = New System.Windows.Forms.RichTextBox()
         Me.lblp_ovh_3 = New System.Windows.Forms.Label()
         Me.BtnMultiLevelResults = New System.Windows.Forms.Button()
         Me.pnlMWFRSImage = New System.Windows.Forms.Panel()
@@ -1460,12 +1460,12 @@ Partial Class wfMain
         Me.Label55.Text = "Exposure adjustment factor:"
         Me.Label55.Name = "Label55"
         '
-        'lblEAF_MFWRS_Roof
+        'lblEAF_MWFRS_Roof
         '
-        Me.lblEAF_MFWRS_Roof.AutoSize = True
-        Me.lblEAF_MFWRS_Roof.Location = New System.Drawing.Point(340, 238)
-        Me.lblEAF_MFWRS_Roof.Text = "0"
-        Me.lblEAF_MFWRS_Roof.Name = "lblEAF_MFWRS_Roof"
+        Me.lblEAF_MWFRS_Roof.AutoSize = True
+        Me.lblEAF_MWFRS_Roof.Location = New System.Drawing.Point(340, 238)
+        Me.lblEAF_MWFRS_Roof.Text = "0"
+        Me.lblEAF_MWFRS_Roof.Name = "lblEAF_MWFRS_Roof"
         '
         'Label56
         '
@@ -1567,14 +1567,14 @@ Partial Class wfMain
         Me.Label62.Text = "MWFRS overhang pressures (psf)"
         Me.Label62.Name = "Label62"
         '
-        'rtbOvh_Z3
+        'rtbOvh_L
         '
-        Me.rtbOvh_Z3.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.rtbOvh_Z3.Location = New System.Drawing.Point(6, 394)
-        Me.rtbOvh_Z3.ReadOnly = True
-        Me.rtbOvh_Z3.Size = New System.Drawing.Size(260, 20)
-        Me.rtbOvh_Z3.Text = "Overhang along length L (Zone 1):"
-        Me.rtbOvh_Z3.Name = "rtbOvh_Z3"
+        Me.rtbOvh_L.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.rtbOvh_L.Location = New System.Drawing.Point(6, 394)
+        Me.rtbOvh_L.ReadOnly = True
+        Me.rtbOvh_L.Size = New System.Drawing.Size(260, 20)
+        Me.rtbOvh_L.Text = "Overhang along length L (Zone 1):"
+        Me.rtbOvh_L.Name = "rtbOvh_L"
         '
         'lblp_ovh_1
         '
@@ -1583,14 +1583,14 @@ Partial Class wfMain
         Me.lblp_ovh_1.Text = "0"
         Me.lblp_ovh_1.Name = "lblp_ovh_1"
         '
-        'rtbOvh_Z1
+        'rtbOvh_B
         '
-        Me.rtbOvh_Z1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.rtbOvh_Z1.Location = New System.Drawing.Point(6, 418)
-        Me.rtbOvh_Z1.ReadOnly = True
-        Me.rtbOvh_Z1.Size = New System.Drawing.Size(260, 20)
-        Me.rtbOvh_Z1.Text = "Overhang along width B (Zone 3):"
-        Me.rtbOvh_Z1.Name = "rtbOvh_Z1"
+        Me.rtbOvh_B.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.rtbOvh_B.Location = New System.Drawing.Point(6, 418)
+        Me.rtbOvh_B.ReadOnly = True
+        Me.rtbOvh_B.Size = New System.Drawing.Size(260, 20)
+        Me.rtbOvh_B.Text = "Overhang along width B (Zone 3):"
+        Me.rtbOvh_B.Name = "rtbOvh_B"
         '
         'lblp_ovh_3
         '
@@ -3158,7 +3158,7 @@ Partial Class wfMain
         Me.TabPgMWFRS.Controls.Add(Me.Label54)
         Me.TabPgMWFRS.Controls.Add(Me.lblKzt_roofs)
         Me.TabPgMWFRS.Controls.Add(Me.Label55)
-        Me.TabPgMWFRS.Controls.Add(Me.lblEAF_MFWRS_Roof)
+        Me.TabPgMWFRS.Controls.Add(Me.lblEAF_MWFRS_Roof)
         Me.TabPgMWFRS.Controls.Add(Me.Label56)
         Me.TabPgMWFRS.Controls.Add(Me.tableMWFRSParapet)
         Me.tableMWFRSParapet.Controls.Add(Me.Label57, 0, 0)
@@ -3172,9 +3172,9 @@ Partial Class wfMain
         Me.TabPgMWFRS.Controls.Add(Me.Label61)
         Me.TabPgMWFRS.Controls.Add(Me.lblKzt_parapets)
         Me.TabPgMWFRS.Controls.Add(Me.Label62)
-        Me.TabPgMWFRS.Controls.Add(Me.rtbOvh_Z3)
+        Me.TabPgMWFRS.Controls.Add(Me.rtbOvh_L)
         Me.TabPgMWFRS.Controls.Add(Me.lblp_ovh_1)
-        Me.TabPgMWFRS.Controls.Add(Me.rtbOvh_Z1)
+        Me.TabPgMWFRS.Controls.Add(Me.rtbOvh_B)
         Me.TabPgMWFRS.Controls.Add(Me.lblp_ovh_3)
         Me.TabPgMWFRS.Controls.Add(Me.BtnMultiLevelResults)
         Me.TabPgMWFRS.Controls.Add(Me.pnlMWFRSImage)
@@ -3552,7 +3552,7 @@ Partial Class wfMain
     Friend WithEvents Label54 As Label
     Friend WithEvents lblKzt_roofs As Label
     Friend WithEvents Label55 As Label
-    Friend WithEvents lblEAF_MFWRS_Roof As Label
+    Friend WithEvents lblEAF_MWFRS_Roof As Label
     Friend WithEvents Label56 As Label
     Friend WithEvents tableMWFRSParapet As TableLayoutPanel
     Friend WithEvents Label57 As Label
@@ -3566,9 +3566,9 @@ Partial Class wfMain
     Friend WithEvents Label61 As Label
     Friend WithEvents lblKzt_parapets As Label
     Friend WithEvents Label62 As Label
-    Friend WithEvents rtbOvh_Z3 As RichTextBox
+    Friend WithEvents rtbOvh_L As RichTextBox
     Friend WithEvents lblp_ovh_1 As Label
-    Friend WithEvents rtbOvh_Z1 As RichTextBox
+    Friend WithEvents rtbOvh_B As RichTextBox
     Friend WithEvents lblp_ovh_3 As Label
     Friend WithEvents BtnMultiLevelResults As Button
     Friend WithEvents pnlMWFRSImage As Panel
