@@ -10,11 +10,11 @@ Public Module MultiLevelForces
     ''' The rule is the one of the wall table the results come from (Table 27.5-1 / 27.6-1, whose
     ''' name the report prints): the net wall pressure runs linearly from p0 at the ground to ph at
     ''' the mean roof height h, the windward pressure is the net less the leeward one
-    ''' (pdfReportText.3.vb), and each floor takes the wind on the wall band halfway to the floor
-    ''' below and halfway to the floor above (the roof half its story, the ground half the first
-    ''' story). The force is the net pressure integrated over that band times the face width, so
-    ''' the forces of all levels add up to (p0 + ph) / 2 * h * width. Internal pressure acts on
-    ''' both walls alike and cancels in the net pressure and the forces; with
+    ''' (pdfReportText.MWFRSCalculations.vb), and each floor takes the wind on the wall band
+    ''' halfway to the floor below and halfway to the floor above (the roof half its story, the
+    ''' ground half the first story). The force is the net pressure integrated over that band
+    ''' times the face width, so the forces of all levels add up to (p0 + ph) / 2 * h * width.
+    ''' Internal pressure acts on both walls alike and cancels in the net pressure and the forces; with
     ''' wfMain.ChckBxIncludeInternalPr checked it is added to the windward pressure, as the "+/-"
     ''' internal pressure beside the table says.
     ''' </summary>

@@ -10,8 +10,8 @@ Public Module WindLoadCalculation
     ' -half, -1, -2 (L/B = 0.5, 1, 2): windward Cp = 0.8, leeward Cp = -0.5, -0.5, -0.3, side wall
     ' Cp = -0.7. The tabulated net wall pressure is p_h = q_h G (0.8 + |Cp leeward|), so the
     ' leeward and side pressures are the factors |Cp| / (0.8 + |Cp leeward|) times p_h, as
-    ' pdfReportText.3.vb prints them (P_Leeward = factor * P_hNet). Between L/B = 1 and 2 they are
-    ' interpolated as that report text says.
+    ' pdfReportText.MWFRSCalculations.vb prints them (P_Leeward = factor * P_hNet). Between
+    ' L/B = 1 and 2 they are interpolated as that report text says.
     Private ReadOnly LeewardFactorByLB As Single() = {0.5 / 1.3, 0.5 / 1.3, 0.3 / 1.1}
     Private ReadOnly SideFactorByLB As Single() = {0.7 / 1.3, 0.7 / 1.3, 0.7 / 1.1}
     ' Gust factor of a rigid building (Section 26.9) and the internal pressure coefficient of an
@@ -43,8 +43,8 @@ Public Module WindLoadCalculation
     ''' <summary>
     ''' Kzt of walls, roof, parapet and overhang: typed in, or Kzt = (1 + K1 K2 K3)^2 of Figure
     ''' 26.8-1 with K1 = K1/(H/Lh) * H/Lh, K2 = 1 - |x|/(mu Lh), K3 = 1/e^(gamma z/Lh), exactly as
-    ''' WriteKztCalcs (pdfReportText.9.vb) prints them: walls at z = 0.33h, roof at z = h and the
-    ''' parapet at z = hp. The overhang takes the roof's.
+    ''' WriteKztCalcs (pdfReportText.FactorsAndLevels.vb) prints them: walls at z = 0.33h, roof at
+    ''' z = h and the parapet at z = hp. The overhang takes the roof's.
     ''' </summary>
     Private Sub CalculateKzt()
         If wfMain.ChckBxKztUserDefined.Checked Then
